@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents applauncher As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CoreGUISettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MetroSettingsmssettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ControlPanelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TermianlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CmdToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoIdeaCLIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents crtimer As System.Windows.Forms.Timer
+    Friend WithEvents SystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CoreGUIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents F1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PackageInstToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileExplorerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NetworkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DownloadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PowerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents netchecker As System.Windows.Forms.Timer
+    Friend WithEvents RunProgramToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TaskManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DevBuildToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DevAppHostToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DownloadToolToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CoreSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ActivateProcessToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KprocToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SprocToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TaskzchooseactToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FmgrToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RpgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TasklistzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents procCheck As System.Windows.Forms.Timer
+    Friend WithEvents NetworkSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NetworkAdaptersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenSMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents resChecker As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LuiHandler As System.Windows.Forms.Timer
+    Friend WithEvents AceyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+End Class
