@@ -16,7 +16,7 @@ Imports System.Net.Security
 Partial Public Class CoreSettings
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button46_Click(sender As Object, e As EventArgs)
+    Private Sub Button46_Click(sender As Object, e As EventArgs) Handles Button46.Click
         dockwatch.Show()
     End Sub
     Private Sub Button21_Click(sender As Object, e As EventArgs)
@@ -175,7 +175,7 @@ Partial Public Class CoreSettings
     End Sub
 
 
-    Private Sub Button19_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button19_Click_1(sender As Object, e As EventArgs) Handles Button19.Click
         ' Install or check for updates code here
         Button86.Visible = False
         If Button19.Text = "Install Update" Then
@@ -352,7 +352,7 @@ Partial Public Class CoreSettings
         Return True
     End Function
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs)
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         switchSetTab("Main Menu")
     End Sub
 
@@ -393,7 +393,7 @@ Partial Public Class CoreSettings
         switchSetTab("Main Menu 3")
     End Sub
 
-    Private Sub Button59_Click(sender As Object, e As EventArgs)
+    Private Sub Button59_Click(sender As Object, e As EventArgs) Handles Button59.Click
         switchSetTab("Main Menu 2")
     End Sub
 
@@ -496,7 +496,7 @@ Partial Public Class CoreSettings
         startProc("devmgmt.msc", "")
     End Sub
 
-    Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
+    Private Sub Button31_Click_1(sender As Object, e As EventArgs)
         Process.Start("timedate.cpl")
     End Sub
 

@@ -334,4 +334,56 @@ Partial Public Class CoreSettings
         whreason.Timer1.Stop()
     End Sub
 
+    ''' <summary>
+    ''' Settings log line: goes to the system log and, while debugModeOn is set, is also appended
+    ''' to debugModePath.
+    ''' </summary>
+    Sub cs(ByVal text As String)
+        OngoingThing.Log(text)
+        If debugModeOn = True Then
+            Try
+                My.Computer.FileSystem.CreateDirectory(debugModeDir)
+                My.Computer.FileSystem.WriteAllText(debugModePath, DateTime.Now.ToString & " " & text & Environment.NewLine, True)
+            Catch ex As Exception
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills PCSpecs with this machine's specifications. They come from WMI; where WMI is not
+    ''' available they come from Environment and My.Computer.Info instead.
+    ''' </summary>
+    Sub getSpecs()
+        Dim specs As New System.Text.StringBuilder
+        specs.AppendLine("Computer name: " & Environment.MachineName)
+        Try
+            For Each item As ManagementBaseObject In New ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem").Get()
+                specs.AppendLine("Manufacturer: " & Convert.ToString(item("Manufacturer")))
+                specs.AppendLine("Model: " & Convert.ToString(item("Model")))
+                specs.AppendLine("Memory: " & Math.Round(Convert.ToDouble(item("TotalPhysicalMemory")) / 1073741824, 2) & " GB")
+            Next
+            For Each item As ManagementBaseObject In New ManagementObjectSearcher("SELECT * FROM Win32_OperatingSystem").Get()
+                specs.AppendLine("Operating system: " & Convert.ToString(item("Caption")) & " " & Convert.ToString(item("OSArchitecture")) & " (" & Convert.ToString(item("Version")) & ")")
+            Next
+            For Each item As ManagementBaseObject In New ManagementObjectSearcher("SELECT * FROM Win32_Processor").Get()
+                specs.AppendLine("Processor: " & Convert.ToString(item("Name")) & " (" & Convert.ToString(item("NumberOfCores")) & " cores, " & Convert.ToString(item("NumberOfLogicalProcessors")) & " threads)")
+            Next
+            For Each item As ManagementBaseObject In New ManagementObjectSearcher("SELECT * FROM Win32_VideoController").Get()
+                specs.AppendLine("Display adapter: " & Convert.ToString(item("Name")))
+            Next
+        Catch ex As Exception
+            cs("[CoreSettings] Unable to read specifications through WMI: " + ex.Message.ToString)
+            specs.Clear()
+            specs.AppendLine("Computer name: " & Environment.MachineName)
+            specs.AppendLine("Operating system: " & Environment.OSVersion.VersionString & If(Environment.Is64BitOperatingSystem, " 64-bit", " 32-bit"))
+            specs.AppendLine("Processors: " & Environment.ProcessorCount)
+            Try
+                specs.AppendLine("OS name: " & My.Computer.Info.OSFullName)
+                specs.AppendLine("Memory: " & Math.Round(My.Computer.Info.TotalPhysicalMemory / 1073741824, 2) & " GB")
+            Catch ex2 As Exception
+            End Try
+        End Try
+        PCSpecs.Text = specs.ToString
+    End Sub
+
 End Class

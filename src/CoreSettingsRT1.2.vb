@@ -5,27 +5,10 @@ Imports System.Runtime.CompilerServices
 Imports System.Management
 
 
-Partial Public Class CoreSettingsRT1
+Partial Public Class CoreSettings
     Inherits System.Windows.Forms.Form
 
-    Public multithreadedDockLink
-
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
-    Friend WithEvents Button23 As System.Windows.Forms.Button
     Friend WithEvents TrackBar2 As System.Windows.Forms.TrackBar
-    Friend WithEvents Button22 As System.Windows.Forms.Button
-    Friend WithEvents Button26 As System.Windows.Forms.Button
-    Friend WithEvents icon_network As System.Windows.Forms.PictureBox
-    Friend WithEvents icon_internet As System.Windows.Forms.PictureBox
-    Friend WithEvents icon_ypc As System.Windows.Forms.PictureBox
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents cachewarning As System.Windows.Forms.Label
-    Friend WithEvents PCSpecs As System.Windows.Forms.TextBox
-    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents opacstat As System.Windows.Forms.Label
-    Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
 
     Private Sub CheckBox9_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox9.CheckedChanged
         If CheckBox9.Checked = False Then

@@ -1,4 +1,4 @@
-Partial Class CoreSettingsRT1
+Partial Class CoreSettings
     Inherits System.Windows.Forms.Form
 
     'NOTE: The following procedure is required by the Windows Form Designer
@@ -7,7 +7,7 @@ Partial Class CoreSettingsRT1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CoreSettingsRT1))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CoreSettings))
         Dim ListViewGroup1 As System.Windows.Forms.ListViewGroup = New System.Windows.Forms.ListViewGroup("test", System.Windows.Forms.HorizontalAlignment.Center)
         Dim ListViewItem1 As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem("")
         Dim ListViewItem2 As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem("")
@@ -20,7 +20,7 @@ Partial Class CoreSettingsRT1
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.Button13 = New System.Windows.Forms.Button()
         Me.Button12 = New System.Windows.Forms.Button()
-        Me.Button60 = New System.Windows.Forms.Button()
+        Me.Button63 = New System.Windows.Forms.Button()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.TabPage1 = New System.Windows.Forms.TabPage()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -64,7 +64,7 @@ Partial Class CoreSettingsRT1
         Me.TabPage19 = New System.Windows.Forms.TabPage()
         Me.TableLayoutPanel3 = New System.Windows.Forms.TableLayoutPanel()
         Me.Label25 = New System.Windows.Forms.Label()
-        Me.diagnosticsobjects = New System.Windows.Forms.DataGridView()
+        Me.AdvancedAppDGV = New System.Windows.Forms.DataGridView()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TabPage20 = New System.Windows.Forms.TabPage()
         Me.GroupBox9 = New System.Windows.Forms.GroupBox()
@@ -211,8 +211,8 @@ Partial Class CoreSettingsRT1
         Me.TableLayoutPanel5 = New System.Windows.Forms.TableLayoutPanel()
         Me.TableLayoutPanel17 = New System.Windows.Forms.TableLayoutPanel()
         Me.TableLayoutPanel18 = New System.Windows.Forms.TableLayoutPanel()
-        Me.EasyAccess1 = New System.Windows.Forms.TabPage()
-        Me.EasyAccess2 = New System.Windows.Forms.TabPage()
+        Me.TabMainMenu = New System.Windows.Forms.TabPage()
+        Me.TabMainMenu2 = New System.Windows.Forms.TabPage()
         Me.Button59 = New System.Windows.Forms.Button()
         Me.Button51 = New System.Windows.Forms.Button()
         Me.Button52 = New System.Windows.Forms.Button()
@@ -228,7 +228,7 @@ Partial Class CoreSettingsRT1
         Me.TableLayoutPanel22 = New System.Windows.Forms.TableLayoutPanel()
         Me.TableLayoutPanel23 = New System.Windows.Forms.TableLayoutPanel()
         Me.TableLayoutPanel24 = New System.Windows.Forms.TableLayoutPanel()
-        Me.Button63 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
         Me.Button55 = New System.Windows.Forms.Button()
         Me.Button56 = New System.Windows.Forms.Button()
         Me.Button57 = New System.Windows.Forms.Button()
@@ -251,7 +251,7 @@ Partial Class CoreSettingsRT1
         Me.TabControl4.SuspendLayout()
         Me.TabPage19.SuspendLayout()
         Me.TableLayoutPanel3.SuspendLayout()
-        CType(Me.diagnosticsobjects, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AdvancedAppDGV, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage20.SuspendLayout()
         Me.GroupBox9.SuspendLayout()
         CType(Me.TrackBar2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -308,8 +308,8 @@ Partial Class CoreSettingsRT1
         Me.TableLayoutPanel5.SuspendLayout()
         Me.TableLayoutPanel17.SuspendLayout()
         Me.TableLayoutPanel18.SuspendLayout()
-        Me.EasyAccess1.SuspendLayout()
-        Me.EasyAccess2.SuspendLayout()
+        Me.TabMainMenu.SuspendLayout()
+        Me.TabMainMenu2.SuspendLayout()
         Me.TableLayoutPanel19.SuspendLayout()
         Me.TableLayoutPanel20.SuspendLayout()
         Me.TableLayoutPanel21.SuspendLayout()
@@ -354,19 +354,19 @@ Partial Class CoreSettingsRT1
         Me.Button12.Text = "<"
         Me.Button12.UseVisualStyleBackColor = True
         '
-        'Button60
+        'Button63
         '
-        Me.Button60.BackgroundImage = My.Resources.Resources.PrivTB
-        Me.Button60.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.Button60.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button60.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold)
-        Me.Button60.ForeColor = System.Drawing.Color.White
-        Me.Button60.Location = New System.Drawing.Point(1813, 3)
-        Me.Button60.Name = "Button60"
-        Me.Button60.Size = New System.Drawing.Size(114, 77)
-        Me.Button60.TabIndex = 8
-        Me.Button60.Text = "X"
-        Me.Button60.UseVisualStyleBackColor = True
+        Me.Button63.BackgroundImage = My.Resources.Resources.PrivTB
+        Me.Button63.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button63.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button63.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.Button63.ForeColor = System.Drawing.Color.White
+        Me.Button63.Location = New System.Drawing.Point(1813, 3)
+        Me.Button63.Name = "Button63"
+        Me.Button63.Size = New System.Drawing.Size(114, 77)
+        Me.Button63.TabIndex = 8
+        Me.Button63.Text = "X"
+        Me.Button63.UseVisualStyleBackColor = True
         '
         'Timer1
         '
@@ -827,7 +827,7 @@ Partial Class CoreSettingsRT1
         Me.TableLayoutPanel3.ColumnCount = 1
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel3.Controls.Add(Me.Label25, 0, 0)
-        Me.TableLayoutPanel3.Controls.Add(Me.diagnosticsobjects, 0, 1)
+        Me.TableLayoutPanel3.Controls.Add(Me.AdvancedAppDGV, 0, 1)
         Me.TableLayoutPanel3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel3.Location = New System.Drawing.Point(3, 3)
         Me.TableLayoutPanel3.Name = "TableLayoutPanel3"
@@ -847,13 +847,13 @@ Partial Class CoreSettingsRT1
         Me.Label25.TabIndex = 10
         Me.Label25.Text = "What are you experiencing issues with?"
         '
-        'diagnosticsobjects
+        'AdvancedAppDGV
         '
-        Me.diagnosticsobjects.AllowUserToAddRows = False
-        Me.diagnosticsobjects.AllowUserToDeleteRows = False
-        Me.diagnosticsobjects.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer))
-        Me.diagnosticsobjects.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.diagnosticsobjects.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
+        Me.AdvancedAppDGV.AllowUserToAddRows = False
+        Me.AdvancedAppDGV.AllowUserToDeleteRows = False
+        Me.AdvancedAppDGV.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer))
+        Me.AdvancedAppDGV.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.AdvancedAppDGV.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle3.BackColor = System.Drawing.Color.FromArgb(CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer))
         DataGridViewCellStyle3.Font = New System.Drawing.Font("Calibri", 10.0!)
@@ -861,14 +861,14 @@ Partial Class CoreSettingsRT1
         DataGridViewCellStyle3.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.diagnosticsobjects.DefaultCellStyle = DataGridViewCellStyle3
-        Me.diagnosticsobjects.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.diagnosticsobjects.Location = New System.Drawing.Point(3, 55)
-        Me.diagnosticsobjects.Name = "diagnosticsobjects"
-        Me.diagnosticsobjects.ReadOnly = True
-        Me.diagnosticsobjects.RowHeadersVisible = False
-        Me.diagnosticsobjects.Size = New System.Drawing.Size(1888, 467)
-        Me.diagnosticsobjects.TabIndex = 11
+        Me.AdvancedAppDGV.DefaultCellStyle = DataGridViewCellStyle3
+        Me.AdvancedAppDGV.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.AdvancedAppDGV.Location = New System.Drawing.Point(3, 55)
+        Me.AdvancedAppDGV.Name = "AdvancedAppDGV"
+        Me.AdvancedAppDGV.ReadOnly = True
+        Me.AdvancedAppDGV.RowHeadersVisible = False
+        Me.AdvancedAppDGV.Size = New System.Drawing.Size(1888, 467)
+        Me.AdvancedAppDGV.TabIndex = 11
         '
         'Column1
         '
@@ -2539,8 +2539,8 @@ Partial Class CoreSettingsRT1
         '
         'TabControl1
         '
-        Me.TabControl1.Controls.Add(Me.EasyAccess1)
-        Me.TabControl1.Controls.Add(Me.EasyAccess2)
+        Me.TabControl1.Controls.Add(Me.TabMainMenu)
+        Me.TabControl1.Controls.Add(Me.TabMainMenu2)
         Me.TabControl1.Controls.Add(Me.TabAbout)
         Me.TabControl1.Controls.Add(Me.TabSpecs)
         Me.TabControl1.Controls.Add(Me.TabConnectivity2)
@@ -2586,7 +2586,7 @@ Partial Class CoreSettingsRT1
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 120.0!))
         Me.TableLayoutPanel5.Controls.Add(Me.Button12, 0, 0)
-        Me.TableLayoutPanel5.Controls.Add(Me.Button60, 2, 0)
+        Me.TableLayoutPanel5.Controls.Add(Me.Button63, 2, 0)
         Me.TableLayoutPanel5.Controls.Add(Me.Button13, 1, 0)
         Me.TableLayoutPanel5.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel5.Location = New System.Drawing.Point(3, 3)
@@ -2625,27 +2625,27 @@ Partial Class CoreSettingsRT1
         Me.TableLayoutPanel18.Size = New System.Drawing.Size(440, 100)
         Me.TableLayoutPanel18.TabIndex = 12
         '
-        'EasyAccess1
+        'TabMainMenu
         '
-        Me.EasyAccess1.BackColor = System.Drawing.Color.FromArgb(CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer))
-        Me.EasyAccess1.Controls.Add(Me.TableLayoutPanel19)
-        Me.EasyAccess1.Location = New System.Drawing.Point(4, 33)
-        Me.EasyAccess1.Name = "EasyAccess1"
-        Me.EasyAccess1.Padding = New System.Windows.Forms.Padding(3)
-        Me.EasyAccess1.Size = New System.Drawing.Size(1922, 636)
-        Me.EasyAccess1.TabIndex = 18
-        Me.EasyAccess1.Text = "Easy Access"
+        Me.TabMainMenu.BackColor = System.Drawing.Color.FromArgb(CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer))
+        Me.TabMainMenu.Controls.Add(Me.TableLayoutPanel19)
+        Me.TabMainMenu.Location = New System.Drawing.Point(4, 33)
+        Me.TabMainMenu.Name = "TabMainMenu"
+        Me.TabMainMenu.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabMainMenu.Size = New System.Drawing.Size(1922, 636)
+        Me.TabMainMenu.TabIndex = 18
+        Me.TabMainMenu.Text = "Easy Access"
         '
-        'EasyAccess2
+        'TabMainMenu2
         '
-        Me.EasyAccess2.BackColor = System.Drawing.Color.FromArgb(CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer))
-        Me.EasyAccess2.Controls.Add(Me.TableLayoutPanel22)
-        Me.EasyAccess2.Location = New System.Drawing.Point(4, 33)
-        Me.EasyAccess2.Name = "EasyAccess2"
-        Me.EasyAccess2.Padding = New System.Windows.Forms.Padding(3)
-        Me.EasyAccess2.Size = New System.Drawing.Size(1922, 636)
-        Me.EasyAccess2.TabIndex = 19
-        Me.EasyAccess2.Text = "EasyAccess"
+        Me.TabMainMenu2.BackColor = System.Drawing.Color.FromArgb(CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer))
+        Me.TabMainMenu2.Controls.Add(Me.TableLayoutPanel22)
+        Me.TabMainMenu2.Location = New System.Drawing.Point(4, 33)
+        Me.TabMainMenu2.Name = "TabMainMenu2"
+        Me.TabMainMenu2.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabMainMenu2.Size = New System.Drawing.Size(1922, 636)
+        Me.TabMainMenu2.TabIndex = 19
+        Me.TabMainMenu2.Text = "EasyAccess"
         '
         'Button59
         '
@@ -2858,7 +2858,7 @@ Partial Class CoreSettingsRT1
         Me.TableLayoutPanel23.ColumnCount = 1
         Me.TableLayoutPanel23.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel23.Controls.Add(Me.TableLayoutPanel24, 0, 0)
-        Me.TableLayoutPanel23.Controls.Add(Me.Button63, 0, 1)
+        Me.TableLayoutPanel23.Controls.Add(Me.Button6, 0, 1)
         Me.TableLayoutPanel23.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel23.Location = New System.Drawing.Point(194, 66)
         Me.TableLayoutPanel23.Name = "TableLayoutPanel23"
@@ -2887,18 +2887,18 @@ Partial Class CoreSettingsRT1
         Me.TableLayoutPanel24.Size = New System.Drawing.Size(1520, 417)
         Me.TableLayoutPanel24.TabIndex = 28
         '
-        'Button63
+        'Button6
         '
-        Me.Button63.BackgroundImage = My.Resources.Resources.down
-        Me.Button63.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.Button63.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Button63.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button63.Font = New System.Drawing.Font("Calibri", 15.0!)
-        Me.Button63.Location = New System.Drawing.Point(3, 426)
-        Me.Button63.Name = "Button63"
-        Me.Button63.Size = New System.Drawing.Size(1520, 69)
-        Me.Button63.TabIndex = 26
-        Me.Button63.UseVisualStyleBackColor = True
+        Me.Button6.BackgroundImage = My.Resources.Resources.down
+        Me.Button6.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
+        Me.Button6.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Button6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button6.Font = New System.Drawing.Font("Calibri", 15.0!)
+        Me.Button6.Location = New System.Drawing.Point(3, 426)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(1520, 69)
+        Me.Button6.TabIndex = 26
+        Me.Button6.UseVisualStyleBackColor = True
         '
         'Button55
         '
@@ -2945,7 +2945,7 @@ Partial Class CoreSettingsRT1
         Me.Button57.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.Button57.UseVisualStyleBackColor = True
         '
-        'CoreSettingsRT1
+        'CoreSettings
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(10.0!, 24.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -2956,10 +2956,10 @@ Partial Class CoreSettingsRT1
         Me.ForeColor = System.Drawing.Color.White
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Margin = New System.Windows.Forms.Padding(5, 6, 5, 6)
-        Me.Name = "CoreSettingsRT1"
+        Me.Name = "CoreSettings"
         Me.Opacity = 0.1R
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
-        Me.Text = "CoreSettingsRT1"
+        Me.Text = "CoreSettings"
         Me.TabPage1.ResumeLayout(False)
         Me.TabPage1.PerformLayout()
         Me.GroupBox3.ResumeLayout(False)
@@ -2989,7 +2989,7 @@ Partial Class CoreSettingsRT1
         Me.TabPage19.ResumeLayout(False)
         Me.TableLayoutPanel3.ResumeLayout(False)
         Me.TableLayoutPanel3.PerformLayout()
-        CType(Me.diagnosticsobjects, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AdvancedAppDGV, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage20.ResumeLayout(False)
         Me.GroupBox9.ResumeLayout(False)
         Me.GroupBox9.PerformLayout()
@@ -3067,8 +3067,8 @@ Partial Class CoreSettingsRT1
         Me.TableLayoutPanel17.ResumeLayout(False)
         Me.TableLayoutPanel18.ResumeLayout(False)
         Me.TableLayoutPanel18.PerformLayout()
-        Me.EasyAccess1.ResumeLayout(False)
-        Me.EasyAccess2.ResumeLayout(False)
+        Me.TabMainMenu.ResumeLayout(False)
+        Me.TabMainMenu2.ResumeLayout(False)
         Me.TableLayoutPanel19.ResumeLayout(False)
         Me.TableLayoutPanel20.ResumeLayout(False)
         Me.TableLayoutPanel21.ResumeLayout(False)

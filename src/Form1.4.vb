@@ -416,7 +416,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Fmgrv3ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Fmgrv3ToolStripMenuItem.Click
-        Dim foo As New fmgrv3
+        Dim foo As New fmgrv2
         foo.Show()
     End Sub
 

@@ -34,7 +34,7 @@ Public Class reinit
         ' failure on programs\f1 (index 9) gives "ivrfs -  E:9 - ".
         exitcodeReinit = "ivrfs - "
 
-        For int = 0 To items.Length - 1
+        For int As Integer = 0 To items.Length - 1
             logreinit("Validating " + path + items(int))
             ' Only missing keys are created. Keys that already exist are logged and left as they
             ' are.
