@@ -36,6 +36,13 @@ Public Class ICEngineTests
     End Sub
 
     <Fact>
+    Public Sub StartProcPassesTheArguments()
+        FakeProgram("cgui-fake")
+        ICEngine.startProc("cgui-fake", "/k dir")
+        Assert.Equal({"/k dir"}, FakeCalls("cgui-fake"))
+    End Sub
+
+    <Fact>
     Public Sub DoesProcessExistFindsRunningProcessesOnly()
         Assert.True(ICEngine.DoesProcessExist(Process.GetCurrentProcess().ProcessName))
         Assert.False(ICEngine.DoesProcessExist("cgui-made-up-process"))

@@ -37,4 +37,40 @@ Friend Module TestEnv
     Public Function AllControls(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
+
+    Private fakeBin As String
+
+    ''' <summary>
+    ''' Puts a stand-in program of that name first on PATH; it records each call's arguments, one
+    ''' line a call, which FakeCalls reads back.
+    ''' </summary>
+    Public Sub FakeProgram(name As String)
+        If fakeBin Is Nothing Then
+            fakeBin = Path.Combine(Path.GetTempPath(), "cgui-fakebin-" & Process.GetCurrentProcess().Id)
+            Directory.CreateDirectory(fakeBin)
+            Environment.SetEnvironmentVariable("PATH", fakeBin & ":" & Environment.GetEnvironmentVariable("PATH"))
+        End If
+        Dim program = Path.Combine(fakeBin, name)
+        File.WriteAllText(program, "#!/bin/sh" & vbLf & "echo ""$@"" >> """ & program & ".calls""" & vbLf)
+        Process.Start("chmod", "+x """ & program & """").WaitForExit()
+        File.Delete(program & ".calls")
+    End Sub
+
+    ''' <summary>The argument lines the stand-in program received, waiting up to two seconds for the first.</summary>
+    Public Function FakeCalls(name As String) As String()
+        Dim calls = Path.Combine(fakeBin, name & ".calls")
+        WaitFor(Function() File.Exists(calls))
+        Return If(File.Exists(calls), File.ReadAllLines(calls), New String() {})
+    End Function
+
+    ''' <summary>Pumps the program's messages until the condition holds or the time runs out.</summary>
+    Public Function WaitFor(condition As Func(Of Boolean), Optional ms As Integer = 2000) As Boolean
+        Dim until = DateTime.Now.AddMilliseconds(ms)
+        While Not condition()
+            If DateTime.Now > until Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Return True
+    End Function
 End Module
