@@ -14,7 +14,9 @@ Friend Module TestEnv
     Public Function AnswerDialogs(ParamArray answers() As Object) As List(Of String)
         Dim seen As New List(Of String)
         Dim pending As New Queue(Of Object)(answers)
+        If answerer IsNot Nothing Then answerer.Stop()
         Dim t As New Timer With {.Interval = 100}
+        answerer = t
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                    If Not f.Modal OrElse pending.Count = 0 Then Continue For
@@ -33,6 +35,8 @@ Friend Module TestEnv
         t.Start()
         Return seen
     End Function
+
+    Private answerer As Timer
 
     Public Function AllControls(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
