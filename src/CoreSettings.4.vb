@@ -254,7 +254,7 @@ Partial Public Class CoreSettings
     ''' BackgroundImage so that BackColor shows. The image themes leave BackColor as it was.
     ''' "Custom" and any unlisted text change nothing.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         Select Case ComboBox1.Text
             Case Is = "Default"
                 ToolStrip1.ForeColor = Color.White
@@ -323,7 +323,7 @@ Partial Public Class CoreSettings
     ''' Reuses timedSuccessBox as a plain information window: its progress bar is hidden and Timer1
     ''' is stopped right after Show.
     ''' </summary>
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Dim whreason As New timedSuccessBox
         whreason.ProgressBar1.Visible = False
         whreason.Label1.Text = "Firewall Information for Updates"
@@ -384,6 +384,85 @@ Partial Public Class CoreSettings
             End Try
         End Try
         PCSpecs.Text = specs.ToString
+    End Sub
+
+    ''' <summary>
+    ''' Puts the screen's button on the dock (FormClosing takes it off again), applies the chosen
+    ''' opacity and fills the pages from the current state.
+    ''' </summary>
+    Private Sub CoreSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            With alas
+                .Text = "Settings"
+                .DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
+                .Tag = "CoreSettings"
+                .Image = My.Resources.Resources.gear24
+                .ImageScaling = ToolStripItemImageScaling.None
+            End With
+            AddHandler alas.Click, AddressOf alas_click
+            Form1.ToolStrip2.Items.Add(alas)
+        Catch ex As Exception
+            cs("[CoreSettings] Unable to add the dock button: " + ex.Message.ToString)
+        End Try
+        ' appopacit stays 0 until an opacity is chosen; the screen then opens fully opaque.
+        Dim opacit As Double = If(Form1.appopacit * 1000 >= TrackBar1.Minimum, Form1.appopacit, 1)
+        Me.Opacity = opacit
+        TrackBar1.Value = opacit * 1000
+        opacstat.Text = TrackBar1.Value / 10 & "%"
+        If TabControl1.SelectedTab Is TabMainMenu Then
+            switchSetTab("Main Menu")
+        Else
+            ' Form1 chose the page before Show (Connectivity, Display); the title follows it.
+            Button13.Text = TabControl1.SelectedTab.Text
+            alas.Text = TabControl1.SelectedTab.Text
+        End If
+        If Form1.appname IsNot Nothing Then
+            produinfo.Text = Form1.appname & " v" & Form1.appver
+            branchversion.Text = Form1.apptyp & " (" & Form1.appcodename & ")"
+        End If
+        Label14.Text = My.Computer.Name
+        Try
+            PCSpecs.Text = My.Computer.FileSystem.ReadAllText("c:\cgui\programs\coresettings\specs.inf")
+        Catch ex As Exception
+            ' Nothing cached yet: PCSpecs keeps its "Push Get Specs" prompt.
+        End Try
+        ' Setting Checked runs each box's handler, which applies the same state again.
+        CheckBox1.Checked = CheckForFile("C:\cgui\inf\F1-aot.inf")
+        Try
+            CheckBox2.Checked = My.Computer.FileSystem.ReadAllText("c:\cgui\programs\AutomaticUpdates\policy.cgui") = "DisableChecker=true"
+        Catch ex As Exception
+            ' No policy written yet: the update checker is on.
+        End Try
+        ' Available is the label's own setting; Visible also reads False while the dock is hidden.
+        CheckBox7.Checked = Form1.crtm.Available
+        CheckBox8.Checked = Form1.curnet.Available
+        CheckBox9.Checked = Form1.curscrnres.Available
+    End Sub
+
+    ''' <summary>
+    ''' Dock button: brings the screen forward, or minimises it when it is already showing.
+    ''' </summary>
+    Public Sub alas_click()
+        Me.BringToFront()
+        Me.Show()
+        If Me.WindowState = FormWindowState.Minimized Then
+            Me.WindowState = FormWindowState.Normal
+        Else
+            Me.WindowState = FormWindowState.Minimized
+        End If
+    End Sub
+
+    Private Sub TabDisplay_Enter(sender As Object, e As EventArgs) Handles TabDisplay.Enter
+        curres.Text = My.Computer.Screen.Bounds.Width & "x" & My.Computer.Screen.Bounds.Height
+        Dim adapters As New System.Text.StringBuilder
+        Try
+            For Each item As ManagementBaseObject In New ManagementObjectSearcher("SELECT * FROM Win32_VideoController").Get()
+                adapters.AppendLine(Convert.ToString(item("Name")) & " (driver " & Convert.ToString(item("DriverVersion")) & ")")
+            Next
+        Catch ex As Exception
+            adapters.AppendLine("Unable to read the display adapters: " + ex.Message.ToString)
+        End Try
+        disapt.Text = adapters.ToString
     End Sub
 
 End Class

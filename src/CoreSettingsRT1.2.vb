@@ -18,6 +18,14 @@ Partial Public Class CoreSettings
         End If
     End Sub
 
+    Private Sub CheckBox7_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox7.CheckedChanged
+        Form1.crtm.Visible = CheckBox7.Checked
+    End Sub
+
+    Private Sub CheckBox8_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox8.CheckedChanged
+        Form1.curnet.Visible = CheckBox8.Checked
+    End Sub
+
     Private Sub Button10_Click(sender As Object, e As EventArgs)
         Setupz1.Show()
         Me.Close()
@@ -72,7 +80,7 @@ Partial Public Class CoreSettings
         End If
     End Sub
 
-    Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs)
+    Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
         Dim single1 As Double
         single1 = TrackBar1.Value
         single1 /= 1000
@@ -87,7 +95,7 @@ Partial Public Class CoreSettings
         opacstat.Text = TrackBar1.Value / 10 & "%"
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         STRES.Show()
         Dim dialog As New confrestzdrp
         dialog.AppNM = Me.Text.ToString
@@ -113,7 +121,7 @@ Partial Public Class CoreSettings
         STRES.Close()
     End Sub
 
-    Private Sub Button16_Click(sender As Object, e As EventArgs)
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
         log("[CoreSettings] Getting computer specifications...")
         getSpecs()
         log("[CoreSettings] Complete.")
@@ -336,7 +344,7 @@ Partial Public Class CoreSettings
         End Try
     End Sub
 
-    Private Sub Label8_Click(sender As Object, e As EventArgs)
+    Private Sub Label8_Click(sender As Object, e As EventArgs) Handles Label8.Click
         Try
             Process.Start("http://www.downloads.example")
         Catch ex As Exception
@@ -394,7 +402,7 @@ Partial Public Class CoreSettings
         MD5_This.Show()
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox2.CheckedChanged
         bstrap.cs("Detect Update policy change...")
         Dim confilex As String = "c:\cgui\programs\"
 
@@ -418,7 +426,7 @@ Partial Public Class CoreSettings
 
     End Sub
 
-    Private Sub branchversion_Click(sender As Object, e As EventArgs)
+    Private Sub branchversion_Click(sender As Object, e As EventArgs) Handles branchversion.Click
         'SECMATE...DO NOT DISTRIBUTE
 
         If secmate = 3 Then
@@ -435,7 +443,7 @@ Partial Public Class CoreSettings
         End If
     End Sub
 
-    Private Sub Label30_Click(sender As Object, e As EventArgs)
+    Private Sub Label30_Click(sender As Object, e As EventArgs) Handles Label30.Click
         Try
             Dim dialog As New aboutcgui
             dialog.Show()
@@ -488,7 +496,7 @@ Partial Public Class CoreSettings
 
     End Sub
 
-    Private Sub Label32_Click(sender As Object, e As EventArgs)
+    Private Sub Label32_Click(sender As Object, e As EventArgs) Handles Label32.Click
         Dim wineres As Int32
         wineres = MsgBox("Using WINE under Linux? CoreGUI can enable some enhancement and change some features to better suit it. Do you want to apply these now?", MsgBoxStyle.YesNo, "WINE detection")
 

@@ -232,6 +232,44 @@ Partial Class CoreSettings
         Me.Button55 = New System.Windows.Forms.Button()
         Me.Button56 = New System.Windows.Forms.Button()
         Me.Button57 = New System.Windows.Forms.Button()
+        Me.Button62 = New System.Windows.Forms.Button()
+        Me.Button60 = New System.Windows.Forms.Button()
+        Me.Button58 = New System.Windows.Forms.Button()
+        Me.TabMainMenu3 = New System.Windows.Forms.TabPage()
+        Me.Button72 = New System.Windows.Forms.Button()
+        Me.Button73 = New System.Windows.Forms.Button()
+        Me.Button74 = New System.Windows.Forms.Button()
+        Me.Button78 = New System.Windows.Forms.Button()
+        Me.Button79 = New System.Windows.Forms.Button()
+        Me.Button80 = New System.Windows.Forms.Button()
+        Me.Button81 = New System.Windows.Forms.Button()
+        Me.Button82 = New System.Windows.Forms.Button()
+        Me.TabMainMenuLV = New System.Windows.Forms.TabPage()
+        Me.Button83 = New System.Windows.Forms.Button()
+        Me.TabDrivers = New System.Windows.Forms.TabPage()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button64 = New System.Windows.Forms.Button()
+        Me.dqout = New System.Windows.Forms.TextBox()
+        Me.tabPower = New System.Windows.Forms.TabPage()
+        Me.RadioButton1 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton2 = New System.Windows.Forms.RadioButton()
+        Me.Button69 = New System.Windows.Forms.Button()
+        Me.Button70 = New System.Windows.Forms.Button()
+        Me.Button71 = New System.Windows.Forms.Button()
+        Me.Button65 = New System.Windows.Forms.Button()
+        Me.Button66 = New System.Windows.Forms.Button()
+        Me.Button67 = New System.Windows.Forms.Button()
+        Me.Button68 = New System.Windows.Forms.Button()
+        Me.setUpdateStatus = New System.Windows.Forms.Timer(Me.components)
+        Me.Button86 = New System.Windows.Forms.Button()
+        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
+        Me.Button87 = New System.Windows.Forms.Button()
+        Me.Button61 = New System.Windows.Forms.Button()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.ToolStrip2 = New System.Windows.Forms.ToolStrip()
+        Me.ToolStrip3 = New System.Windows.Forms.ToolStrip()
+        Me.ToolStrip4 = New System.Windows.Forms.ToolStrip()
         Me.TabPage1.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
         Me.TabPage27.SuspendLayout()
@@ -320,10 +358,9 @@ Partial Class CoreSettings
         '
         'ImageList1
         '
-        Me.ImageList1.ImageStream = CType(resources.GetObject("ImageList1.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList1.Images.SetKeyName(0, "rtr64.png")
-        Me.ImageList1.Images.SetKeyName(1, "upmate32.png")
+        Me.ImageList1.Images.Add("rtr64.png", My.Resources.Resources.rtr64)
+        Me.ImageList1.Images.Add("upmate32.png", My.Resources.Resources.UpdateIcon)
         '
         'Button13
         '
@@ -891,7 +928,6 @@ Partial Class CoreSettings
         '
         'GroupBox9
         '
-        Me.GroupBox9.Controls.Add(Me.Button21)
         Me.GroupBox9.Controls.Add(Me.Button46)
         Me.GroupBox9.Controls.Add(Me.Button43)
         Me.GroupBox9.Controls.Add(Me.Button42)
@@ -921,12 +957,14 @@ Partial Class CoreSettings
         '
         'Button21
         '
+        Me.Button21.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Button21.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button21.Location = New System.Drawing.Point(312, 64)
+        Me.Button21.Font = New System.Drawing.Font("Calibri", 15.0!)
+        Me.Button21.Image = My.Resources.Resources.power
         Me.Button21.Name = "Button21"
-        Me.Button21.Size = New System.Drawing.Size(119, 38)
-        Me.Button21.TabIndex = 26
-        Me.Button21.Text = "devmgr"
+        Me.Button21.TabIndex = 16
+        Me.Button21.Text = "Power"
+        Me.Button21.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.Button21.UseVisualStyleBackColor = True
         '
         'Button46
@@ -1114,7 +1152,7 @@ Partial Class CoreSettings
         Me.TabPage22.Size = New System.Drawing.Size(1823, 1055)
         Me.TabPage22.TabIndex = 3
         Me.TabPage22.Text = "Display"
-        Me.TabPage22.UseVisualStyleBackColor = True
+        Me.TabPage22.BackColor = System.Drawing.Color.FromArgb(25, 25, 25)
         '
         'TabPage23
         '
@@ -1368,6 +1406,7 @@ Partial Class CoreSettings
         'TabActivation
         '
         Me.TabActivation.BackColor = System.Drawing.Color.FromArgb(CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer))
+        Me.TabActivation.Controls.Add(Me.Button10)
         Me.TabActivation.Controls.Add(Me.GroupBox15)
         Me.TabActivation.Controls.Add(Me.Label12)
         Me.TabActivation.Font = New System.Drawing.Font("Calibri", 12.0!)
@@ -1507,8 +1546,6 @@ Partial Class CoreSettings
         'CheckBox9
         '
         Me.CheckBox9.AutoSize = True
-        Me.CheckBox9.Checked = True
-        Me.CheckBox9.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox9.Font = New System.Drawing.Font("Calibri", 18.0!)
         Me.CheckBox9.Location = New System.Drawing.Point(17, 125)
         Me.CheckBox9.Name = "CheckBox9"
@@ -1520,8 +1557,6 @@ Partial Class CoreSettings
         'CheckBox8
         '
         Me.CheckBox8.AutoSize = True
-        Me.CheckBox8.Checked = True
-        Me.CheckBox8.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox8.Font = New System.Drawing.Font("Calibri", 18.0!)
         Me.CheckBox8.Location = New System.Drawing.Point(17, 86)
         Me.CheckBox8.Name = "CheckBox8"
@@ -1533,8 +1568,6 @@ Partial Class CoreSettings
         'CheckBox7
         '
         Me.CheckBox7.AutoSize = True
-        Me.CheckBox7.Checked = True
-        Me.CheckBox7.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox7.Font = New System.Drawing.Font("Calibri", 18.0!)
         Me.CheckBox7.Location = New System.Drawing.Point(17, 47)
         Me.CheckBox7.Name = "CheckBox7"
@@ -2347,10 +2380,9 @@ Partial Class CoreSettings
         '
         Me.GroupBox11.Controls.Add(Me.PictureBox11)
         Me.GroupBox11.Controls.Add(Me.CheckBox2)
-        Me.GroupBox11.Controls.Add(Me.Button39)
+        Me.GroupBox11.Controls.Add(Me.Button61)
         Me.GroupBox11.Controls.Add(Me.Label5)
         Me.GroupBox11.Controls.Add(Me.Button1)
-        Me.GroupBox11.Controls.Add(Me.Button35)
         Me.GroupBox11.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GroupBox11.Font = New System.Drawing.Font("Calibri", 8.0!)
         Me.GroupBox11.ForeColor = System.Drawing.Color.WhiteSmoke
@@ -2382,17 +2414,17 @@ Partial Class CoreSettings
         Me.CheckBox2.Text = "Disable Automatic Update Checker"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
-        'Button39
+        'Button61
         '
-        Me.Button39.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Button39.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button39.Font = New System.Drawing.Font("Calibri", 8.0!)
-        Me.Button39.Location = New System.Drawing.Point(3, 102)
-        Me.Button39.Name = "Button39"
-        Me.Button39.Size = New System.Drawing.Size(624, 77)
-        Me.Button39.TabIndex = 3
-        Me.Button39.Text = "Automatic Updates"
-        Me.Button39.UseVisualStyleBackColor = True
+        Me.Button61.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Button61.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button61.Font = New System.Drawing.Font("Calibri", 8.0!)
+        Me.Button61.Location = New System.Drawing.Point(3, 102)
+        Me.Button61.Name = "Button61"
+        Me.Button61.Size = New System.Drawing.Size(624, 77)
+        Me.Button61.TabIndex = 3
+        Me.Button61.Text = "CoreGUI Updates"
+        Me.Button61.UseVisualStyleBackColor = True
         '
         'Label5
         '
@@ -2418,16 +2450,14 @@ Partial Class CoreSettings
         '
         'Button35
         '
-        Me.Button35.Enabled = False
         Me.Button35.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button35.Font = New System.Drawing.Font("Calibri", 8.0!)
-        Me.Button35.Location = New System.Drawing.Point(506, 15)
+        Me.Button35.Location = New System.Drawing.Point(518, 6)
         Me.Button35.Name = "Button35"
-        Me.Button35.Size = New System.Drawing.Size(92, 36)
+        Me.Button35.Size = New System.Drawing.Size(250, 50)
         Me.Button35.TabIndex = 2
-        Me.Button35.Text = "MyCloudRenmetec"
+        Me.Button35.Text = "RWEverything"
         Me.Button35.UseVisualStyleBackColor = True
-        Me.Button35.Visible = False
+        Me.TabDrivers.Controls.Add(Me.Button35)
         '
         'GroupBox12
         '
@@ -2493,7 +2523,6 @@ Partial Class CoreSettings
         '
         Me.GroupBox16.Controls.Add(Me.PictureBox8)
         Me.GroupBox16.Controls.Add(Me.Label11)
-        Me.GroupBox16.Controls.Add(Me.Button10)
         Me.GroupBox16.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GroupBox16.Font = New System.Drawing.Font("Calibri", 8.0!)
         Me.GroupBox16.ForeColor = System.Drawing.Color.WhiteSmoke
@@ -2527,20 +2556,21 @@ Partial Class CoreSettings
         '
         'Button10
         '
-        Me.Button10.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Button10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button10.Font = New System.Drawing.Font("Calibri", 12.0!)
-        Me.Button10.Location = New System.Drawing.Point(417, 161)
+        Me.Button10.Location = New System.Drawing.Point(320, 3)
         Me.Button10.Name = "Button10"
-        Me.Button10.Size = New System.Drawing.Size(209, 63)
-        Me.Button10.TabIndex = 0
-        Me.Button10.Text = "Install/UnInstall CoreGUI"
+        Me.Button10.Size = New System.Drawing.Size(300, 50)
+        Me.Button10.TabIndex = 12
+        Me.Button10.Text = "Show OEM Product Key"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'TabControl1
         '
         Me.TabControl1.Controls.Add(Me.TabMainMenu)
         Me.TabControl1.Controls.Add(Me.TabMainMenu2)
+        Me.TabControl1.Controls.Add(Me.TabMainMenu3)
+        Me.TabControl1.Controls.Add(Me.TabMainMenuLV)
         Me.TabControl1.Controls.Add(Me.TabAbout)
         Me.TabControl1.Controls.Add(Me.TabSpecs)
         Me.TabControl1.Controls.Add(Me.TabConnectivity2)
@@ -2551,6 +2581,8 @@ Partial Class CoreSettings
         Me.TabControl1.Controls.Add(Me.TabUpdates)
         Me.TabControl1.Controls.Add(Me.TabAdditionalDependancies)
         Me.TabControl1.Controls.Add(Me.TabDiagnostics)
+        Me.TabControl1.Controls.Add(Me.TabDrivers)
+        Me.TabControl1.Controls.Add(Me.tabPower)
         Me.TabControl1.Controls.Add(Me.TabPage12)
         Me.TabControl1.Controls.Add(Me.TabPage13)
         Me.TabControl1.Controls.Add(Me.TabPage27)
@@ -2581,12 +2613,14 @@ Partial Class CoreSettings
         '
         'TableLayoutPanel5
         '
-        Me.TableLayoutPanel5.ColumnCount = 3
+        Me.TableLayoutPanel5.ColumnCount = 4
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 120.0!))
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 120.0!))
+        Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 120.0!))
         Me.TableLayoutPanel5.Controls.Add(Me.Button12, 0, 0)
-        Me.TableLayoutPanel5.Controls.Add(Me.Button63, 2, 0)
+        Me.TableLayoutPanel5.Controls.Add(Me.Button62, 2, 0)
+        Me.TableLayoutPanel5.Controls.Add(Me.Button63, 3, 0)
         Me.TableLayoutPanel5.Controls.Add(Me.Button13, 1, 0)
         Me.TableLayoutPanel5.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel5.Location = New System.Drawing.Point(3, 3)
@@ -2843,6 +2877,7 @@ Partial Class CoreSettings
         Me.TableLayoutPanel22.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 80.0!))
         Me.TableLayoutPanel22.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 10.0!))
         Me.TableLayoutPanel22.Controls.Add(Me.TableLayoutPanel23, 1, 1)
+        Me.TableLayoutPanel22.Controls.Add(Me.Button58, 1, 0)
         Me.TableLayoutPanel22.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel22.Location = New System.Drawing.Point(3, 3)
         Me.TableLayoutPanel22.Name = "TableLayoutPanel22"
@@ -2878,6 +2913,7 @@ Partial Class CoreSettings
         Me.TableLayoutPanel24.Controls.Add(Me.Button55, 0, 0)
         Me.TableLayoutPanel24.Controls.Add(Me.Button56, 1, 0)
         Me.TableLayoutPanel24.Controls.Add(Me.Button57, 2, 0)
+        Me.TableLayoutPanel24.Controls.Add(Me.Button21, 3, 0)
         Me.TableLayoutPanel24.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel24.Location = New System.Drawing.Point(3, 3)
         Me.TableLayoutPanel24.Name = "TableLayoutPanel24"
@@ -2944,6 +2980,330 @@ Partial Class CoreSettings
         Me.Button57.Text = "PC Specs"
         Me.Button57.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.Button57.UseVisualStyleBackColor = True
+        '
+        'Button62
+        '
+        Me.Button62.BackgroundImage = My.Resources.Resources.PrivTB
+        Me.Button62.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button62.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Button62.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button62.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.Button62.Name = "Button62"
+        Me.Button62.Text = "Help"
+        '
+        'Button60
+        '
+        Me.Button60.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button60.Location = New System.Drawing.Point(549, 44)
+        Me.Button60.Name = "Button60"
+        Me.Button60.Size = New System.Drawing.Size(203, 61)
+        Me.Button60.Text = "Server Manager"
+        Me.TabStorage.Controls.Add(Me.Button60)
+        '
+        'Button58
+        '
+        Me.Button58.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Button58.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button58.Name = "Button58"
+        '
+        'TabMainMenu3
+        '
+        Me.TabMainMenu3.BackColor = System.Drawing.Color.FromArgb(25, 25, 25)
+        Me.TabMainMenu3.ForeColor = System.Drawing.Color.White
+        Me.TabMainMenu3.Name = "TabMainMenu3"
+        Me.TabMainMenu3.Text = "Main Menu 3"
+        '
+        'Button74
+        '
+        Me.Button74.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button74.Location = New System.Drawing.Point(197, 69)
+        Me.Button74.Name = "Button74"
+        Me.Button74.Size = New System.Drawing.Size(374, 202)
+        Me.Button74.Text = "Known Issues"
+        Me.TabMainMenu3.Controls.Add(Me.Button74)
+        '
+        'Button78
+        '
+        Me.Button78.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button78.Location = New System.Drawing.Point(577, 69)
+        Me.Button78.Name = "Button78"
+        Me.Button78.Size = New System.Drawing.Size(374, 202)
+        Me.Button78.Text = "TPM Information"
+        Me.TabMainMenu3.Controls.Add(Me.Button78)
+        '
+        'Button79
+        '
+        Me.Button79.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button79.Location = New System.Drawing.Point(957, 69)
+        Me.Button79.Name = "Button79"
+        Me.Button79.Size = New System.Drawing.Size(374, 202)
+        Me.Button79.Text = "Roles && Features"
+        Me.TabMainMenu3.Controls.Add(Me.Button79)
+        '
+        'Button80
+        '
+        Me.Button80.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button80.Location = New System.Drawing.Point(1337, 69)
+        Me.Button80.Name = "Button80"
+        Me.Button80.Size = New System.Drawing.Size(374, 202)
+        Me.Button80.Text = "User Accounts"
+        Me.TabMainMenu3.Controls.Add(Me.Button80)
+        '
+        'Button81
+        '
+        Me.Button81.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button81.Location = New System.Drawing.Point(197, 277)
+        Me.Button81.Name = "Button81"
+        Me.Button81.Size = New System.Drawing.Size(374, 202)
+        Me.Button81.Text = "Security Centre"
+        Me.TabMainMenu3.Controls.Add(Me.Button81)
+        '
+        'Button82
+        '
+        Me.Button82.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button82.Location = New System.Drawing.Point(577, 277)
+        Me.Button82.Name = "Button82"
+        Me.Button82.Size = New System.Drawing.Size(374, 202)
+        Me.Button82.Text = "List View"
+        Me.TabMainMenu3.Controls.Add(Me.Button82)
+        '
+        'Button73
+        '
+        Me.Button73.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button73.Location = New System.Drawing.Point(197, 492)
+        Me.Button73.Name = "Button73"
+        Me.Button73.Size = New System.Drawing.Size(754, 69)
+        Me.Button73.Text = "Back"
+        Me.TabMainMenu3.Controls.Add(Me.Button73)
+        '
+        'Button72
+        '
+        Me.Button72.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button72.Location = New System.Drawing.Point(957, 492)
+        Me.Button72.Name = "Button72"
+        Me.Button72.Size = New System.Drawing.Size(754, 69)
+        Me.Button72.Text = "Main Menu"
+        Me.TabMainMenu3.Controls.Add(Me.Button72)
+        '
+        'TabMainMenuLV
+        '
+        Me.TabMainMenuLV.BackColor = System.Drawing.Color.FromArgb(25, 25, 25)
+        Me.TabMainMenuLV.ForeColor = System.Drawing.Color.White
+        Me.TabMainMenuLV.Name = "TabMainMenuLV"
+        Me.TabMainMenuLV.Text = "Main Menu List View"
+        '
+        'Button83
+        '
+        Me.Button83.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button83.Location = New System.Drawing.Point(197, 492)
+        Me.Button83.Name = "Button83"
+        Me.Button83.Size = New System.Drawing.Size(1526, 69)
+        Me.Button83.Text = "Main Menu"
+        Me.TabMainMenuLV.Controls.Add(Me.Button83)
+        '
+        'TabDrivers
+        '
+        Me.TabDrivers.BackColor = System.Drawing.Color.FromArgb(25, 25, 25)
+        Me.TabDrivers.ForeColor = System.Drawing.Color.White
+        Me.TabDrivers.Name = "TabDrivers"
+        Me.TabDrivers.Text = "Drivers"
+        '
+        'Button5
+        '
+        Me.Button5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button5.Location = New System.Drawing.Point(6, 6)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(250, 50)
+        Me.Button5.Text = "Poll drivers"
+        Me.TabDrivers.Controls.Add(Me.Button5)
+        '
+        'Button39
+        '
+        Me.Button39.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button39.Location = New System.Drawing.Point(262, 6)
+        Me.Button39.Name = "Button39"
+        Me.Button39.Size = New System.Drawing.Size(250, 50)
+        Me.Button39.Text = "Device Manager"
+        Me.TabDrivers.Controls.Add(Me.Button39)
+        '
+        'Button64
+        '
+        Me.Button64.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button64.Location = New System.Drawing.Point(774, 6)
+        Me.Button64.Name = "Button64"
+        Me.Button64.Size = New System.Drawing.Size(250, 50)
+        Me.Button64.Text = "Driver Verifier"
+        Me.TabDrivers.Controls.Add(Me.Button64)
+        '
+        'dqout
+        '
+        Me.dqout.BackColor = System.Drawing.Color.FromArgb(25, 25, 25)
+        Me.dqout.ForeColor = System.Drawing.Color.White
+        Me.dqout.Location = New System.Drawing.Point(6, 62)
+        Me.dqout.Multiline = True
+        Me.dqout.Name = "dqout"
+        Me.dqout.ReadOnly = True
+        Me.dqout.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.dqout.Size = New System.Drawing.Size(1906, 564)
+        Me.TabDrivers.Controls.Add(Me.dqout)
+        '
+        'tabPower
+        '
+        Me.tabPower.BackColor = System.Drawing.Color.FromArgb(25, 25, 25)
+        Me.tabPower.ForeColor = System.Drawing.Color.White
+        Me.tabPower.Name = "tabPower"
+        Me.tabPower.Text = "Power"
+        '
+        'RadioButton1
+        '
+        Me.RadioButton1.AutoSize = True
+        Me.RadioButton1.Location = New System.Drawing.Point(12, 12)
+        Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.Text = "Hibernation On"
+        Me.tabPower.Controls.Add(Me.RadioButton1)
+        '
+        'RadioButton2
+        '
+        Me.RadioButton2.AutoSize = True
+        Me.RadioButton2.Location = New System.Drawing.Point(12, 52)
+        Me.RadioButton2.Name = "RadioButton2"
+        Me.RadioButton2.Text = "Hibernation Off"
+        Me.tabPower.Controls.Add(Me.RadioButton2)
+        '
+        'Button69
+        '
+        Me.Button69.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button69.Location = New System.Drawing.Point(12, 92)
+        Me.Button69.Name = "Button69"
+        Me.Button69.Size = New System.Drawing.Size(250, 50)
+        Me.Button69.Text = "Apply"
+        Me.tabPower.Controls.Add(Me.Button69)
+        '
+        'Button70
+        '
+        Me.Button70.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button70.Location = New System.Drawing.Point(870, 115)
+        Me.Button70.Name = "Button70"
+        Me.Button70.Size = New System.Drawing.Size(300, 50)
+        Me.Button70.Text = "Manage Multiple Displays"
+        Me.TabDisplay.Controls.Add(Me.Button70)
+        '
+        'Button71
+        '
+        Me.Button71.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button71.Location = New System.Drawing.Point(870, 171)
+        Me.Button71.Name = "Button71"
+        Me.Button71.Size = New System.Drawing.Size(300, 50)
+        Me.Button71.Text = "Monitor Colour Settings"
+        Me.TabDisplay.Controls.Add(Me.Button71)
+        '
+        'Button65
+        '
+        Me.Button65.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button65.Location = New System.Drawing.Point(6, 6)
+        Me.Button65.Name = "Button65"
+        Me.Button65.Size = New System.Drawing.Size(300, 50)
+        Me.Button65.Text = "Device Pairing Wizard"
+        Me.TabPage22.Controls.Add(Me.Button65)
+        '
+        'Button66
+        '
+        Me.Button66.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button66.Location = New System.Drawing.Point(6, 62)
+        Me.Button66.Name = "Button66"
+        Me.Button66.Size = New System.Drawing.Size(300, 50)
+        Me.Button66.Text = "nvidia-smi"
+        Me.TabPage22.Controls.Add(Me.Button66)
+        '
+        'Button67
+        '
+        Me.Button67.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button67.Location = New System.Drawing.Point(6, 118)
+        Me.Button67.Name = "Button67"
+        Me.Button67.Size = New System.Drawing.Size(300, 50)
+        Me.Button67.Text = "GeForce Experience"
+        Me.TabPage22.Controls.Add(Me.Button67)
+        '
+        'Button68
+        '
+        Me.Button68.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button68.Location = New System.Drawing.Point(6, 174)
+        Me.Button68.Name = "Button68"
+        Me.Button68.Size = New System.Drawing.Size(300, 50)
+        Me.Button68.Text = "NVIDIA Control Panel"
+        Me.TabPage22.Controls.Add(Me.Button68)
+        '
+        'Button86
+        '
+        Me.Button86.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button86.Visible = False
+        Me.Button86.Location = New System.Drawing.Point(82, 200)
+        Me.Button86.Name = "Button86"
+        Me.Button86.Size = New System.Drawing.Size(250, 50)
+        Me.Button86.Text = "Check Again"
+        Me.TabPage28.Controls.Add(Me.Button86)
+        '
+        'LinkLabel1
+        '
+        Me.LinkLabel1.AutoSize = True
+        Me.LinkLabel1.Location = New System.Drawing.Point(82, 150)
+        Me.LinkLabel1.Name = "LinkLabel1"
+        Me.LinkLabel1.Text = "Firewall information for updates"
+        Me.TabPage28.Controls.Add(Me.LinkLabel1)
+        '
+        'Button87
+        '
+        Me.Button87.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button87.Location = New System.Drawing.Point(8, 90)
+        Me.Button87.Name = "Button87"
+        Me.Button87.Size = New System.Drawing.Size(350, 60)
+        Me.Button87.Text = "Startup Applications Manager"
+        Me.TabPage12.Controls.Add(Me.Button87)
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox1.Items.AddRange(New Object() {"Default", "Windows Classic", "Debug Mode", "Windows Server 2012", "Windows Server 2016", "Custom"})
+        Me.ComboBox1.Location = New System.Drawing.Point(700, 47)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(600, 32)
+        Me.TabPersonalisation.Controls.Add(Me.ComboBox1)
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.AutoSize = False
+        Me.ToolStrip1.Dock = System.Windows.Forms.DockStyle.None
+        Me.ToolStrip1.Location = New System.Drawing.Point(700, 90)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(600, 30)
+        Me.TabPersonalisation.Controls.Add(Me.ToolStrip1)
+        '
+        'ToolStrip2
+        '
+        Me.ToolStrip2.AutoSize = False
+        Me.ToolStrip2.Dock = System.Windows.Forms.DockStyle.None
+        Me.ToolStrip2.Location = New System.Drawing.Point(700, 126)
+        Me.ToolStrip2.Name = "ToolStrip2"
+        Me.ToolStrip2.Size = New System.Drawing.Size(600, 30)
+        Me.TabPersonalisation.Controls.Add(Me.ToolStrip2)
+        '
+        'ToolStrip3
+        '
+        Me.ToolStrip3.AutoSize = False
+        Me.ToolStrip3.Dock = System.Windows.Forms.DockStyle.None
+        Me.ToolStrip3.Location = New System.Drawing.Point(700, 162)
+        Me.ToolStrip3.Name = "ToolStrip3"
+        Me.ToolStrip3.Size = New System.Drawing.Size(600, 30)
+        Me.TabPersonalisation.Controls.Add(Me.ToolStrip3)
+        '
+        'ToolStrip4
+        '
+        Me.ToolStrip4.AutoSize = False
+        Me.ToolStrip4.Dock = System.Windows.Forms.DockStyle.None
+        Me.ToolStrip4.Location = New System.Drawing.Point(700, 198)
+        Me.ToolStrip4.Name = "ToolStrip4"
+        Me.ToolStrip4.Size = New System.Drawing.Size(600, 30)
+        Me.TabPersonalisation.Controls.Add(Me.ToolStrip4)
         '
         'CoreSettings
         '
