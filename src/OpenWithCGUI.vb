@@ -58,7 +58,7 @@ Public Class OpenWithCGUI
                 log("[OwCGUI] Config loaded into memory, working on it...")
                 ' The first line holds comma-separated display names and the second holds the
                 ' matching program paths in the same order.
-                Dim ActionLines() As String = AllText.Split(Environment.NewLine)
+                Dim ActionLines() As String = AllText.Split({vbCrLf, vbLf}, StringSplitOptions.None)
                 Dim cmptargets() As String = ActionLines(0).Split(",")
                 Dim cmpdirs() As String = ActionLines(1).Split(",")
                 Try
@@ -235,7 +235,7 @@ Public Class OpenWithCGUI
                     Dim AllText As String = My.Computer.FileSystem.ReadAllText("c:\cgui\programs\openwithcgui\ext\" + ApplicationType + "\ext.conf")
                     log("[OwCGUI] Config loaded into memory, working on it...")
 
-                    Dim ActionLines() As String = AllText.Split(Environment.NewLine)
+                    Dim ActionLines() As String = AllText.Split({vbCrLf, vbLf}, StringSplitOptions.None)
                     Dim cmptargets() As String = ActionLines(0).Split(",")
                     Dim cmpdirs() As String = ActionLines(1).Split(",")
                     For i = 0 To cmptargets.Length - 1
