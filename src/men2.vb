@@ -23,4 +23,8 @@ Public Class men2
         hMe = True
     End Sub
 
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        mucp.Show()
+    End Sub
+
 End Class

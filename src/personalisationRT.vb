@@ -37,7 +37,7 @@ Public Class personalisationRT
                 .ImageScaling = ToolStripItemImageScaling.None
                 .ForeColor = Color.White
             End With
-            AddHandler alas.Click, AddressOf alas_click
+            AddHandler f1alas.Click, AddressOf alas_click
             Form1.ToolStrip2.Items.Add(f1alas)
         Catch ex As Exception
         End Try
@@ -86,7 +86,7 @@ Public Class personalisationRT
         If Form1.resourcepacklocation = "C:\cgui\" Then
             Label8.Text = "CoreGUI Standard"
         Else
-            Label8.Text = Form1.resourcepacklocation.ToString
+            Label8.Text = Form1.resourcepacklocation
         End If
         Timer1.Start()
     End Sub

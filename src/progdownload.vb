@@ -37,11 +37,13 @@ Module progdownload
         log("progdownload --> Download in progress: " & e.ProgressPercentage & "% completed.")
         downloadStatus = e.ProgressPercentage
     End Sub
-    ''' <summary>
-    ''' e.Error is not read here, so downloadfinished is set whatever the outcome.
-    ''' </summary>
     Private Sub DownloadComplete(sender As Object, e As ComponentModel.AsyncCompletedEventArgs)
         Console.WriteLine("Download complete.")
+        If e.Error IsNot Nothing Then
+            log("progdownload --> Download failed: " & e.Error.Message.ToString)
+            downloadFailure = True
+            downloadFailureReason = e.Error.Message.ToString
+        End If
         downloadfinished = True
     End Sub
 End Module

@@ -43,6 +43,19 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        '''<summary>Address the Additional Dependancies installer (InstAdDep_S1) downloads from.</summary>
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://downloads.example")>  _
+        Public Property AdDepBaseAddress() As String
+            Get
+                Return CType(Me("AdDepBaseAddress"),String)
+            End Get
+            Set
+                Me("AdDepBaseAddress") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

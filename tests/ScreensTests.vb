@@ -1,0 +1,530 @@
+Imports System.Net
+Imports System.Reflection
+Imports Microsoft.Win32
+
+''' <summary>
+''' The screens and modules opened from CoreSettings and Form1's menus: personalisation, roles and
+''' features, security centre, startup apps, the dependency installer, and the small ones.
+''' </summary>
+Public Class ScreensTests
+
+    '--- personalisationRT (CoreSettings' Dock page: personalisationRT.ShowDialog())
+
+    <Fact>
+    Public Sub PersonalisationWithoutWallpaperShowsTheCrashAndCloses()
+        Unlink("c:\cgui\wp32.png")
+        Forms.personalisationRT = Nothing
+        Forms.personalisationRT.ShowDialog()
+        Dim crash = Application.OpenForms.OfType(Of AppCrash).Last()
+        Assert.Equal("Personalisation", crash.Tag)
+        Assert.Contains("wp32.png", crash.TextBox1.Text)
+        crash.Close()
+        Assert.DoesNotContain("Personalisation", DockTags())
+    End Sub
+
+    <Fact>
+    Public Sub PersonalisationPreviewsTheWallpaperFadesInAndItsDockButtonShowsIt()
+        Dim form = OpenPersonalisation()
+        Dim opacity As Double, docked, shown As Boolean
+        OnDialog(form.Text, Sub(f)
+                                opacity = f.Opacity
+                                docked = DockTags().Contains("Personalisation")
+                                f.Hide()
+                                Forms.Form1.ToolStrip2.Items.Cast(Of ToolStripItem).Last(Function(i) "Personalisation".Equals(i.Tag)).PerformClick()
+                                shown = f.Visible
+                                form.Button60.PerformClick()
+                            End Sub, Function(f) f.Opacity > 0.84)
+        form.ShowDialog()
+        Assert.Equal(8, form.PictureBox2.Image.Width)
+        Assert.Equal(8, form.PictureBox4.Image.Width)
+        Assert.True(File.Exists(WinPath("C:\cgui\temp.png")))
+        Assert.Equal(0.85, opacity, 2)
+        Assert.True(docked)
+        Assert.True(shown)
+        Assert.Equal(0.1, form.Opacity, 2)
+        Assert.DoesNotContain("Personalisation", DockTags())
+    End Sub
+
+    <Fact>
+    Public Sub PersonalisationTilesOpenTheirWindows()
+        File.WriteAllText(WinPath("c:\cgui\programs\f1\resources.inf"), "theme=dark")
+        Dim form = OpenPersonalisation()
+        OnDialog(form.Text, Sub(f)
+                                For Each tile In {form.PictureBox4, form.PictureBox5, form.PictureBox7, form.PictureBox6}
+                                    Raise(tile, "OnClick", EventArgs.Empty)
+                                Next
+                                form.Button1.PerformClick()
+                            End Sub)
+        form.ShowDialog()
+        Assert.True(Forms.CHWP32BROWSER.Visible)
+        Assert.True(Application.OpenForms.OfType(Of personalisationDockTheme).Any())
+        Assert.True(Forms.persoADVdock.Visible)
+        Assert.False(Application.OpenForms.OfType(Of PackMan).Any())
+        Dim theme = Application.OpenForms.OfType(Of advSampleConfig).Last()
+        Assert.Equal("c:\cgui\programs\f1\resources.inf", theme.configlocation)
+        Assert.Equal("theme=dark", theme.TextBox1.Text)
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is CHWP32BROWSER OrElse TypeOf x Is personalisationDockTheme OrElse TypeOf x Is persoADVdock OrElse TypeOf x Is advSampleConfig).ToList()
+            f.Close()
+        Next
+    End Sub
+
+    Private Function OpenPersonalisation() As personalisationRT
+        Using wallpaper As New Bitmap(8, 6)
+            wallpaper.Save(WinPath("c:\cgui\wp32.png"))
+        End Using
+        File.Delete(WinPath("C:\cgui\temp.png"))
+        Forms.personalisationRT = Nothing
+        Return Forms.personalisationRT
+    End Function
+
+    '--- RolesAndFeatures (Form1's "Roles and Features": RolesAndFeatures.Show())
+
+    <Fact>
+    Public Sub RolesAndFeaturesRefusesANonServerSystemWithoutTheBypass()
+        ICEngine.devBypassState = False
+        Dim refused = False
+        OnDialog("Server Manager", Sub(f)
+                                       refused = True
+                                       f.DialogResult = DialogResult.OK
+                                   End Sub)
+        Forms.RolesAndFeatures = Nothing
+        Dim form = Forms.RolesAndFeatures
+        form.Show()
+        Assert.True(refused)
+        Assert.True(form.IsDisposed)
+        Assert.DoesNotContain("Roles", DockTags())
+        Forms.waiter.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RolesAndFeaturesListsThePowerShellFeaturesWithTheBypass()
+        Dim form = OpenRolesAndFeatures("[X] File and Storage Services")
+        Assert.StartsWith("get-windowsfeature >", FakeCalls("powershell").Single())
+        Assert.Equal("[X] File and Storage Services", form.TextBox1.Text)
+        Assert.False(Forms.waiter.Visible)
+        Assert.Contains("Roles", DockTags())
+        form.Button14.PerformClick()
+        Assert.Same(form.TabPage2, form.TabControl1.SelectedTab)
+        form.Button12.PerformClick()
+        Assert.Same(form.TabPage1, form.TabControl1.SelectedTab)
+        form.Button15.PerformClick()
+        Assert.Same(form.TabPage3, form.TabControl1.SelectedTab)
+        form.Button3.PerformClick()
+        ICEngine.devBypassState = False
+        form.Button15.PerformClick()
+        Assert.Same(form.TabPage1, form.TabControl1.SelectedTab)
+        form.Button1.PerformClick()
+        Assert.True(form.IsDisposed)
+        Assert.DoesNotContain("Roles", DockTags())
+    End Sub
+
+    <Fact>
+    Public Sub RolesAndFeaturesWithoutPowerShellOutputReportsAndCloses()
+        Dim reported = False
+        OnDialog("Roles and Features", Sub(f)
+                                           reported = True
+                                           f.DialogResult = DialogResult.OK
+                                       End Sub)
+        Dim form = OpenRolesAndFeatures(Nothing)
+        ICEngine.devBypassState = False
+        Assert.True(reported)
+        Assert.True(form.IsDisposed)
+        Assert.Contains("Unable to gather installed features.", Forms.OngoingThing.LogBox.Text)
+    End Sub
+
+    Private Function OpenRolesAndFeatures(features As String) As RolesAndFeatures
+        ICEngine.devBypassState = True
+        FakeWriter("powershell", "c:\cgui\instfeat.inf", features)
+        Forms.RolesAndFeatures = Nothing
+        Dim form = Forms.RolesAndFeatures
+        form.Show()
+        Return form
+    End Function
+
+    '--- seccent (CoreSettings' Security Centre: seccent.Show())
+
+    <Fact>
+    Public Sub SecurityCentreDetectsDefenderAndChecksItsProcessEverySecond()
+        Dim form = OpenSecurityCentre()
+        Assert.Equal({"Microsoft Windows Defender"}, form.ComboBox1.Items.Cast(Of String))
+        Assert.True(form.Button3.Enabled)
+        Assert.False(form.oavbut.Visible)
+        Assert.True(WaitFor(Function() form.Label2.Text = "Microsoft Windows Defender is NOT active.", 3000))
+        Dim defender = StartNamed("MsMpEng")
+        Assert.True(WaitFor(Function() form.Label2.Text = "Microsoft Windows Defender is active.", 3000))
+        defender.Kill()
+        form.Button6.PerformClick()
+        Assert.True(form.IsDisposed)
+        Assert.DoesNotContain("Security Centre", DockTags())
+    End Sub
+
+    <Fact>
+    Public Sub SecurityCentreRescanFindsAnotherProductAndConfiguresIt()
+        Dim form = OpenSecurityCentre()
+        File.WriteAllText(WinPath("C:\Program Files\Avast Software\Avast\AvastSvc.exe"), "")
+        form.Button2.PerformClick()
+        Unlink("C:\Program Files\Avast Software\Avast\AvastSvc.exe")
+        Assert.Equal({"Microsoft Windows Defender", "Avast! Antivirus"}, form.ComboBox1.Items.Cast(Of String))
+        form.ComboBox1.SelectedIndex = 1
+        Assert.True(form.oavbut.Visible)
+        Assert.True(WaitFor(Function() form.Label2.Text = "Avast! Antivirus is NOT active.", 3000))
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SecurityCentreStartScanRunsDefendersCommandLineScanner()
+        Dim form = OpenSecurityCentre()
+        Dim dialogs = AnswerDialogs(DialogResult.OK)
+        form.Button3.PerformClick()
+        Assert.Equal({"startProc"}, dialogs)
+        Assert.Contains("Starting C:\Program Files\Windows Defender\MpCmdRun.exe -Scan 0", Forms.OngoingThing.LogBox.Text)
+        form.Close()
+    End Sub
+
+    Private Function OpenSecurityCentre() As seccent
+        File.WriteAllText(WinPath("C:\Program Files\Windows Defender\MsMpEng.exe"), "")
+        Forms.seccent = Nothing
+        Forms.seccent.Show()
+        Return Forms.seccent
+    End Function
+
+    '--- testcent, f1health, mucp, men2, shelldet
+
+    <Fact>
+    Public Sub TestCentreGpuQueriesReportWhatWmiCannotAnswer()
+        Forms.testcent = Nothing
+        Dim form = Forms.testcent
+        form.Show()
+        Assert.True(Forms.OngoingThing.Visible)
+        form.TextBox1.Text = "AdapterRAM"
+        form.Button2.PerformClick()
+        Assert.Contains("[testcent] [ERROR] During AdapterRAM ==", Forms.OngoingThing.LogBox.Text)
+        form.Button1.PerformClick()
+        form.Close()
+        Assert.DoesNotContain("testcent", DockTags())
+    End Sub
+
+    <Fact>
+    Public Sub F1HealthTabulatesForm1sTimers()
+        Dim interval = Forms.Form1.batman.Interval
+        Forms.f1health = Nothing
+        Forms.Form1.ToolStripMenuItem55.PerformClick()
+        Dim form = Forms.f1health
+        Assert.True(form.Visible)
+        Assert.Equal("batman", form.cgapps.Rows(0).Cells(0).Value)
+        Assert.Equal("netchecker", form.cgapps.Rows(8).Cells(0).Value)
+        Forms.Form1.batman.Interval = 4321
+        form.Timer1.Interval = 1
+        Assert.True(WaitFor(Function() form.cgapps.Rows(0).Cells(2).Value = 4321))
+        Assert.Equal("netchecker", form.cgapps.Rows(8).Cells(0).Value)
+        Assert.NotEqual("netchecker", form.cgapps.Rows(9).Cells(0).Value)
+        Forms.Form1.batman.Interval = interval
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MenuSystemUserOpensTheUserPanelWithTheUsersName()
+        Forms.mucp = Nothing
+        Dim menu As New men2
+        menu.Show()
+        menu.Button1.PerformClick()
+        Dim panel = Forms.mucp
+        Assert.True(panel.Visible)
+        Assert.Equal(CoreGUI.My.User.Name, panel.curn.Text)
+        panel.Close()
+        menu.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ShellDetectionKillsTheDetectedShell()
+        Dim shell = StartNamed("cguitestshell")
+        Dim form As New shelldet With {.detectedProc = "cguitestshell", .defaultOption = "kill"}
+        form.Show()
+        Assert.True(form.RadioButton1.Checked)
+        Assert.EndsWith("(Recommended)", form.RadioButton1.Text)
+        form.Button1.PerformClick()
+        Assert.True(shell.WaitForExit(2000))
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub ShellDetectionRelocatesCoreGUIOrPutsItOnTop()
+        Dim place = Forms.Form1.Location, upper = Forms.Form1.UseUpperBar
+        Dim form As New shelldet With {.detectedProc = "other", .defaultOption = "relocate"}
+        form.Show()
+        Assert.True(form.RadioButton2.Checked)
+        form.Button1.PerformClick()
+        Assert.Equal(Point.Empty, Forms.Form1.Location)
+        Assert.Equal(True, Forms.Form1.UseUpperBar)
+        form = New shelldet
+        form.Show()
+        form.RadioButton4.Checked = True
+        form.Button1.PerformClick()
+        Assert.True(Forms.Form1.TopMost)
+        Forms.Form1.TopMost = False
+        Forms.Form1.Location = place
+        Forms.Form1.UseUpperBar = upper
+    End Sub
+
+    '--- sapmgr / sapmgrctrl (CoreSettings' Startup Applications: New sapmgr, Show)
+
+    <Fact>
+    Public Sub StartupAppsShowsEachFilesSettingAndWritesTheChoiceBack()
+        Directory.CreateDirectory(WinPath("C:\cgui\autostart"))
+        Dim md5s As New Dictionary(Of String, String)
+        For Each app In {"cgui-new.exe", "cgui-allowed.exe", "cgui-fault.exe"}
+            Dim file = WinPath("C:\cgui\autostart\" & app)
+            IO.File.WriteAllText(file, "startup app " & app)
+            md5s(app) = ICEngine.eMD5this(file)
+            DeleteAutostartValue(md5s(app))
+        Next
+        ICEngine.writeConfig("autostart", md5s("cgui-allowed.exe"), 2, RegistryValueKind.DWord)
+        ICEngine.writeConfig("autostart", md5s("cgui-fault.exe"), 7, RegistryValueKind.DWord)
+        Dim form As New sapmgr
+        form.Show()
+        Assert.Equal("New Startup App, Not Configured", StartupStatus(form, "cgui-new.exe"))
+        Assert.Equal("Autostart Enabled", StartupStatus(form, "cgui-allowed.exe"))
+        Assert.Equal("Configuration Fault", StartupStatus(form, "cgui-fault.exe"))
+        Dim offered As Boolean
+        OnDialog("Control Startup Application", Sub(f)
+                                                    Dim choice = DirectCast(f, sapmgrctrl)
+                                                    offered = choice.RadioButton1.Checked
+                                                    choice.RadioButton2.Checked = True
+                                                    choice.Button1.PerformClick()
+                                                End Sub)
+        Dim row = form.cgapps.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value = "cgui-allowed.exe").Index
+        form.cgapps.CurrentCell = form.cgapps.Rows(row).Cells(0)
+        Raise(form.cgapps, "OnCellContentDoubleClick", New DataGridViewCellEventArgs(0, row))
+        Assert.True(offered)
+        Assert.Equal(1, ICEngine.readConfig("autostart", md5s("cgui-allowed.exe")))
+        Assert.Equal("Do NOT autostart", StartupStatus(form, "cgui-allowed.exe"))
+        form.Button1.PerformClick()
+        For Each md5 In md5s.Values
+            DeleteAutostartValue(md5)
+        Next
+    End Sub
+
+    Private Function StartupStatus(form As sapmgr, app As String) As String
+        Return form.cgapps.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value = app).Cells(1).Value
+    End Function
+
+    Private Sub DeleteAutostartValue(md5 As String)
+        Using key = Registry.CurrentUser.CreateSubKey("Software\CoreGUI\autostart")
+            key.DeleteValue(md5, False)
+        End Using
+    End Sub
+
+    '--- InstAdDep_S1 (CoreSettings' Additional Dependancies: InstAdDep_S1.Show()) and progdownload
+
+    Private Shared ReadOnly dependencies As New Dictionary(Of String, String) From {
+        {"/instadl/ai/cgui/cguiwp32/v1.0.5%20dev/cguiwp32.exe", "c:\cgui\autostart\cguiwp32.exe"},
+        {"/instadl/ai/cgui/cguiwp32/def/wp32.png", "c:\cgui\wp32.png"},
+        {"/instadl/ai/cgui/cguiupd/infdev/v1.0.3/1620/CGUIUPD.exe", "c:\cgui\CGUIUPD.exe"},
+        {"/instadl/ai/cgui/cguimd/v0.0.1/1844/CGUIMD.exe", "c:\cgui\CGUIMD.exe"}}
+
+    <Fact>
+    Public Sub AdditionalDependanciesDownloadAllFourFromTheConfiguredAddress()
+        Dim form = InstallDependencies(dependencies.Keys)
+        Assert.True(WaitFor(Function() form.IsDisposed, 8000))
+        Assert.True(Forms.successbox.Visible)
+        For Each d In dependencies
+            Assert.Equal(d.Key, File.ReadAllText(WinPath(d.Value)))
+        Next
+        Forms.successbox.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AdditionalDependanciesReportAFailedDownload()
+        Dim form = InstallDependencies(dependencies.Keys.Where(Function(k) Not k.EndsWith("wp32.png")))
+        Assert.True(WaitFor(Function() form.IsDisposed, 8000))
+        Assert.False(Forms.successbox.Visible)
+        Dim crash = Application.OpenForms.OfType(Of AppCrash).Last()
+        Assert.Equal("Additional Dependancies Installer", crash.Tag)
+        Assert.Contains("More specifically, ", crash.TextBox1.Text)
+        crash.Close()
+    End Sub
+
+    Private Function InstallDependencies(served As IEnumerable(Of String)) As InstAdDep_S1
+        Directory.CreateDirectory(WinPath("c:\cgui\autostart"))
+        For Each target In dependencies.Values
+            Unlink(target)
+        Next
+        ' As each file downloads, its Windows name is linked to where the download lands.
+        Dim server = Serve(served.ToDictionary(Function(k) k, Function(k) k), Sub(url) WinPath(dependencies(url)))
+        Dim address = CoreGUI.My.MySettings.Default.AdDepBaseAddress
+        CoreGUI.My.MySettings.Default.AdDepBaseAddress = server.Prefixes.First().TrimEnd("/"c)
+        Forms.successbox = Nothing
+        Forms.InstAdDep_S1 = Nothing
+        Dim form = Forms.InstAdDep_S1
+        AddHandler form.FormClosed, Sub()
+                                        server.Close()
+                                        CoreGUI.My.MySettings.Default.AdDepBaseAddress = address
+                                    End Sub
+        form.Show()
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub ProgDownloadSavesTheFileOrRecordsWhyNot()
+        Dim server = Serve(New Dictionary(Of String, String) From {{"/file.bin", "payload"}})
+        Dim target = Path.Combine(Path.GetTempPath(), "cgui-progdownload.bin")
+        File.Delete(target)
+        progdownload.AsyncDownloadFile(server.Prefixes.First() & "file.bin", target)
+        Assert.True(WaitFor(Function() progdownload.downloadfinished, 5000))
+        Assert.False(progdownload.downloadFailure)
+        Assert.Equal("payload", File.ReadAllText(target))
+        Assert.Equal("100", progdownload.downloadStatus)
+        progdownload.AsyncDownloadFile(server.Prefixes.First() & "missing.bin", target & ".2")
+        Assert.True(WaitFor(Function() progdownload.downloadfinished, 5000))
+        Assert.True(progdownload.downloadFailure)
+        Assert.Contains("404", progdownload.downloadFailureReason)
+        server.Close()
+    End Sub
+
+    '--- tpmmod, tsserver
+
+    <Fact>
+    Public Sub TpmToolOutputIsParsed()
+        FakeWriter("cmd", "c:\cgui\tpm.inf", "TPM Present: True" & vbLf & "-TPM Version: 2.0" & vbLf & "-TPM Has Vulnerable Firmware: True")
+        tpmmod.TPMPresent = False
+        tpmmod.TPMVersion = "Not detected"
+        tpmmod.TPMVulnerable = False
+        Assert.Equal(True, tpmmod.updateTPMInfoSilent())
+        Assert.True(tpmmod.TPMPresent)
+        Assert.Equal("2.0", tpmmod.TPMVersion)
+        Assert.True(tpmmod.TPMVulnerable)
+        Assert.StartsWith("/c tpmtool GETDEVICEINFORMATION >", FakeCalls("cmd").Single())
+        Assert.StartsWith("TPM Present: True", tpmmod.getTPMinfo())
+    End Sub
+
+    <Fact>
+    Public Sub TpmInfoWithoutToolOutputIsFalse()
+        FakeWriter("cmd", "c:\cgui\tpm.inf", Nothing)
+        Assert.Equal(False, tpmmod.updateTPMInfoSilent())
+        Assert.Equal(False, tpmmod.getTPMinfo())
+    End Sub
+
+    <Fact>
+    Public Sub TsServerReportsNoConnectionStatus()
+        tsserver.areConnectionsAllowed = True
+        Assert.Equal("error", tsserver.getConnectionsStatus())
+        Assert.False(tsserver.areConnectionsAllowed)
+    End Sub
+
+    '--- helpers
+
+    Private Shared drivesJoined As Boolean
+
+    ''' <summary>
+    ''' Under Mono with MONO_IOMAP=all, File.Exists, Delete and directory listings take a Windows path
+    ''' such as c:\cgui\x as one name in the working directory, while FileStream (reads, writes,
+    ''' copies) takes it as c:/cgui/x. This links that name, with either drive case, to C:/cgui/x (c:
+    ''' being a link to C:, as on Windows they are one drive) so that the program sees one file either
+    ''' way; it returns the slash path. A link to a missing file still counts as a file there, so
+    ''' Unlink removes the names and the file.
+    ''' </summary>
+    Private Function WinPath(windowsPath As String) As String
+        If Not drivesJoined Then
+            Process.Start("sh", "-c ""[ -L c: ] || [ -L C: ] || { mkdir -p C: && { [ ! -d c: ] || cp -a c:/. C:/; } && rm -rf c: && ln -s C: c:; }""").WaitForExit()
+            drivesJoined = True
+        End If
+        Dim mapped = "C:" & windowsPath.Substring(2).Replace("\", "/")
+        Directory.CreateDirectory(Path.GetDirectoryName(mapped))
+        For Each drive In {"c:", "C:"}
+            Process.Start("ln", "-sfn """ & mapped & """ """ & drive & windowsPath.Substring(2) & """").WaitForExit()
+        Next
+        Return mapped
+    End Function
+
+    Private Function Unlink(windowsPath As String) As String
+        Dim mapped = WinPath(windowsPath)
+        For Each name In {mapped, "c:" & windowsPath.Substring(2), "C:" & windowsPath.Substring(2)}
+            File.Delete(name)
+        Next
+        Return mapped
+    End Function
+
+    ''' <summary>
+    ''' A stand-in on PATH that records its arguments for FakeCalls and writes output (if any) to
+    ''' target, laid out as WinPath does. (Mono drops the backslashes of the arguments it passes, so
+    ''' the stand-in cannot read the target from them.)
+    ''' </summary>
+    Private Sub FakeWriter(name As String, target As String, output As String)
+        FakeProgram(name)
+        Dim program = Path.Combine(Environment.GetEnvironmentVariable("PATH").Split(":"c)(0), name)
+        Dim file = Unlink(target)
+        Dim script = "#!/bin/sh" & vbLf & "echo ""$@"" >> '" & program & ".calls'" & vbLf
+        If output IsNot Nothing Then
+            IO.File.WriteAllText(program & ".out", output)
+            script &= "cp '" & program & ".out' '" & file & "' && ln -sfn '" & file & "' 'c:" & target.Substring(2) & "' && ln -sfn '" & file & "' 'C:" & target.Substring(2) & "'" & vbLf
+        End If
+        IO.File.WriteAllText(program, script)
+    End Sub
+
+    ''' <summary>Starts a copy of sleep under the given process name.</summary>
+    Private Function StartNamed(name As String) As Process
+        Dim program = Path.Combine(Path.GetTempPath(), name)
+        File.Copy("/bin/sleep", program, True)
+        Return Process.Start(New ProcessStartInfo(program, "30") With {.UseShellExecute = False})
+    End Function
+
+    ''' <summary>
+    ''' Runs action on the next modal window titled title once it shows (and is ready, if given),
+    ''' within 10 seconds.
+    ''' </summary>
+    Private Sub OnDialog(title As String, action As Action(Of Form), Optional ready As Func(Of Form, Boolean) = Nothing)
+        Dim t As New Timer With {.Interval = 50}
+        Dim until = DateTime.Now.AddSeconds(10)
+        AddHandler t.Tick, Sub()
+                               If DateTime.Now > until Then t.Stop()
+                               Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Modal AndAlso x.Text = title AndAlso (ready Is Nothing OrElse ready(x)))
+                               If f Is Nothing OrElse Not t.Enabled Then Return
+                               t.Stop()
+                               action(f)
+                           End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>Raises a control's event through its protected On... method, as a mouse would.</summary>
+    Private Sub Raise(target As Control, onEvent As String, e As EventArgs)
+        target.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+    End Sub
+
+    Private Function DockTags() As List(Of Object)
+        Return Forms.Form1.ToolStrip2.Items.Cast(Of ToolStripItem).Select(Function(i) i.Tag).ToList()
+    End Function
+
+    ''' <summary>
+    ''' Serves each path's text on 127.0.0.1 (404 for any other) until closed, first calling serving
+    ''' with the path.
+    ''' </summary>
+    Private Function Serve(files As Dictionary(Of String, String), Optional serving As Action(Of String) = Nothing) As HttpListener
+        Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port = CType(probe.LocalEndpoint, IPEndPoint).Port
+        probe.Stop()
+        Dim listener As New HttpListener
+        listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        listener.Start()
+        Dim worker As New Threading.Thread(Sub()
+                                               Try
+                                                   While True
+                                                       Dim c = listener.GetContext()
+                                                       Dim body As String = Nothing
+                                                       If files.TryGetValue(c.Request.RawUrl, body) Then
+                                                           If serving IsNot Nothing Then serving(c.Request.RawUrl)
+                                                           Dim bytes = Text.Encoding.UTF8.GetBytes(body)
+                                                           c.Response.ContentLength64 = bytes.Length
+                                                           c.Response.OutputStream.Write(bytes, 0, bytes.Length)
+                                                       Else
+                                                           c.Response.StatusCode = 404
+                                                       End If
+                                                       c.Response.Close()
+                                                   End While
+                                               Catch
+                                               End Try
+                                           End Sub) With {.IsBackground = True}
+        worker.Start()
+        Return listener
+    End Function
+End Class
