@@ -7,6 +7,28 @@ Imports Microsoft.Win32
 ''' features, security centre, startup apps, the dependency installer, and the small ones.
 ''' </summary>
 Public Class ScreensTests
+    Implements IDisposable
+
+    Private Shared folder As String
+    Private ReadOnly runFolder As String = Environment.CurrentDirectory
+
+    ''' <summary>
+    ''' The tests work in a folder of their own, with c: a link to C: there. In the folder the other
+    ''' classes share, C:\CGUI may sit beside C:\cgui, and as FileStream matches a missing name in
+    ''' any case, the program's new files could land in either.
+    ''' </summary>
+    Public Sub New()
+        If folder Is Nothing Then
+            folder = Path.Combine(Path.GetTempPath(), "cgui-screens-" & Process.GetCurrentProcess().Id)
+            Directory.CreateDirectory(Path.Combine(folder, "C:"))
+            Process.Start("ln", "-s C: """ & Path.Combine(folder, "c:") & """").WaitForExit()
+        End If
+        Directory.SetCurrentDirectory(folder)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.SetCurrentDirectory(runFolder)
+    End Sub
 
     '--- personalisationRT (CoreSettings' Dock page: personalisationRT.ShowDialog())
 
@@ -413,8 +435,6 @@ Public Class ScreensTests
 
     '--- helpers
 
-    Private Shared drivesJoined As Boolean
-
     ''' <summary>
     ''' Under Mono with MONO_IOMAP=all, File.Exists, Delete and directory listings take a Windows path
     ''' such as c:\cgui\x as one name in the working directory, while FileStream (reads, writes,
@@ -424,10 +444,6 @@ Public Class ScreensTests
     ''' Unlink removes the names and the file.
     ''' </summary>
     Private Function WinPath(windowsPath As String) As String
-        If Not drivesJoined Then
-            Process.Start("sh", "-c ""[ -L c: ] || [ -L C: ] || { mkdir -p C: && { [ ! -d c: ] || cp -a c:/. C:/; } && rm -rf c: && ln -s C: c:; }""").WaitForExit()
-            drivesJoined = True
-        End If
         Dim mapped = "C:" & windowsPath.Substring(2).Replace("\", "/")
         Directory.CreateDirectory(Path.GetDirectoryName(mapped))
         For Each drive In {"c:", "C:"}
