@@ -255,6 +255,7 @@ Partial Public Class Form1
                 model = managementBaseObject("model").ToString()
                 Log("[F1] Gathering information...")
             Next
+            vmModel = model
             InitSetup.postCodeSet("VM")
             If model.Contains("Virtual Machine") Then
                 vmbox.Text = vmbox.Text & " | Hyper-V"
@@ -324,6 +325,7 @@ Partial Public Class Form1
         ' This ends the marquee that began at the start of Startup.
         OngoingThing.ProgressBar1.Style = ProgressBarStyle.Continuous
         OngoingThing.Log("[F1] Initial Startup Phase complete. Startup Monitor will remain present until crucial services have finished starting...")
+        LuiHandler.Start()
         ' Sizes are fixed here so the bar cannot grow past its docked size. The panel is capped at
         ' the bar's width and 100 pixels high.
         Me.MaximumSize = New Point(Me.Size.Width, Me.Size.Height)

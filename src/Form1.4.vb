@@ -11,7 +11,7 @@ Partial Public Class Form1
 
 #Region "Old Form Data"
 
-    Private Sub ToolStripMenuItem16_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem16_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem16.Click
         '' This detects wine.
 
         Dim iswineEnvDetected As Integer = DetermineIfWineResults() '' Host new function to detect wine.
@@ -25,7 +25,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CGUISYSPROTSVC_Tick(sender As Object, e As EventArgs)
+    Private Sub CGUISYSPROTSVC_Tick(sender As Object, e As EventArgs) Handles CGUISYSPROTSVC.Tick
 
 
         ' The timer stops before the dialog opens. ShowDialog keeps handling messages, so a
@@ -39,14 +39,14 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ModularityTestToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ModularityTestToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ModularityTestToolStripMenuItem.Click
         ' Cancel on either prompt returns an empty string, and that value is passed on unchecked.
         Dim dpth As String = InputBox("Enter DLL location")
         Dim appid As String = InputBox("Enter application name")
         lowDLL(dpth, appid, True)
     End Sub
 #End Region
-    Private Sub curnet_Click_1(sender As Object, e As EventArgs)
+    Private Sub curnet_Click_1(sender As Object, e As EventArgs) Handles curnet.Click, NetworkSettingsToolStripMenuItem.Click
         With New CoreSettings
             ' The tab is chosen before Show, so the window opens on it.
             .TabControl1.SelectedTab = .TabConnectivity2
@@ -54,7 +54,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub curscrnres_Click_1(sender As Object, e As EventArgs)
+    Private Sub curscrnres_Click_1(sender As Object, e As EventArgs) Handles curscrnres.Click
         ' Toggles the panel, while the mouse enter and leave handlers show and hide it directly.
         If deskres.Visible = True Then
             deskres.Hide()
@@ -63,7 +63,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
         Dim confirm As MsgBoxResult = MsgBox("Are you sure you want to enable this?" & Environment.NewLine &
                                                 "All processes detected as 'User Processes' in CoreGUI Task Manager will be added to the dock. This can cause crashes if 100+ are identified. Be careful and check in CoreGUI Task Manager first!", vbYesNoCancel, "Warning!")
         ' Only Yes acts. No and Cancel both leave everything unchanged.
@@ -88,7 +88,18 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub batman_Tick(sender As Object, e As EventArgs)
+    Private Sub batman_Tick(sender As Object, e As EventArgs) Handles batman.Tick
+        ' The PowerStatus object reads the live status on each property access, so it is taken once.
+        ' Where the platform has none (Mono on Linux throws), the indicator stops.
+        If batsync Is Nothing Then
+            Try
+                batsync = SystemInformation.PowerStatus
+            Catch ex As Exception
+                batman.Stop()
+                Log("[F1] [batman] No power status on this platform: " & ex.Message)
+                Return
+            End Try
+        End If
         ' BatteryLifePercent is a fraction from 0 to 1, so 0.87 becomes 87 here.
         batstat = (batsync.BatteryLifePercent * 100)
         ' 100 is full, below 20 red, 20 to 39 orange, 40 to 59 half, 60 to 98 the 70 icon. 99
@@ -129,27 +140,27 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub batmon_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub batmon_MouseEnter(sender As Object, e As EventArgs) Handles batmon.MouseEnter
         batpan.Show()
     End Sub
 
-    Private Sub batmon_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub batmon_MouseLeave(sender As Object, e As EventArgs) Handles batmon.MouseLeave
         batpan.Hide()
     End Sub
 
-    Private Sub avmondock_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub avmondock_MouseEnter(sender As Object, e As EventArgs) Handles avmondock.MouseEnter
         avpan.Show()
     End Sub
 
-    Private Sub avmondock_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub avmondock_MouseLeave(sender As Object, e As EventArgs) Handles avmondock.MouseLeave
         avpan.Hide()
     End Sub
 
-    Private Sub curscrnres_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub curscrnres_MouseEnter(sender As Object, e As EventArgs) Handles curscrnres.MouseEnter
         deskres.Show()
     End Sub
 
-    Private Sub curscrnres_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub curscrnres_MouseLeave(sender As Object, e As EventArgs) Handles curscrnres.MouseLeave
         deskres.Hide()
     End Sub
 
@@ -160,7 +171,7 @@ Partial Public Class Form1
         nou.Show()
     End Sub
 
-    Private Sub curscrnres_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub curscrnres_DoubleClick(sender As Object, e As EventArgs) Handles curscrnres.DoubleClick
 
 
         With New CoreSettings
@@ -170,45 +181,45 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub SystemLogToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SystemLogToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SystemLogToolStripMenuItem.Click
         OngoingThing.Show()
     End Sub
 
     '' Parse MD5
-    Private Sub ToolStripMenuItem29_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem29_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem29.Click
         Dim hsh As New MD5_This
         hsh.Show()
     End Sub
 
 
-    Private Sub ToolStripMenuItem31_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem31_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem31.Click
         startProc("certmgr.msc", "")
     End Sub
 
-    Private Sub ToolStripMenuItem33_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem33_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem33.Click
         startProc("compmgmt.msc", "")
     End Sub
 
-    Private Sub ToolStripMenuItem35_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem35_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem35.Click
         startProc("devmgmt.msc", "")
     End Sub
 
-    Private Sub ToolStripMenuItem32_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem32_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem32.Click
         startProc("diskmgmt.msc", "")
     End Sub
 
-    Private Sub ToolStripMenuItem30_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem30_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem30.Click
         startProc("diskpart", "")
     End Sub
 
-    Private Sub ToolStripMenuItem34_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem34_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem34.Click, ToolStripMenuItem1.Click
         startProc("eventvwr", "")
     End Sub
-    Private Sub crtm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub crtm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles crtm.Click
         startProc("timedate.cpl", "")
     End Sub
 
-    Private Sub debugwarningnotif_Click(sender As Object, e As EventArgs)
+    Private Sub debugwarningnotif_Click(sender As Object, e As EventArgs) Handles debugwarningnotif.Click
         With New successbox
             .Label2.Text = "Warning: Debugging mode is enabled."
             .Show()
@@ -216,7 +227,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub ToolStripMenuItem21_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem21_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem21.Click
         '' Server Configuration Tool
         Try
             ' /k keeps the console open after sconfig exits so its output stays visible.
@@ -227,12 +238,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CoreGUITaskManagerToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CoreGUITaskManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CoreGUITaskManagerToolStripMenuItem.Click, TaskManagerToolStripMenuItem.Click, TasklistzToolStripMenuItem.Click, TaskzchooseactToolStripMenuItem.Click
         Dim taskMgr As New tasklistz
         taskMgr.Show() ' Tasklistz
     End Sub
 
-    Private Sub WindowsTaskManagerToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub WindowsTaskManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WindowsTaskManagerToolStripMenuItem.Click
         Try
             Process.Start("taskmgr")
         Catch ex As Exception
@@ -245,12 +256,12 @@ Partial Public Class Form1
         dedupmenu.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem19_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem19_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem19.Click
         Dim svrmgr As New ServerManager
         svrmgr.Show()
     End Sub
 
-    Private Sub StartWRSAToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub StartWRSAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StartWRSAToolStripMenuItem.Click
         ' The file is checked before starting. A missing agent gets a 20 second notice, a
         ' successful start a 5 second one.
         If CheckForFile("C:\Program Files (x86)\Webroot\WRSA.exe") = True Then
@@ -265,7 +276,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub WRSAPollToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub WRSAPollToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WRSAPollToolStripMenuItem.Click
         If CheckForFile("C:\Program Files (x86)\Webroot\WRSA.exe") = True Then
             Try
                 ' Same executable as the plain start, with the /poll argument added.
@@ -278,7 +289,7 @@ Partial Public Class Form1
             showNotifcation(My.Resources.noentry, "WRSA", "WRSA was not found or could not be started.", True, 20)
         End If
     End Sub
-    Private Sub avmondock_Click(sender As Object, e As EventArgs)
+    Private Sub avmondock_Click(sender As Object, e As EventArgs) Handles avmondock.Click
         ' Any other value, including an unset one, opens the security centre window.
         If curav = "wrsa" Then
             ContextMenuStrip2.Show(Cursor.Position)
@@ -293,30 +304,30 @@ Partial Public Class Form1
         startProc("c:\cgui\cguiupd.exe", "")
     End Sub
 
-    Private Sub AVMonToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AVMonToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AVMonToolStripMenuItem.Click
         Avmon("detect")
     End Sub
 
-    Private Sub ToolStripMenuItem23_Click_1(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem23_Click_1(sender As Object, e As EventArgs) Handles ToolStripMenuItem23.Click
         RolesAndFeatures.Show()
     End Sub
 
-    Private Sub AVDetectorToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AVDetectorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AVDetectorToolStripMenuItem.Click
         Avmon("detect")
     End Sub
 
-    Private Sub ToolStripMenuItem25_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem25_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem25.Click
         dedupmenu.Show()
     End Sub
-    Private Sub ToolStripMenuItem20_Click_1(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem20_Click_1(sender As Object, e As EventArgs) Handles ToolStripMenuItem20.Click
         CoreSettingsV4.Show()
     End Sub
-    Private Sub AVToolkitToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AVToolkitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AVToolkitToolStripMenuItem.Click
         Dim foo As New seccent
         foo.Show()
     End Sub
 
-    Private Sub hpiloconsMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub hpiloconsMenuItem_Click(sender As Object, e As EventArgs) Handles hpiloconsMenuItem.Click
         Try
             ' A Tag of 1 selects the older HP install folder. Every other value launches the HPE
             ' path.
@@ -344,12 +355,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem28_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem28_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem28.Click
         ' /k keeps the window open so the flush result can be read.
         startProc("cmd", "/k ipconfig /flushdns")
     End Sub
 
-    Private Sub ToolStripMenuItem39_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem39_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem39.Click
         startProc("cmd", "/k ipconfig")
     End Sub
 
@@ -358,13 +369,13 @@ Partial Public Class Form1
         foo.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem40_Click_1(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem40_Click_1(sender As Object, e As EventArgs) Handles ToolStripMenuItem40.Click
         Dim foo As New notespad
         foo.Show()
     End Sub
 
 
-    Private Sub ToolStripMenuItem38_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem38_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem38.Click
         Try
             Process.Start("mstsc")
         Catch ex As Exception
@@ -374,7 +385,7 @@ Partial Public Class Form1
     End Sub
 
     '' Display
-    Private Sub ToolStripMenuItem49_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem49_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem49.Click
         Try
             Process.Start("c:\windows\system32\DXCpl.exe")
         Catch ex As Exception
@@ -382,14 +393,14 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem52_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem52_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem52.Click
         Try
             Process.Start("c:\windows\system32\dxdiag.exe")
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem51_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem51_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem51.Click
         Try
             Process.Start("c:\windows\system32\iscsicpl.exe")
         Catch ex As Exception
@@ -397,7 +408,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem53_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem53_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem53.Click
         Try
             Process.Start("c:\windows\system32\lusrmgr.msc")
         Catch ex As Exception
@@ -405,12 +416,12 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub WindowsFileExplorerToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub WindowsFileExplorerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WindowsFileExplorerToolStripMenuItem.Click
         startProc("explorer", Nothing)
 
     End Sub
 
-    Private Sub CoreGUIFileExplorerToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CoreGUIFileExplorerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CoreGUIFileExplorerToolStripMenuItem.Click, FileExplorerToolStripMenuItem.Click, FmgrToolStripMenuItem.Click, ToolStripMenuItem4.Click
         Dim fileMgr As New fmgrv2
         fileMgr.Show()
     End Sub
@@ -461,7 +472,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CoreGUIUserToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CoreGUIUserToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CoreGUIUserToolStripMenuItem.Click
         mucp.Show()
     End Sub
 

@@ -3,6 +3,9 @@ Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>The computer model Startup's VM check read from WMI; Nothing when WMI could not be asked.</summary>
+    Public vmModel As String
+
     ''' <summary>
     ''' Builds the Apps menu while the splash is still up, then runs the start-up. In safe mode
     ''' safeboot does its own set-up after showing the bar.
@@ -23,16 +26,27 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' With showAppsOnTaskbar on, docks one button on ToolStrip2 for each user process (a process
-    ''' of this session other than CoreGUI) that is not docked yet; its click opens AppMenu.
+    ''' of this session other than CoreGUI) that is not docked yet, whose click opens AppMenu, takes
+    ''' off the buttons of processes that have ended, and starts the application monitor.
     ''' </summary>
     Public Sub ForceUpdateProcs()
         If showAppsOnTaskbar = False Then Return
         If curdocks Is Nothing Then curdocks = New List(Of String)
         Dim self = Process.GetCurrentProcess()
+        Dim running As New List(Of String)
         For Each p In Process.GetProcesses()
-            If p.SessionId <> self.SessionId OrElse p.Id = self.Id OrElse curdocks.Contains(p.ProcessName) Then Continue For
-            curdocks.Add(p.ProcessName)
-            Dim procButton As New ToolStripButton With {.Text = p.ProcessName, .Tag = p.ProcessName, .ForeColor = Color.White}
+            Dim procName As String
+            Try
+                If p.SessionId <> self.SessionId OrElse p.Id = self.Id Then Continue For
+                procName = p.ProcessName
+            Catch ex As InvalidOperationException
+                ' The process ended while the list was being read.
+                Continue For
+            End Try
+            running.Add(procName)
+            If curdocks.Contains(procName) Then Continue For
+            curdocks.Add(procName)
+            Dim procButton As New ToolStripButton With {.Text = procName, .Tag = procName, .ForeColor = Color.White}
             AddHandler procButton.Click, Sub()
                                              ToolStripMenuItem12.Text = procButton.Text
                                              AppMenu.Tag = procButton.Tag
@@ -40,6 +54,16 @@ Partial Public Class Form1
                                          End Sub
             ToolStrip2.Items.Add(procButton)
         Next
+        ' Buttons of processes that have ended come off the dock.
+        For Each item As ToolStripItem In ToolStrip2.Items.Cast(Of ToolStripItem)().ToList()
+            Dim name = Convert.ToString(item.Tag)
+            If curdocks.Contains(name) AndAlso Not running.Contains(name) Then
+                ToolStrip2.Items.Remove(item)
+                curdocks.Remove(name)
+            End If
+        Next
+        ' The application monitor (procCheck) keeps the buttons up to date from now on.
+        procCheck.Start()
     End Sub
 
     ''' <summary>Loads a module DLL through Modularity.</summary>
@@ -65,4 +89,207 @@ Partial Public Class Form1
         Next
         Return passed
     End Function
+#Region "Menu items"
+    Private Sub CmdToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CmdToolStripMenuItem.Click
+        startProc("cmd", "")
+    End Sub
+
+    Private Sub NoIdeaCLIToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NoIdeaCLIToolStripMenuItem.Click
+        startProc("powershell", "")
+    End Sub
+
+    Private Sub ControlPanelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ControlPanelToolStripMenuItem.Click
+        startProc("control", "")
+    End Sub
+
+    Private Sub MetroSettingsmssettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MetroSettingsmssettingsToolStripMenuItem.Click
+        startProc("ms-settings:", "")
+    End Sub
+
+    Private Sub OpenSMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenSMToolStripMenuItem.Click
+        startProc("opensm", "")
+    End Sub
+
+    Private Sub CoreGUISettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CoreGUISettingsToolStripMenuItem.Click
+        With New CoreSettings
+            .switchSetTab("Main Menu")
+            .Show()
+        End With
+    End Sub
+
+    Private Sub CoreSettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CoreSettingsToolStripMenuItem.Click
+        CoreSettings.Show()
+    End Sub
+
+    Private Sub NetworkAdaptersToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NetworkAdaptersToolStripMenuItem.Click
+        NetAdapters.Show()
+    End Sub
+
+    Private Sub PowerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PowerToolStripMenuItem.Click
+        With New CoreSettings
+            .switchSetTab("Power")
+            .Show()
+        End With
+    End Sub
+
+    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
+        fmgrAppL.Show()
+    End Sub
+
+    Private Sub PackageInstToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PackageInstToolStripMenuItem.Click
+        PackMan.Show()
+    End Sub
+
+    Private Sub RpgToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RpgToolStripMenuItem.Click
+        rpg.Show()
+    End Sub
+
+    Private Sub DevAppHostToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DevAppHostToolStripMenuItem.Click
+        DevAppHost.Show()
+    End Sub
+
+    Private Sub F1ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles F1ToolStripMenuItem.Click
+        Me.Show()
+        Me.BringToFront()
+    End Sub
+
+    ''' <summary>Asks for a program and starts it; an empty answer (or Cancel) starts nothing.</summary>
+    Private Sub RunProgramToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RunProgramToolStripMenuItem.Click
+        Dim command As String = InputBox("Enter the program to run", "Run Program")
+        If command <> "" Then startProc(command, "")
+    End Sub
+
+    ''' <summary>
+    ''' Asks for a URL and a target file, downloads in the background and tells the result once
+    ''' progdownload reports the download finished.
+    ''' </summary>
+    Private Sub DownloadToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DownloadToolStripMenuItem.Click, DownloadToolToolStripMenuItem.Click
+        Dim url As String = InputBox("Enter the URL to download", "Download")
+        Dim target As String = InputBox("Save the download as", "Download")
+        progdownload.AsyncDownloadFile(url, target)
+        Dim waitForDownload As New Timer With {.Interval = 500}
+        AddHandler waitForDownload.Tick, Sub()
+                                             If downloadfinished = False Then Return
+                                             waitForDownload.Stop()
+                                             waitForDownload.Dispose()
+                                             If downloadFailure Then
+                                                 errorHandler("Download", "The download failed: " & downloadFailureReason)
+                                             Else
+                                                 Log("[Download] " & url & " saved as " & target)
+                                                 MsgBox("The download finished: " & target, MsgBoxStyle.Information, "Download")
+                                             End If
+                                         End Sub
+        waitForDownload.Start()
+    End Sub
+
+    ''' <summary>Reports what Startup's VM check found, as the Wine tool does.</summary>
+    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem3.Click
+        Dim result As String
+        If isVM = True Then
+            result = "CoreGUI determined that this system IS a virtual machine. Model: " & vmModel
+        Else
+            result = "CoreGUI determined that this system is NOT a virtual machine. Model: " & vmModel
+        End If
+        Log("[VMDetect] " & result)
+        MsgBox(result, vbOKOnly)
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        Application.Exit()
+    End Sub
+
+    Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem5.Click
+        Try
+            Application.Restart()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+#End Region
+
+#Region "Timers"
+    Private Sub crtimer_Tick(sender As Object, e As EventArgs) Handles crtimer.Tick
+        crtm.Text = Date.Now.ToString
+    End Sub
+
+    ''' <summary>Runs on the UI thread, so it only asks whether a network is up and waits for nothing.</summary>
+    Private Sub netchecker_Tick(sender As Object, e As EventArgs) Handles netchecker.Tick
+        If Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable() Then
+            curnet.Text = "Connected"
+            curnet.Image = My.Resources.GoodNetworkConnection
+        Else
+            curnet.Text = "No Internet"
+            curnet.Image = My.Resources.LocalNetworkConnection1
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' When the screen size differs from curscreenres, shows the new size and docks the bar along
+    ''' the new bottom edge as Startup does. Does nothing while programs\f1 DisableResChecker is 1.
+    ''' </summary>
+    Private Sub resChecker_Tick(sender As Object, e As EventArgs) Handles resChecker.Tick
+        If ICEngine.readConfig("programs\f1", "DisableResChecker") = 1 Then Return
+        Dim res As String = My.Computer.Screen.Bounds.Width & "x" & My.Computer.Screen.Bounds.Height
+        If res = curscreenres Then Return
+        Log("[F1] [ResChecker] Screen resolution changed from " & curscreenres & " to " & res & ", docking again.")
+        curscrnres.Text = res
+        curscreenres = res
+        ' Startup pinned the maximum sizes to the old resolution; they are lifted before docking.
+        Me.MaximumSize = New Size(0, 0)
+        Me.TableLayoutPanel1.MaximumSize = New Size(0, 0)
+        Me.Location = New Point(0, My.Computer.Screen.Bounds.Height - 40 + 5)
+        Me.Size = New Size(My.Computer.Screen.Bounds.Width, 40)
+        ToolStrip1.Size = Me.Size
+        Me.MaximumSize = New Size(Me.Size.Width, Me.Size.Height)
+        Me.TableLayoutPanel1.MaximumSize = New Size(Me.Size.Width, 100)
+    End Sub
+
+    ''' <summary>
+    ''' The application monitor: brings the process buttons up to date, then (unless programs\f1
+    ''' DoNotScanAV / DoNotScanScreenconnect is 1) looks for an antivirus and for ScreenConnect,
+    ''' notifying only when what it finds has changed. Stops once showAppsOnTaskbar is off.
+    ''' </summary>
+    Private Sub procCheck_Tick(sender As Object, e As EventArgs) Handles procCheck.Tick
+        If showAppsOnTaskbar = False Then
+            procCheck.Stop()
+            Return
+        End If
+        ForceUpdateProcs()
+        If ICEngine.readConfig("programs\f1", "DoNotScanAV") <> 1 Then
+            Dim av As String = ""
+            If DoesProcessExist("MsMpEng") Then
+                av = "defender"
+            ElseIf DoesProcessExist("WRSA") Then
+                av = "wrsa"
+            ElseIf DoesProcessExist("mbamservice") Then
+                av = "mbam"
+            End If
+            If av <> detectedAV Then
+                Avmon("detect")
+                detectedAV = av
+                curav = av
+            End If
+        End If
+        If ICEngine.readConfig("programs\f1", "DoNotScanScreenconnect") <> 1 Then
+            Dim sc As Boolean = DoesProcessExist("ScreenConnect.ClientService") OrElse DoesProcessExist("ScreenConnect.WindowsClient")
+            If sc <> ICEngine.isBackstagemode Then
+                ICEngine.isBackstagemode = sc
+                If sc Then ICEngine.showNotifcation(My.Resources.about, "ScreenConnect", "ScreenConnect detected.", True, 8)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Started by Startup once its initial phase is done; on the third tick it stops and hides the
+    ''' start-up monitor (OngoingThing).
+    ''' </summary>
+    Private Sub LuiHandler_Tick(sender As Object, e As EventArgs) Handles LuiHandler.Tick
+        If LuiHandler.Tag = 2 Then
+            LuiHandler.Stop()
+            OngoingThing.Hide()
+        Else
+            LuiHandler.Tag = LuiHandler.Tag + 1
+        End If
+    End Sub
+#End Region
 End Class

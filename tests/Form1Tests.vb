@@ -1,0 +1,370 @@
+Imports System.Reflection
+Imports Microsoft.Win32
+
+Public Class Form1Tests
+    Private Shared started As Form1
+
+    ''' <summary>
+    ''' A bar this class started (ConstructMenu first reports this host's missing Start menus in two
+    ''' boxes); its protection timer is stopped, as C:\cgui does not exist here.
+    ''' </summary>
+    Private Function Bar() As Form1
+        If started Is Nothing OrElse started.IsDisposed OrElse Forms.Form1 IsNot started Then
+            Forms.Form1 = Nothing
+            ICEngine.isSafeMode = False
+            AnswerDialogs(DialogResult.OK, DialogResult.OK)
+            started = Forms.Form1
+            started.Show()
+        End If
+        started.CGUISYSPROTSVC.Stop()
+        Return started
+    End Function
+
+    Private Function OpenOf(type As Type) As List(Of Form)
+        Return Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType() = type AndAlso x.Visible).ToList()
+    End Function
+
+    ''' <summary>Starts a copy of sleep under the given process name.</summary>
+    Private Function StartAs(name As String) As Process
+        Dim dir = Path.Combine(Path.GetTempPath(), "cgui-procs")
+        Directory.CreateDirectory(dir)
+        Dim copy = Path.Combine(dir, name)
+        If Not File.Exists(copy) Then File.Copy("/bin/sleep", copy)
+        Process.Start("chmod", "+x """ & copy & """").WaitForExit()
+        Dim p = Process.Start(New ProcessStartInfo(copy, "60") With {.UseShellExecute = False})
+        WaitFor(Function() ICEngine.DoesProcessExist(name))
+        Return p
+    End Function
+
+    Private Sub Raise(item As ToolStripItem, method As String)
+        GetType(ToolStripItem).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Turns the application monitor off (it stops on its next tick) and takes its buttons off.</summary>
+    Private Sub StopMonitor(f As Form1)
+        f.showAppsOnTaskbar = False
+        WaitFor(Function() Not f.procCheck.Enabled)
+        f.procCheck.Interval = 5000
+        f.ToolStrip2.Items.Cast(Of ToolStripItem).Where(Function(i) f.curdocks.Contains(CStr(i.Tag))).ToList().ForEach(Sub(i) f.ToolStrip2.Items.Remove(i))
+        f.curdocks.Clear()
+    End Sub
+
+    <Fact>
+    Public Sub ProgramItemsStartTheirPrograms()
+        Dim f = Bar()
+        Dim cases As (Item As ToolStripItem, Program As String, Args As String)() = {
+            (f.CmdToolStripMenuItem, "cmd", ""), (f.NoIdeaCLIToolStripMenuItem, "powershell", ""),
+            (f.ControlPanelToolStripMenuItem, "control", ""), (f.MetroSettingsmssettingsToolStripMenuItem, "ms-settings:", ""),
+            (f.OpenSMToolStripMenuItem, "opensm", ""), (f.ToolStripMenuItem1, "eventvwr", ""), (f.ToolStripMenuItem34, "eventvwr", ""),
+            (f.ToolStripMenuItem31, "certmgr.msc", ""), (f.ToolStripMenuItem33, "compmgmt.msc", ""), (f.ToolStripMenuItem35, "devmgmt.msc", ""),
+            (f.ToolStripMenuItem32, "diskmgmt.msc", ""), (f.ToolStripMenuItem30, "diskpart", ""), (f.crtm, "timedate.cpl", ""),
+            (f.ToolStripMenuItem21, "cmd", "/k sconfig"), (f.ToolStripMenuItem28, "cmd", "/k ipconfig /flushdns"),
+            (f.ToolStripMenuItem39, "cmd", "/k ipconfig"), (f.WindowsTaskManagerToolStripMenuItem, "taskmgr", ""),
+            (f.ToolStripMenuItem38, "mstsc", ""), (f.WindowsFileExplorerToolStripMenuItem, "explorer", "")}
+        For Each c In cases
+            FakeProgram(c.Program)
+            c.Item.PerformClick()
+            Assert.Equal(c.Item.Text & ": " & c.Program & " " & c.Args, c.Item.Text & ": " & c.Program & " " & String.Join("|", FakeCalls(c.Program)))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ScreenItemsOpenTheirScreens()
+        Dim f = Bar()
+        f.curav = Nothing
+        Dim cases As (Item As ToolStripItem, Screen As Type)() = {
+            (f.NetworkAdaptersToolStripMenuItem, GetType(NetAdapters)), (f.FileExplorerToolStripMenuItem, GetType(fmgrv2)),
+            (f.CoreGUIFileExplorerToolStripMenuItem, GetType(fmgrv2)), (f.FmgrToolStripMenuItem, GetType(fmgrv2)), (f.ToolStripMenuItem4, GetType(fmgrv2)),
+            (f.TaskManagerToolStripMenuItem, GetType(tasklistz)), (f.CoreGUITaskManagerToolStripMenuItem, GetType(tasklistz)),
+            (f.TasklistzToolStripMenuItem, GetType(tasklistz)), (f.TaskzchooseactToolStripMenuItem, GetType(tasklistz)),
+            (f.ToolStripMenuItem2, GetType(fmgrAppL)), (f.PackageInstToolStripMenuItem, GetType(PackMan)), (f.RpgToolStripMenuItem, GetType(rpg)),
+            (f.DevAppHostToolStripMenuItem, GetType(DevAppHost)), (f.SystemLogToolStripMenuItem, GetType(OngoingThing)),
+            (f.ToolStripMenuItem29, GetType(MD5_This)), (f.ToolStripMenuItem19, GetType(ServerManager)),
+            (f.ToolStripMenuItem25, GetType(dedupmenu)), (f.ToolStripMenuItem20, GetType(CoreSettingsV4)), (f.AVToolkitToolStripMenuItem, GetType(seccent)),
+            (f.avmondock, GetType(seccent)), (f.CoreGUIUserToolStripMenuItem, GetType(mucp)), (f.debugwarningnotif, GetType(successbox))}
+        For Each c In cases
+            OpenOf(c.Screen).ForEach(Sub(x) x.Close())
+            c.Item.PerformClick()
+            Assert.True(WaitFor(Function() OpenOf(c.Screen).Any()), c.Item.Text & " opened no " & c.Screen.Name)
+            OpenOf(c.Screen).ForEach(Sub(x) x.Close())
+        Next
+        ' Roles and Features opens and, this host being no server, says so and closes.
+        Dim refused = AnswerDialogs(DialogResult.OK)
+        f.ToolStripMenuItem23.PerformClick()
+        Assert.True(WaitFor(Function() refused.Count = 1))
+        Assert.Equal({"Server Manager"}, refused)
+        ' F1-Taskbar brings the bar itself back.
+        f.Hide()
+        f.F1ToolStripMenuItem.PerformClick()
+        Assert.True(f.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub SettingsItemsOpenCoreSettingsOnTheirPage()
+        Dim f = Bar()
+        Dim pages As (Item As ToolStripItem, Page As Func(Of CoreSettings, TabPage))() = {
+            (f.CoreGUISettingsToolStripMenuItem, Function(s) s.TabMainMenu), (f.CoreSettingsToolStripMenuItem, Function(s) s.TabControl1.SelectedTab),
+            (f.NetworkSettingsToolStripMenuItem, Function(s) s.TabConnectivity2), (f.curnet, Function(s) s.TabConnectivity2),
+            (f.PowerToolStripMenuItem, Function(s) s.tabPower)}
+        For Each c In pages
+            OpenOf(GetType(CoreSettings)).ForEach(Sub(x) x.Close())
+            c.Item.PerformClick()
+            Dim settings = DirectCast(OpenOf(GetType(CoreSettings)).Single(), CoreSettings)
+            Assert.Same(c.Page(settings), settings.TabControl1.SelectedTab)
+        Next
+        OpenOf(GetType(CoreSettings)).ForEach(Sub(x) x.Close())
+        Raise(f.curscrnres, "OnDoubleClick")
+        Dim display = DirectCast(OpenOf(GetType(CoreSettings)).Single(), CoreSettings)
+        Assert.Same(display.TabDisplay, display.TabControl1.SelectedTab)
+        display.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HoverPanelsFollowTheMouseAndTheResolutionClickToggles()
+        Dim f = Bar()
+        Dim cases As (Item As ToolStripItem, Panel As Func(Of Form))() = {
+            (f.batmon, Function() Forms.batpan), (f.avmondock, Function() Forms.avpan), (f.curscrnres, Function() Forms.deskres)}
+        For Each c In cases
+            Raise(c.Item, "OnMouseEnter")
+            Assert.True(c.Panel().Visible, c.Item.Name)
+            Raise(c.Item, "OnMouseLeave")
+            Assert.False(c.Panel().Visible, c.Item.Name)
+        Next
+        f.curscrnres.PerformClick()
+        Assert.True(Forms.deskres.Visible)
+        f.curscrnres.PerformClick()
+        Assert.False(Forms.deskres.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub TrayIndicatorsShowClockNetworkAndBattery()
+        Dim f = Bar()
+        f.crtm.Text = ""
+        f.curnet.Text = ""
+        f.netchecker.Interval = 1
+        Try
+            Assert.True(WaitFor(Function() f.crtm.Text <> "" AndAlso f.curnet.Text <> "", 3000))
+        Finally
+            f.netchecker.Interval = 50000
+        End Try
+        Assert.InRange(Date.Parse(f.crtm.Text), Date.Now.AddSeconds(-5), Date.Now)
+        Assert.Equal(If(Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable(), "Connected", "No Internet"), f.curnet.Text)
+        ' Mono has no power status, so the battery timer has stopped; a status put in its place is shown.
+        Assert.False(f.batman.Enabled)
+        Dim status = GetType(PowerStatus).GetConstructors(BindingFlags.NonPublic Or BindingFlags.Instance).Single().Invoke(
+            New Object() {BatteryChargeStatus.High, 7200, 0.87F, 5400, PowerLineStatus.Offline})
+        GetType(Form1).GetField("batsync", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, status)
+        f.batman.Start()
+        Assert.True(WaitFor(Function() f.batmon.Text.StartsWith("Battery: ")))
+        Assert.Equal("Battery: 87%" & Environment.NewLine & "5400s left", f.batmon.Text)
+        Assert.Equal("87%" & Environment.NewLine & "5400s left", Forms.batpan.Label1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ResolutionChangeDocksTheBarAgainUnlessDisabled()
+        Dim f = Bar()
+        Dim screenSize = Screen.PrimaryScreen.Bounds
+        f.MaximumSize = New Size(800, 40)
+        f.Bounds = New Rectangle(0, 0, 800, 40)
+        f.curscreenres = "800x600"
+        ICEngine.writeConfig("programs\f1", "DisableResChecker", 1, RegistryValueKind.DWord)
+        f.resChecker.Interval = 1
+        Try
+            WaitFor(Function() False, 300)
+            Assert.Equal("800x600", f.curscreenres)
+            ICEngine.writeConfig("programs\f1", "DisableResChecker", 0, RegistryValueKind.DWord)
+            Assert.True(WaitFor(Function() f.curscreenres <> "800x600"))
+        Finally
+            f.resChecker.Interval = 2000
+            ICEngine.writeConfig("programs\f1", "DisableResChecker", 0, RegistryValueKind.DWord)
+        End Try
+        Assert.Equal(screenSize.Width & "x" & screenSize.Height, f.curscrnres.Text)
+        Assert.Equal(New Rectangle(0, screenSize.Height - 35, screenSize.Width, 40), f.Bounds)
+    End Sub
+
+    <Fact>
+    Public Sub ApplicationMonitorDocksRunningProcessesAndDropsEndedOnes()
+        Dim f = Bar()
+        Dim p = StartAs("cgui-dockme")
+        Dim docked = Function() f.ToolStrip2.Items.Cast(Of ToolStripItem).Any(Function(i) i.Text = "cgui-dockme")
+        Try
+            Dim asked = AnswerDialogs(DialogResult.Yes)
+            f.ToolStripButton4.PerformClick()
+            Assert.Equal({"Warning!"}, asked)
+            Assert.True(f.procCheck.Enabled)
+            Assert.True(docked())
+            p.Kill()
+            p.WaitForExit()
+            f.procCheck.Interval = 50
+            Assert.True(WaitFor(Function() Not docked(), 5000))
+        Finally
+            StopMonitor(f)
+        End Try
+        Assert.False(f.procCheck.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub AntivirusMonitorFindsDefenderAndScansOnlyAsTheSettingsAllow()
+        Dim f = Bar()
+        Dim p = StartAs("MsMpEng")
+        Dim notices = Function() Forms.OngoingThing.LogBox.Text.Split({"[AV-Monitor] Windows Defender detected"}, StringSplitOptions.None).Length
+        Try
+            For Each item In {f.AVMonToolStripMenuItem, f.AVDetectorToolStripMenuItem}
+                Forms.avpan.Label1.Text = ""
+                item.PerformClick()
+                Assert.Equal("AV: Windows Defender", Forms.avpan.Label1.Text)
+            Next
+            ' The application monitor's scan: nothing while DoNotScanAV is 1, then one notice for the change.
+            p.Kill()
+            p.WaitForExit()
+            ICEngine.writeConfig("programs\f1", "DoNotScanAV", 0, RegistryValueKind.DWord)
+            Dim shown = f.avmondock.Image
+            f.showAppsOnTaskbar = True
+            f.ForceUpdateProcs()
+            f.procCheck.Interval = 50
+            Assert.True(WaitFor(Function() f.avmondock.Image IsNot shown, 5000), "the monitor saw no change when the AV ended")
+            ICEngine.writeConfig("programs\f1", "DoNotScanAV", 1, RegistryValueKind.DWord)
+            p = StartAs("MsMpEng")
+            Forms.avpan.Label1.Text = ""
+            Dim before = notices()
+            WaitFor(Function() False, 300)
+            Assert.Equal("", Forms.avpan.Label1.Text)
+            ICEngine.writeConfig("programs\f1", "DoNotScanAV", 0, RegistryValueKind.DWord)
+            Assert.True(WaitFor(Function() Forms.avpan.Label1.Text = "AV: Windows Defender", 5000), "the monitor missed the AV")
+            WaitFor(Function() False, 300)
+            Assert.Equal(before + 1, notices())
+            ' ScreenConnect: not looked for while DoNotScanScreenconnect is 1.
+            ICEngine.isBackstagemode = False
+            ICEngine.writeConfig("programs\f1", "DoNotScanScreenconnect", 1, RegistryValueKind.DWord)
+            Using sc = StartAs("ScreenConnect.WindowsClient")
+                WaitFor(Function() False, 300)
+                Assert.False(ICEngine.isBackstagemode)
+                ICEngine.writeConfig("programs\f1", "DoNotScanScreenconnect", 0, RegistryValueKind.DWord)
+                Assert.True(WaitFor(Function() ICEngine.isBackstagemode, 5000))
+                sc.Kill()
+            End Using
+        Finally
+            If Not p.HasExited Then p.Kill()
+            StopMonitor(f)
+            ICEngine.isBackstagemode = False
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WebrootItemsReportAMissingAgentAndTheTrayIconOpensTheirMenu()
+        Dim f = Bar()
+        Dim missing = Function() Forms.OngoingThing.LogBox.Text.Split({"[WRSA] WRSA was not found"}, StringSplitOptions.None).Length
+        Dim before = missing()
+        f.StartWRSAToolStripMenuItem.PerformClick()
+        f.WRSAPollToolStripMenuItem.PerformClick()
+        Assert.Equal(before + 2, missing())
+        f.curav = "wrsa"
+        f.avmondock.PerformClick()
+        Assert.True(f.ContextMenuStrip2.Visible)
+        f.ContextMenuStrip2.Close()
+        f.curav = Nothing
+    End Sub
+
+    <Fact>
+    Public Sub RunProgramStartsWhatIsTypedAndNothingForAnEmptyAnswer()
+        Dim f = Bar()
+        FakeProgram("cgui-run")
+        Dim asked = AnswerDialogs("cgui-run")
+        f.RunProgramToolStripMenuItem.PerformClick()
+        Assert.Equal({"Run Program"}, asked)
+        Assert.Equal({""}, FakeCalls("cgui-run"))
+        FakeProgram("cgui-run")
+        asked = AnswerDialogs("")
+        f.RunProgramToolStripMenuItem.PerformClick()
+        Assert.Equal({"Run Program"}, asked)
+        Assert.Empty(FakeCalls("cgui-run"))
+    End Sub
+
+    <Fact>
+    Public Sub DownloadToolFetchesTheFileAndReportsFailures()
+        Dim f = Bar()
+        Dim dir = Path.Combine(Path.GetTempPath(), "cgui-download")
+        Directory.CreateDirectory(dir)
+        Dim source = Path.Combine(dir, "source.txt")
+        Dim target = Path.Combine(dir, "target.txt")
+        File.WriteAllText(source, "payload")
+        File.Delete(target)
+        Dim asked = AnswerDialogs(New Uri(source).AbsoluteUri, target, DialogResult.OK)
+        f.DownloadToolStripMenuItem.PerformClick()
+        Assert.True(WaitFor(Function() asked.Count = 3, 5000))
+        Assert.Equal("payload", File.ReadAllText(target))
+        Assert.Contains("saved as " & target, Forms.OngoingThing.LogBox.Text)
+        asked = AnswerDialogs("not a url", target, DialogResult.OK)
+        f.DownloadToolToolStripMenuItem.PerformClick()
+        Assert.True(WaitFor(Function() asked.Count = 3, 5000))
+        Assert.Contains("[Download] [ERROR] The download failed: ", Forms.OngoingThing.LogBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DetectionToolsReportTheirFindings()
+        Dim f = Bar()
+        Dim asked = AnswerDialogs(DialogResult.OK, DialogResult.OK)
+        f.ToolStripMenuItem16.PerformClick()
+        Assert.Single(asked)
+        Dim wasVM = f.isVM
+        f.isVM = True
+        f.vmModel = "VirtualBox"
+        Try
+            f.ToolStripMenuItem3.PerformClick()
+        Finally
+            f.isVM = wasVM
+        End Try
+        Assert.Equal(2, asked.Count)
+        Assert.Contains("[VMDetect] CoreGUI determined that this system IS a virtual machine. Model: VirtualBox", Forms.OngoingThing.LogBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ModularityTestLoadsTheNamedModule()
+        Dim f = Bar()
+        Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "PackMan").ToList().ForEach(Sub(x) x.Close())
+        AnswerDialogs(GetType(PackMan).Assembly.Location, "PackMan")
+        f.ModularityTestToolStripMenuItem.PerformClick()
+        Dim loaded = Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "PackMan").ToList()
+        Assert.NotEmpty(loaded)
+        loaded.ForEach(Sub(x) x.Close())
+    End Sub
+
+    <Fact>
+    Public Sub ProtectionServiceWatchesTheCoreGUIFolderAndAlarmsOnceWhenItIsGone()
+        Dim f = Bar()
+        Dim home = Directory.GetCurrentDirectory()
+        Dim dir = Path.Combine(Path.GetTempPath(), "cgui-protection")
+        Directory.CreateDirectory(dir)
+        Directory.SetCurrentDirectory(dir)
+        Try
+            Directory.CreateDirectory("C:\cgui")
+            f.CGUISYSPROTSVC.Interval = 1
+            f.CGUISYSPROTSVC.Start()
+            WaitFor(Function() False, 200)
+            Assert.True(f.CGUISYSPROTSVC.Enabled)
+            Dim asked = AnswerDialogs(DialogResult.Cancel)
+            ' Mono splits arguments as a Unix shell does, so the backslash of the name is doubled.
+            Process.Start(New ProcessStartInfo("rmdir", "C:\\cgui") With {.UseShellExecute = False}).WaitForExit()
+            Assert.True(WaitFor(Function() asked.Count = 1))
+            Assert.Equal({"System Protection"}, asked)
+            Assert.False(f.CGUISYSPROTSVC.Enabled)
+        Finally
+            Directory.SetCurrentDirectory(home)
+            f.CGUISYSPROTSVC.Stop()
+            f.CGUISYSPROTSVC.Interval = 5000
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StartupMonitorIsHiddenOnTheThirdTick()
+        Dim f = Bar()
+        Forms.OngoingThing.Show()
+        f.LuiHandler.Tag = 0
+        f.LuiHandler.Interval = 1
+        f.LuiHandler.Start()
+        Assert.True(WaitFor(Function() Not f.LuiHandler.Enabled))
+        f.LuiHandler.Interval = 1000
+        Assert.Equal(2, CInt(f.LuiHandler.Tag))
+        Assert.False(Forms.OngoingThing.Visible)
+    End Sub
+End Class
