@@ -31,7 +31,15 @@ Public Class tasklistz
     Sub ListProcesses()
         ListView1.BeginUpdate()
         ListView1.Items.Clear()
-        For Each p As Process In Process.GetProcesses().OrderBy(Function(x) x.ProcessName)
+        Dim running As New List(Of Process)
+        For Each p As Process In Process.GetProcesses()
+            Try
+                If p.ProcessName IsNot Nothing Then running.Add(p)
+            Catch ex As Exception
+                ' The process ended while the list was being made.
+            End Try
+        Next
+        For Each p As Process In running.OrderBy(Function(x) x.ProcessName)
             Dim row As New ListViewItem(p.ProcessName)
             row.SubItems.Add(p.Id.ToString)
             Try
