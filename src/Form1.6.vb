@@ -194,6 +194,37 @@ Partial Public Class Form1
         MsgBox(result, vbOKOnly)
     End Sub
 
+    Private Sub ToolStripMenuItem10_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem10.Click
+        tasklistz.Show()
+    End Sub
+
+    Private Sub DockSettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DockSettingsToolStripMenuItem.Click
+        With New CoreSettings
+            .switchSetTab("Personalisation")
+            .Show()
+        End With
+    End Sub
+
+    ''' <summary>AppMenu of a process button: starts another copy of that program.</summary>
+    Private Sub ToolStripMenuItem13_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem13.Click
+        Try
+            startProc(Process.GetProcessesByName(AppMenu.Tag)(0).MainModule.FileName, "")
+        Catch ex As Exception
+            errorHandler("AppMenu", "Unable to launch " & AppMenu.Tag & ": " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>AppMenu of a process button: ends every process of that name.</summary>
+    Private Sub ToolStripMenuItem14_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem14.Click
+        For Each p In Process.GetProcessesByName(AppMenu.Tag)
+            Try
+                p.Kill()
+            Catch ex As Exception
+                errorHandler("AppMenu", "Unable to terminate " & AppMenu.Tag & ": " & ex.Message)
+            End Try
+        Next
+    End Sub
+
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
         Application.Exit()
     End Sub

@@ -76,7 +76,7 @@ Public Class Form1Tests
             (f.NetworkAdaptersToolStripMenuItem, GetType(NetAdapters)), (f.FileExplorerToolStripMenuItem, GetType(fmgrv2)),
             (f.CoreGUIFileExplorerToolStripMenuItem, GetType(fmgrv2)), (f.FmgrToolStripMenuItem, GetType(fmgrv2)), (f.ToolStripMenuItem4, GetType(fmgrv2)),
             (f.TaskManagerToolStripMenuItem, GetType(tasklistz)), (f.CoreGUITaskManagerToolStripMenuItem, GetType(tasklistz)),
-            (f.TasklistzToolStripMenuItem, GetType(tasklistz)), (f.TaskzchooseactToolStripMenuItem, GetType(tasklistz)),
+            (f.TasklistzToolStripMenuItem, GetType(tasklistz)), (f.TaskzchooseactToolStripMenuItem, GetType(tasklistz)), (f.ToolStripMenuItem10, GetType(tasklistz)),
             (f.ToolStripMenuItem2, GetType(fmgrAppL)), (f.PackageInstToolStripMenuItem, GetType(PackMan)), (f.RpgToolStripMenuItem, GetType(rpg)),
             (f.DevAppHostToolStripMenuItem, GetType(DevAppHost)), (f.SystemLogToolStripMenuItem, GetType(OngoingThing)),
             (f.ToolStripMenuItem29, GetType(MD5_This)), (f.ToolStripMenuItem19, GetType(ServerManager)),
@@ -105,7 +105,7 @@ Public Class Form1Tests
         Dim pages As (Item As ToolStripItem, Page As Func(Of CoreSettings, TabPage))() = {
             (f.CoreGUISettingsToolStripMenuItem, Function(s) s.TabMainMenu), (f.CoreSettingsToolStripMenuItem, Function(s) s.TabControl1.SelectedTab),
             (f.NetworkSettingsToolStripMenuItem, Function(s) s.TabConnectivity2), (f.curnet, Function(s) s.TabConnectivity2),
-            (f.PowerToolStripMenuItem, Function(s) s.tabPower)}
+            (f.PowerToolStripMenuItem, Function(s) s.tabPower), (f.DockSettingsToolStripMenuItem, Function(s) s.TabPersonalisation)}
         For Each c In pages
             OpenOf(GetType(CoreSettings)).ForEach(Sub(x) x.Close())
             c.Item.PerformClick()
@@ -193,8 +193,13 @@ Public Class Form1Tests
             Assert.Equal({"Warning!"}, asked)
             Assert.True(f.procCheck.Enabled)
             Assert.True(docked())
-            p.Kill()
-            p.WaitForExit()
+            ' The button's AppMenu: Launch New starts the program again, Terminate ends it.
+            f.ToolStrip2.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = "cgui-dockme").PerformClick()
+            Assert.Equal("cgui-dockme", f.ToolStripMenuItem12.Text)
+            f.ToolStripMenuItem13.PerformClick()
+            Assert.Contains("Starting " & Path.Combine(Path.GetTempPath(), "cgui-procs", "cgui-dockme"), Forms.OngoingThing.LogBox.Text)
+            f.ToolStripMenuItem14.PerformClick()
+            Assert.True(WaitFor(Function() Not ICEngine.DoesProcessExist("cgui-dockme")))
             f.procCheck.Interval = 50
             Assert.True(WaitFor(Function() Not docked(), 5000))
         Finally
