@@ -218,7 +218,7 @@ Partial Public Class Form1
     Private Sub ToolStripMenuItem14_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem14.Click
         For Each p In Process.GetProcessesByName(AppMenu.Tag)
             Try
-                p.Kill()
+                If Not p.HasExited Then p.Kill()
             Catch ex As Exception
                 errorHandler("AppMenu", "Unable to terminate " & AppMenu.Tag & ": " & ex.Message)
             End Try

@@ -107,9 +107,14 @@ Public Module ICEngine
         End Try
     End Function
 
+    ''' <summary>A policy is on when its file C:\CGUI\Programs\<name>\policy.cgui, which CoreSettings writes, holds TRUE
+    ''' (the policy folders are named in lower case, e.g. sowarn).</summary>
     Public Function CheckPolicy(ByVal name As String) As Boolean
-        Dim value = readConfig("programs\" & name, "policy")
-        Return Not value.Equals(False) AndAlso CStr(value) = "1"
+        Try
+            Return My.Computer.FileSystem.ReadAllText("C:\CGUI\Programs\" & name.ToLowerInvariant() & "\policy.cgui").Trim() = "TRUE"
+        Catch
+            Return False
+        End Try
     End Function
 
     Public Sub startProc(ByVal file As String, ByVal args As String)

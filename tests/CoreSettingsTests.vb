@@ -226,22 +226,24 @@ Public Class CoreSettingsTests
     End Sub
 
     <Fact>
-    Public Sub SowarnPolicyCheckFollowsThePolicy()
+    Public Sub SowarnPolicyCheckFollowsThePolicyFile()
         Directory.CreateDirectory("C:/CGUI/Programs/sowarn")
         File.Delete("C:/CGUI/Programs/sowarn/policy.cgui")
-        Dim key = Registry.CurrentUser.CreateSubKey("Software\CoreGUI\programs\sowarn")
-        key.SetValue("policy", 1)
+        Dim openStartupPage = Sub(s As CoreSettings)
+                                  s.TabControl1.SelectedTab = s.TabPage13
+                                  s.TabControl3.Focus()
+                                  s.TabControl3.SelectedTab = s.TabPage18
+                              End Sub
         WithSettings(Sub(s)
-                         s.TabControl1.SelectedTab = s.TabPage13
-                         s.TabControl3.Focus()
-                         s.TabControl3.SelectedTab = s.TabPage18
+                         openStartupPage(s)
                          Assert.True(WaitFor(Function() File.Exists("C:/CGUI/Programs/sowarn/policy.cgui")))
                          Assert.Equal(CheckState.Checked, s.CheckBox3.CheckState)
-                         key.SetValue("policy", 0)
-                         s.checkpolicy_SOWARN()
-                         Assert.Equal(CheckState.Unchecked, s.CheckBox3.CheckState)
+                         s.CheckBox3.Checked = False
                          Assert.Equal("FALSE", File.ReadAllText("C:/CGUI/Programs/sowarn/policy.cgui"))
                      End Sub)
-        Registry.CurrentUser.DeleteSubKeyTree("Software\CoreGUI\programs\sowarn", False)
+        WithSettings(Sub(s)
+                         s.checkpolicy_SOWARN()
+                         Assert.Equal(CheckState.Unchecked, s.CheckBox3.CheckState)
+                     End Sub)
     End Sub
 End Class

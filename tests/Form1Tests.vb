@@ -198,6 +198,7 @@ Public Class Form1Tests
             Assert.Equal("cgui-dockme", f.ToolStripMenuItem12.Text)
             f.ToolStripMenuItem13.PerformClick()
             Assert.Contains("Starting " & Path.Combine(Path.GetTempPath(), "cgui-procs", "cgui-dockme"), Forms.OngoingThing.LogBox.Text)
+            WaitFor(Function() Process.GetProcessesByName("cgui-dockme").Length = 1)
             f.ToolStripMenuItem14.PerformClick()
             Assert.True(WaitFor(Function() Not ICEngine.DoesProcessExist("cgui-dockme")))
             f.procCheck.Interval = 50

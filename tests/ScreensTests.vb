@@ -395,7 +395,7 @@ Public Class ScreensTests
         Assert.True(WaitFor(Function() progdownload.downloadfinished, 5000))
         Assert.False(progdownload.downloadFailure)
         Assert.Equal("payload", File.ReadAllText(target))
-        Assert.Equal("100", progdownload.downloadStatus)
+        Assert.True(WaitFor(Function() progdownload.downloadStatus = "100"))
         progdownload.AsyncDownloadFile(server.Prefixes.First() & "missing.bin", target & ".2")
         Assert.True(WaitFor(Function() progdownload.downloadfinished, 5000))
         Assert.True(progdownload.downloadFailure)
