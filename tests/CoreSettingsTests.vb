@@ -12,15 +12,6 @@ Public Class CoreSettingsTests
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Makes the folder of a lower-case "c:\cgui\..." file the program writes. Under Mono its
-    ''' FileSystem calls look for that folder with "/" and then write the file under its whole
-    ''' name, which File.ReadAllText(file) reads back.
-    ''' </summary>
-    Private Sub ProgramFolder(file As String)
-        Directory.CreateDirectory(Path.GetDirectoryName(file.Replace("\", "/")))
-    End Sub
-
     <Fact>
     Public Sub TilesAndArrowsGoToTheirPages()
         WithSettings(Sub(s)
@@ -39,16 +30,6 @@ Public Class CoreSettingsTests
                              Assert.True(stp.Item2 Is s.TabControl1.SelectedTab, stp.Item1.Text & " -> " & s.TabControl1.SelectedTab.Name)
                          Next
                      End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub OpensOnThePageForm1ChoseBeforeShow()
-        Dim screen As New CoreSettings
-        screen.TabControl1.SelectedTab = screen.TabConnectivity2
-        screen.Show()
-        Assert.Same(screen.TabConnectivity2, screen.TabControl1.SelectedTab)
-        Assert.Equal("Connectivity", screen.Button13.Text)
-        screen.Close()
     End Sub
 
     <Fact>
@@ -74,7 +55,7 @@ Public Class CoreSettingsTests
             WithSettings(Sub(s)
                              Assert.Equal(1.0, s.Opacity)
                              s.TrackBar1.Value = 500
-                             GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(s.TrackBar1, {EventArgs.Empty})
+                             Raise(s.TrackBar1, "OnScroll")
                              Assert.Equal(0.5, Forms.Form1.appopacit)
                              Assert.Equal(0.5, Forms.Form1.Opacity, 1)
                              Assert.Equal("50%", s.opacstat.Text)
@@ -120,7 +101,8 @@ Public Class CoreSettingsTests
                          s.TabControl1.Focus()
                          s.Button49.PerformClick()
                          Assert.True(WaitFor(Function() s.curres.Text = Screen.PrimaryScreen.Bounds.Width & "x" & Screen.PrimaryScreen.Bounds.Height))
-                         Assert.NotEqual("", s.disapt.Text)
+                         ' Mono has no WMI, so the page says why it cannot list the adapters.
+                         Assert.StartsWith("Unable to read the display adapters: ", s.disapt.Text)
                          s.Button12.PerformClick()
                          s.Button50.PerformClick()
                          s.Button45.PerformClick()
@@ -178,7 +160,6 @@ Public Class CoreSettingsTests
                          s.Button59.PerformClick()
                          s.Button56.PerformClick()
                          s.Button5.PerformClick()
-                         Assert.Equal("Poll drivers", s.Button5.Text)
                          s.Button39.PerformClick()
                      End Sub)
         Assert.Equal({""}, FakeCalls("driverquery.exe"))

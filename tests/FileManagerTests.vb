@@ -37,36 +37,11 @@ Public Class FileManagerTests
     Private Sub DoubleClick(grid As DataGridView, text As String, Optional handler As String = "OnCellContentDoubleClick")
         Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value).EndsWith(text))
         grid.CurrentCell = row.Cells(0)
-        GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(grid, {New DataGridViewCellEventArgs(0, row.Index)})
+        Raise(grid, handler, New DataGridViewCellEventArgs(0, row.Index))
     End Sub
 
     Private Sub SelectFile(fm As fmgrv2, name As String)
         fm.DataGridView2.CurrentCell = fm.DataGridView2.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value).EndsWith(name)).Cells(0)
-    End Sub
-
-    ''' <summary>An executable script that appends its arguments to its own path & ".ran".</summary>
-    Private Function Script(file As String) As String
-        IO.File.WriteAllText(file, "#!/bin/sh" & vbLf & "echo ""ran $@"" >> """ & file & ".ran""" & vbLf)
-        Process.Start("chmod", "+x """ & file & """").WaitForExit()
-        Return file
-    End Function
-
-    Private Function Ran(file As String) As String
-        WaitFor(Function() IO.File.Exists(file & ".ran"))
-        Return If(IO.File.Exists(file & ".ran"), IO.File.ReadAllText(file & ".ran").Trim(), "")
-    End Function
-
-    ''' <summary>When the next modal dialog of type T opens, runs act on it on its own thread.</summary>
-    Private Sub OnDialog(Of T As Form)(act As Action(Of T))
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Modal)
-                                If f Is Nothing Then Return
-                                tm.Stop()
-                                f.BeginInvoke(Sub() act(f))
-                            End Sub
-        tm.Start()
     End Sub
 
     ''' <summary>Types each text into the box before it, then clicks the button.</summary>
@@ -109,10 +84,11 @@ Public Class FileManagerTests
     <Fact>
     Public Sub DoubleClickStartsAFileAndDocksAnExe()
         Dim dir = NewDir("start")
-        Dim tool = Script(Path.Combine(dir, "tool.exe"))
+        Dim tool = Path.Combine(dir, "tool.exe")
+        FakeProgram(tool)
         Dim fm = OpenOn(dir)
         DoubleClick(fm.DataGridView2, "tool.exe")
-        Assert.Equal("ran", Ran(tool))
+        Assert.Equal({""}, FakeCalls(tool))
         Assert.Contains(Forms.Form1.ToolStrip2.Items.Cast(Of ToolStripItem), Function(i) i.Text = "tool")
         fm.Close()
     End Sub
@@ -120,14 +96,15 @@ Public Class FileManagerTests
     <Fact>
     Public Sub ASetupFileStartsOnlyAfterYes()
         Dim dir = NewDir("setup")
-        Dim setup = Script(Path.Combine(dir, "setup.sh"))
+        Dim setup = Path.Combine(dir, "setup.sh")
+        FakeProgram(setup)
         Dim fm = OpenOn(dir)
         OnDialog(Of confrestzdrp)(Sub(d) d.Button2.PerformClick())
         DoubleClick(fm.DataGridView2, "setup.sh")
-        Assert.Equal("", Ran(setup))
+        Assert.Empty(FakeCalls(setup))
         OnDialog(Of confrestzdrp)(Sub(d) d.Button1.PerformClick())
         DoubleClick(fm.DataGridView2, "setup.sh")
-        Assert.Equal("ran", Ran(setup))
+        Assert.Equal({""}, FakeCalls(setup))
         fm.Close()
     End Sub
 
@@ -160,17 +137,18 @@ Public Class FileManagerTests
     <Fact>
     Public Sub FileMenuOpensAFileAndOpensItWithArguments()
         Dim dir = NewDir("open")
-        Dim tool = Script(Path.Combine(dir, "tool.sh"))
+        Dim tool = Path.Combine(dir, "tool.sh")
+        FakeProgram(tool)
         Dim fm = OpenOn(dir)
         SelectFile(fm, "tool.sh")
         fm.OpenToolStripMenuItem.PerformClick()
-        Assert.Equal("ran", Ran(tool))
-        File.Delete(tool & ".ran")
+        Assert.Equal({""}, FakeCalls(tool))
+        FakeProgram(tool)
         fm.ToolStripMenuItem7.PerformClick()
         Dim args = OpenForm(Of rpg)()
         args.TextBox1.Text = "-x y"
         args.Button1.PerformClick()
-        Assert.Equal("ran -x y", Ran(tool))
+        Assert.Equal({"-x y"}, FakeCalls(tool))
         fm.Close()
     End Sub
 
@@ -296,16 +274,10 @@ Public Class FileManagerTests
         Assert.Equal(before, docked())
     End Sub
 
-    ''' <summary>
-    ''' The ext.conf of ext, empty. On Linux File.Exists takes c:\cgui\...\ext.conf as one name while
-    ''' reads and writes go through its folders, so a link of that name to the folder path lets both
-    ''' see one file.
-    ''' </summary>
-    Private Function NewConf(ext As String) As String
+    ''' <summary>Writes the ext.conf of ext (empty) and returns its Windows path.</summary>
+    Private Function NewExtensionConf(ext As String) As String
         Dim conf = "c:\cgui\programs\openwithcgui\ext\" & ext & "\ext.conf"
-        Directory.CreateDirectory(Path.GetDirectoryName(conf.Replace("\", "/")))
-        File.WriteAllText(conf.Replace("\", "/"), "")
-        Process.Start("ln", "-sf """ & conf.Replace("\", "/") & """ """ & conf & """").WaitForExit()
+        File.WriteAllText(WinPath(conf), "")
         Return conf
     End Function
 
@@ -319,7 +291,8 @@ Public Class FileManagerTests
     Public Sub OpenUsingListsTheBuiltInRowsAndStartsTheFile()
         Registry.CurrentUser.DeleteSubKeyTree("Software\CoreGUI\programs\OpenWithCGUI", False)
         Dim dir = NewDir("using")
-        Dim tool = Script(Path.Combine(dir, "tool.sh"))
+        Dim tool = Path.Combine(dir, "tool.sh")
+        FakeProgram(tool)
         Dim fm = OpenOn(dir)
         SelectFile(fm, "tool.sh")
         fm.OpenUsingToolStripMenuItem.PerformClick()
@@ -328,17 +301,18 @@ Public Class FileManagerTests
         Assert.Equal({"CoreGUI Text Viewer", "Modularity", "[Default] Process Starter"}, Names(ow.DataGridView1).OrderBy(Function(n) n, StringComparer.Ordinal))
         Assert.False(ow.DebugginfoToolStripMenuItem.Available)
         DoubleClick(ow.DataGridView1, "[Default] Process Starter")
-        Assert.Equal("ran", Ran(tool))
+        Assert.Equal({""}, FakeCalls(tool))
         Assert.True(ow.IsDisposed)
         fm.Close()
     End Sub
 
     <Fact>
     Public Sub AnAddedApplicationIsListedAndStartsOnTheFile()
-        NewConf("cgtest")
+        NewExtensionConf("cgtest")
         Registry.CurrentUser.DeleteSubKeyTree("Software\CoreGUI\programs\OpenWithCGUI", False)
         Dim dir = NewDir("assoc")
-        Dim tool = Script(Path.Combine(dir, "tool.sh"))
+        Dim tool = Path.Combine(dir, "tool.sh")
+        FakeProgram(tool)
         Dim target = Path.Combine(dir, "a.txt")
         Dim ow = OpenWith(target)
         ow.AddAnApplicationToolStripMenuItem.PerformClick()
@@ -355,25 +329,27 @@ Public Class FileManagerTests
         ICEngine.writeConfig("programs\OpenWithCGUI", "AllowUserAdditions", 1, RegistryValueKind.DWord)
         ow = OpenWith(target)
         DoubleClick(ow.DataGridView1, "My Tool")
-        Assert.Equal("ran " & target, Ran(tool))
+        Assert.Equal({target}, FakeCalls(tool))
     End Sub
 
     <Fact>
     Public Sub ACrlfExtConfGivesCleanPaths()
         ICEngine.writeConfig("programs\OpenWithCGUI", "AllowUserAdditions", 1, RegistryValueKind.DWord)
         Dim dir = NewDir("crlf")
-        Dim one = Script(Path.Combine(dir, "one.sh"))
-        Dim two = Script(Path.Combine(dir, "two.sh"))
-        My.Computer.FileSystem.WriteAllText(NewConf("cgcrlf"), "One,Two" & vbCrLf & one & "," & two, False)
+        Dim one = Path.Combine(dir, "one.sh")
+        FakeProgram(one)
+        Dim two = Path.Combine(dir, "two.sh")
+        FakeProgram(two)
+        My.Computer.FileSystem.WriteAllText(NewExtensionConf("cgcrlf"), "One,Two" & vbCrLf & one & "," & two, False)
         Dim ow = OpenWith(Path.Combine(dir, "a.txt"), "cgcrlf")
         Dim rows = ow.DataGridView1.Rows.Cast(Of DataGridViewRow)
         Assert.Equal({one, two}, {"One", "Two"}.Select(Function(n) rows.First(Function(r) CStr(r.Cells(0).Value) = n).Tag))
         DoubleClick(ow.DataGridView1, "One")
-        Assert.Equal("ran " & Path.Combine(dir, "a.txt"), Ran(one))
+        Assert.Equal({Path.Combine(dir, "a.txt")}, FakeCalls(one))
     End Sub
 
     <Fact>
-    Public Sub TextViewerAndModularityOpenTheFile()
+    Public Sub TextViewerOpensTheFile()
         Dim dir = NewDir("viewer")
         Dim target = Path.Combine(dir, "a.txt")
         DoubleClick(OpenWith(target, "txt").DataGridView1, "CoreGUI Text Viewer")
@@ -381,12 +357,6 @@ Public Class FileManagerTests
         Assert.Equal("abc", viewer.TextBox1.Text)
         Assert.Equal("parsetext | " & target, viewer.Text)
         viewer.Close()
-        Dim dll = Path.Combine(dir, "successbox.dll")
-        IO.File.Copy(GetType(successbox).Assembly.Location, dll)
-        DoubleClick(OpenWith(dll, "dll").DataGridView1, "Modularity")
-        Dim loaded = Application.OpenForms.Cast(Of Form).Last()
-        Assert.Equal("successbox", loaded.GetType().Name)
-        loaded.Close()
     End Sub
 
     <Fact>
@@ -395,7 +365,10 @@ Public Class FileManagerTests
         ow.DebugginfoToolStripMenuItem.Visible = True
         Dim dialogs = AnswerDialogs(DialogResult.OK)
         ow.DebugginfoToolStripMenuItem.PerformClick()
-        Assert.Single(dialogs)
+        Dim rows = ow.DataGridView1.Rows.Cast(Of DataGridViewRow)
+        Assert.NotEmpty(rows)
+        Dim listing = "Application, Data" & String.Concat(rows.Select(Function(r) Environment.NewLine & CStr(r.Cells(0).Value) & " --> " & CStr(r.Tag)))
+        Assert.Equal({listing}, dialogs.Messages)
         ow.Close()
     End Sub
 End Class

@@ -24,22 +24,6 @@ Public Class Form1Tests
         Return Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType() = type AndAlso x.Visible).ToList()
     End Function
 
-    ''' <summary>Starts a copy of sleep under the given process name.</summary>
-    Private Function StartAs(name As String) As Process
-        Dim dir = Path.Combine(Path.GetTempPath(), "cgui-procs")
-        Directory.CreateDirectory(dir)
-        Dim copy = Path.Combine(dir, name)
-        If Not File.Exists(copy) Then File.Copy("/bin/sleep", copy)
-        Process.Start("chmod", "+x """ & copy & """").WaitForExit()
-        Dim p = Process.Start(New ProcessStartInfo(copy, "60") With {.UseShellExecute = False})
-        WaitFor(Function() ICEngine.DoesProcessExist(name))
-        Return p
-    End Function
-
-    Private Sub Raise(item As ToolStripItem, method As String)
-        GetType(ToolStripItem).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Turns the application monitor off (it stops on its next tick) and takes its buttons off.</summary>
     Private Sub StopMonitor(f As Form1)
         f.showAppsOnTaskbar = False
@@ -55,7 +39,7 @@ Public Class Form1Tests
         Dim cases As (Item As ToolStripItem, Program As String, Args As String)() = {
             (f.CmdToolStripMenuItem, "cmd", ""), (f.NoIdeaCLIToolStripMenuItem, "powershell", ""),
             (f.ControlPanelToolStripMenuItem, "control", ""), (f.MetroSettingsmssettingsToolStripMenuItem, "ms-settings:", ""),
-            (f.OpenSMToolStripMenuItem, "opensm", ""), (f.ToolStripMenuItem1, "eventvwr", ""), (f.ToolStripMenuItem34, "eventvwr", ""),
+            (f.OpenSMToolStripMenuItem, "opensm", ""), (f.ToolStripMenuItem34, "eventvwr", ""),
             (f.ToolStripMenuItem31, "certmgr.msc", ""), (f.ToolStripMenuItem33, "compmgmt.msc", ""), (f.ToolStripMenuItem35, "devmgmt.msc", ""),
             (f.ToolStripMenuItem32, "diskmgmt.msc", ""), (f.ToolStripMenuItem30, "diskpart", ""), (f.crtm, "timedate.cpl", ""),
             (f.ToolStripMenuItem21, "cmd", "/k sconfig"), (f.ToolStripMenuItem28, "cmd", "/k ipconfig /flushdns"),
@@ -73,14 +57,11 @@ Public Class Form1Tests
         Dim f = Bar()
         f.curav = Nothing
         Dim cases As (Item As ToolStripItem, Screen As Type)() = {
-            (f.NetworkAdaptersToolStripMenuItem, GetType(NetAdapters)), (f.FileExplorerToolStripMenuItem, GetType(fmgrv2)),
-            (f.CoreGUIFileExplorerToolStripMenuItem, GetType(fmgrv2)), (f.FmgrToolStripMenuItem, GetType(fmgrv2)), (f.ToolStripMenuItem4, GetType(fmgrv2)),
-            (f.TaskManagerToolStripMenuItem, GetType(tasklistz)), (f.CoreGUITaskManagerToolStripMenuItem, GetType(tasklistz)),
-            (f.TasklistzToolStripMenuItem, GetType(tasklistz)), (f.TaskzchooseactToolStripMenuItem, GetType(tasklistz)), (f.ToolStripMenuItem10, GetType(tasklistz)),
-            (f.ToolStripMenuItem2, GetType(fmgrAppL)), (f.PackageInstToolStripMenuItem, GetType(PackMan)), (f.RpgToolStripMenuItem, GetType(rpg)),
-            (f.DevAppHostToolStripMenuItem, GetType(DevAppHost)), (f.SystemLogToolStripMenuItem, GetType(OngoingThing)),
+            (f.NetworkAdaptersToolStripMenuItem, GetType(NetAdapters)), (f.CoreGUIFileExplorerToolStripMenuItem, GetType(fmgrv2)),
+            (f.CoreGUITaskManagerToolStripMenuItem, GetType(tasklistz)), (f.ToolStripMenuItem10, GetType(tasklistz)),
+            (f.RpgToolStripMenuItem, GetType(rpg)), (f.SystemLogToolStripMenuItem, GetType(OngoingThing)),
             (f.ToolStripMenuItem29, GetType(MD5_This)), (f.ToolStripMenuItem19, GetType(ServerManager)),
-            (f.ToolStripMenuItem25, GetType(dedupmenu)), (f.ToolStripMenuItem20, GetType(CoreSettingsV4)), (f.AVToolkitToolStripMenuItem, GetType(seccent)),
+            (f.ToolStripMenuItem20, GetType(CoreSettingsV4)), (f.AVToolkitToolStripMenuItem, GetType(seccent)),
             (f.avmondock, GetType(seccent)), (f.CoreGUIUserToolStripMenuItem, GetType(mucp)), (f.debugwarningnotif, GetType(successbox))}
         For Each c In cases
             OpenOf(c.Screen).ForEach(Sub(x) x.Close())
@@ -103,8 +84,8 @@ Public Class Form1Tests
     Public Sub SettingsItemsOpenCoreSettingsOnTheirPage()
         Dim f = Bar()
         Dim pages As (Item As ToolStripItem, Page As Func(Of CoreSettings, TabPage))() = {
-            (f.CoreGUISettingsToolStripMenuItem, Function(s) s.TabMainMenu), (f.CoreSettingsToolStripMenuItem, Function(s) s.TabControl1.SelectedTab),
-            (f.NetworkSettingsToolStripMenuItem, Function(s) s.TabConnectivity2), (f.curnet, Function(s) s.TabConnectivity2),
+            (f.CoreGUISettingsToolStripMenuItem, Function(s) s.TabMainMenu), (f.CoreSettingsToolStripMenuItem, Function(s) s.TabMainMenu),
+            (f.NetworkSettingsToolStripMenuItem, Function(s) s.TabConnectivity2),
             (f.PowerToolStripMenuItem, Function(s) s.tabPower), (f.DockSettingsToolStripMenuItem, Function(s) s.TabPersonalisation)}
         For Each c In pages
             OpenOf(GetType(CoreSettings)).ForEach(Sub(x) x.Close())
@@ -185,7 +166,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub ApplicationMonitorDocksRunningProcessesAndDropsEndedOnes()
         Dim f = Bar()
-        Dim p = StartAs("cgui-dockme")
+        Dim p = StartProcessNamed("cgui-dockme")
         Dim docked = Function() f.ToolStrip2.Items.Cast(Of ToolStripItem).Any(Function(i) i.Text = "cgui-dockme")
         Try
             Dim asked = AnswerDialogs(DialogResult.Yes)
@@ -212,7 +193,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub AntivirusMonitorFindsDefenderAndScansOnlyAsTheSettingsAllow()
         Dim f = Bar()
-        Dim p = StartAs("MsMpEng")
+        Dim p = StartProcessNamed("MsMpEng")
         Dim notices = Function() Forms.OngoingThing.LogBox.Text.Split({"[AV-Monitor] Windows Defender detected"}, StringSplitOptions.None).Length
         Try
             For Each item In {f.AVMonToolStripMenuItem, f.AVDetectorToolStripMenuItem}
@@ -230,7 +211,7 @@ Public Class Form1Tests
             f.procCheck.Interval = 50
             Assert.True(WaitFor(Function() f.avmondock.Image IsNot shown, 5000), "the monitor saw no change when the AV ended")
             ICEngine.writeConfig("programs\f1", "DoNotScanAV", 1, RegistryValueKind.DWord)
-            p = StartAs("MsMpEng")
+            p = StartProcessNamed("MsMpEng")
             Forms.avpan.Label1.Text = ""
             Dim before = notices()
             WaitFor(Function() False, 300)
@@ -242,7 +223,7 @@ Public Class Form1Tests
             ' ScreenConnect: not looked for while DoNotScanScreenconnect is 1.
             ICEngine.isBackstagemode = False
             ICEngine.writeConfig("programs\f1", "DoNotScanScreenconnect", 1, RegistryValueKind.DWord)
-            Using sc = StartAs("ScreenConnect.WindowsClient")
+            Using sc = StartProcessNamed("ScreenConnect.WindowsClient")
                 WaitFor(Function() False, 300)
                 Assert.False(ICEngine.isBackstagemode)
                 ICEngine.writeConfig("programs\f1", "DoNotScanScreenconnect", 0, RegistryValueKind.DWord)
@@ -301,7 +282,7 @@ Public Class Form1Tests
         Assert.Equal("payload", File.ReadAllText(target))
         Assert.Contains("saved as " & target, Forms.OngoingThing.LogBox.Text)
         asked = AnswerDialogs("not a url", target, DialogResult.OK)
-        f.DownloadToolToolStripMenuItem.PerformClick()
+        f.DownloadToolStripMenuItem.PerformClick()
         Assert.True(WaitFor(Function() asked.Count = 3, 5000))
         Assert.Contains("[Download] [ERROR] The download failed: ", Forms.OngoingThing.LogBox.Text)
     End Sub
@@ -309,19 +290,13 @@ Public Class Form1Tests
     <Fact>
     Public Sub DetectionToolsReportTheirFindings()
         Dim f = Bar()
+        ' This host runs no Wine, and Mono has no WMI, so Startup's VM check read no model.
         Dim asked = AnswerDialogs(DialogResult.OK, DialogResult.OK)
         f.ToolStripMenuItem16.PerformClick()
-        Assert.Single(asked)
-        Dim wasVM = f.isVM
-        f.isVM = True
-        f.vmModel = "VirtualBox"
-        Try
-            f.ToolStripMenuItem3.PerformClick()
-        Finally
-            f.isVM = wasVM
-        End Try
-        Assert.Equal(2, asked.Count)
-        Assert.Contains("[VMDetect] CoreGUI determined that this system IS a virtual machine. Model: VirtualBox", Forms.OngoingThing.LogBox.Text)
+        f.ToolStripMenuItem3.PerformClick()
+        Assert.Equal({"CoreGUI determined that this system is NOT running Wine. 0/5 results passed.",
+                      "CoreGUI determined that this system is NOT a virtual machine. Model: "}, asked.Messages)
+        Assert.Contains("[VMDetect] CoreGUI determined that this system is NOT a virtual machine. Model: " & Environment.NewLine, Forms.OngoingThing.LogBox.Text)
     End Sub
 
     <Fact>

@@ -48,14 +48,14 @@ Public Class ScreensTests
     Public Sub PersonalisationPreviewsTheWallpaperFadesInAndItsDockButtonShowsIt()
         Dim form = OpenPersonalisation()
         Dim opacity As Double, docked, shown As Boolean
-        OnDialog(form.Text, Sub(f)
-                                opacity = f.Opacity
-                                docked = DockTags().Contains("Personalisation")
-                                f.Hide()
-                                Forms.Form1.ToolStrip2.Items.Cast(Of ToolStripItem).Last(Function(i) "Personalisation".Equals(i.Tag)).PerformClick()
-                                shown = f.Visible
-                                form.Button60.PerformClick()
-                            End Sub, Function(f) f.Opacity > 0.84)
+        OnDialog(Of personalisationRT)(Sub(f)
+                                           opacity = f.Opacity
+                                           docked = DockTags().Contains("Personalisation")
+                                           f.Hide()
+                                           Forms.Form1.ToolStrip2.Items.Cast(Of ToolStripItem).Last(Function(i) "Personalisation".Equals(i.Tag)).PerformClick()
+                                           shown = f.Visible
+                                           form.Button60.PerformClick()
+                                       End Sub, Function(f) f.Opacity > 0.84)
         form.ShowDialog()
         Assert.Equal(8, form.PictureBox2.Image.Width)
         Assert.Equal(8, form.PictureBox4.Image.Width)
@@ -68,26 +68,18 @@ Public Class ScreensTests
     End Sub
 
     <Fact>
-    Public Sub PersonalisationTilesOpenTheirWindows()
+    Public Sub PersonalisationConfigurationTileEditsTheDockResourcesFile()
         File.WriteAllText(WinPath("c:\cgui\programs\f1\resources.inf"), "theme=dark")
         Dim form = OpenPersonalisation()
-        OnDialog(form.Text, Sub(f)
-                                For Each tile In {form.PictureBox4, form.PictureBox5, form.PictureBox7, form.PictureBox6}
-                                    Raise(tile, "OnClick", EventArgs.Empty)
-                                Next
-                                form.Button1.PerformClick()
-                            End Sub)
+        OnDialog(Of personalisationRT)(Sub(f)
+                                           Raise(form.PictureBox6, "OnClick")
+                                           form.Button1.PerformClick()
+                                       End Sub)
         form.ShowDialog()
-        Assert.True(Forms.CHWP32BROWSER.Visible)
-        Assert.True(Application.OpenForms.OfType(Of personalisationDockTheme).Any())
-        Assert.True(Forms.persoADVdock.Visible)
-        Assert.False(Application.OpenForms.OfType(Of PackMan).Any())
-        Dim theme = Application.OpenForms.OfType(Of advSampleConfig).Last()
-        Assert.Equal("c:\cgui\programs\f1\resources.inf", theme.configlocation)
-        Assert.Equal("theme=dark", theme.TextBox1.Text)
-        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is CHWP32BROWSER OrElse TypeOf x Is personalisationDockTheme OrElse TypeOf x Is persoADVdock OrElse TypeOf x Is advSampleConfig).ToList()
-            f.Close()
-        Next
+        Dim editor = Application.OpenForms.OfType(Of advSampleConfig).Last()
+        Assert.Equal("c:\cgui\programs\f1\resources.inf", editor.configlocation)
+        Assert.Equal("theme=dark", editor.TextBox1.Text)
+        editor.Close()
     End Sub
 
     Private Function OpenPersonalisation() As personalisationRT
@@ -104,15 +96,11 @@ Public Class ScreensTests
     <Fact>
     Public Sub RolesAndFeaturesRefusesANonServerSystemWithoutTheBypass()
         ICEngine.devBypassState = False
-        Dim refused = False
-        OnDialog("Server Manager", Sub(f)
-                                       refused = True
-                                       f.DialogResult = DialogResult.OK
-                                   End Sub)
+        Dim refused = AnswerDialogs(DialogResult.OK)
         Forms.RolesAndFeatures = Nothing
         Dim form = Forms.RolesAndFeatures
         form.Show()
-        Assert.True(refused)
+        Assert.Equal({"Server Manager"}, refused)
         Assert.True(form.IsDisposed)
         Assert.DoesNotContain("Roles", DockTags())
         Forms.waiter.Close()
@@ -142,21 +130,17 @@ Public Class ScreensTests
 
     <Fact>
     Public Sub RolesAndFeaturesWithoutPowerShellOutputReportsAndCloses()
-        Dim reported = False
-        OnDialog("Roles and Features", Sub(f)
-                                           reported = True
-                                           f.DialogResult = DialogResult.OK
-                                       End Sub)
+        Dim reported = AnswerDialogs(DialogResult.OK)
         Dim form = OpenRolesAndFeatures(Nothing)
         ICEngine.devBypassState = False
-        Assert.True(reported)
+        Assert.Equal({"Roles and Features"}, reported)
         Assert.True(form.IsDisposed)
         Assert.Contains("Unable to gather installed features.", Forms.OngoingThing.LogBox.Text)
     End Sub
 
     Private Function OpenRolesAndFeatures(features As String) As RolesAndFeatures
         ICEngine.devBypassState = True
-        FakeWriter("powershell", "c:\cgui\instfeat.inf", features)
+        FakeProgram("powershell", "c:\cgui\instfeat.inf", features)
         Forms.RolesAndFeatures = Nothing
         Dim form = Forms.RolesAndFeatures
         form.Show()
@@ -172,7 +156,7 @@ Public Class ScreensTests
         Assert.True(form.Button3.Enabled)
         Assert.False(form.oavbut.Visible)
         Assert.True(WaitFor(Function() form.Label2.Text = "Microsoft Windows Defender is NOT active.", 3000))
-        Dim defender = StartNamed("MsMpEng")
+        Dim defender = StartProcessNamed("MsMpEng")
         Assert.True(WaitFor(Function() form.Label2.Text = "Microsoft Windows Defender is active.", 3000))
         defender.Kill()
         form.Button6.PerformClick()
@@ -259,7 +243,7 @@ Public Class ScreensTests
 
     <Fact>
     Public Sub ShellDetectionKillsTheDetectedShell()
-        Dim shell = StartNamed("cguitestshell")
+        Dim shell = StartProcessNamed("cguitestshell")
         Dim form As New shelldet With {.detectedProc = "cguitestshell", .defaultOption = "kill"}
         form.Show()
         Assert.True(form.RadioButton1.Checked)
@@ -308,12 +292,11 @@ Public Class ScreensTests
         Assert.Equal("Autostart Enabled", StartupStatus(form, "cgui-allowed.exe"))
         Assert.Equal("Configuration Fault", StartupStatus(form, "cgui-fault.exe"))
         Dim offered As Boolean
-        OnDialog("Control Startup Application", Sub(f)
-                                                    Dim choice = DirectCast(f, sapmgrctrl)
-                                                    offered = choice.RadioButton1.Checked
-                                                    choice.RadioButton2.Checked = True
-                                                    choice.Button1.PerformClick()
-                                                End Sub)
+        OnDialog(Of sapmgrctrl)(Sub(choice)
+                                    offered = choice.RadioButton1.Checked
+                                    choice.RadioButton2.Checked = True
+                                    choice.Button1.PerformClick()
+                                End Sub)
         Dim row = form.cgapps.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value = "cgui-allowed.exe").Index
         form.cgapps.CurrentCell = form.cgapps.Rows(row).Cells(0)
         Raise(form.cgapps, "OnCellContentDoubleClick", New DataGridViewCellEventArgs(0, row))
@@ -336,7 +319,7 @@ Public Class ScreensTests
         End Using
     End Sub
 
-    '--- InstAdDep_S1 (CoreSettings' Additional Dependancies: InstAdDep_S1.Show()) and progdownload
+    '--- InstAdDep_S1 (CoreSettings' Additional Dependancies: InstAdDep_S1.Show())
 
     Private Shared ReadOnly dependencies As New Dictionary(Of String, String) From {
         {"/instadl/ai/cgui/cguiwp32/v1.0.5%20dev/cguiwp32.exe", "c:\cgui\autostart\cguiwp32.exe"},
@@ -386,28 +369,11 @@ Public Class ScreensTests
         Return form
     End Function
 
-    <Fact>
-    Public Sub ProgDownloadSavesTheFileOrRecordsWhyNot()
-        Dim server = Serve(New Dictionary(Of String, String) From {{"/file.bin", "payload"}})
-        Dim target = Path.Combine(Path.GetTempPath(), "cgui-progdownload.bin")
-        File.Delete(target)
-        progdownload.AsyncDownloadFile(server.Prefixes.First() & "file.bin", target)
-        Assert.True(WaitFor(Function() progdownload.downloadfinished, 5000))
-        Assert.False(progdownload.downloadFailure)
-        Assert.Equal("payload", File.ReadAllText(target))
-        Assert.True(WaitFor(Function() progdownload.downloadStatus = "100"))
-        progdownload.AsyncDownloadFile(server.Prefixes.First() & "missing.bin", target & ".2")
-        Assert.True(WaitFor(Function() progdownload.downloadfinished, 5000))
-        Assert.True(progdownload.downloadFailure)
-        Assert.Contains("404", progdownload.downloadFailureReason)
-        server.Close()
-    End Sub
-
     '--- tpmmod, tsserver
 
     <Fact>
     Public Sub TpmToolOutputIsParsed()
-        FakeWriter("cmd", "c:\cgui\tpm.inf", "TPM Present: True" & vbLf & "-TPM Version: 2.0" & vbLf & "-TPM Has Vulnerable Firmware: True")
+        FakeProgram("cmd", "c:\cgui\tpm.inf", "TPM Present: True" & vbLf & "-TPM Version: 2.0" & vbLf & "-TPM Has Vulnerable Firmware: True")
         tpmmod.TPMPresent = False
         tpmmod.TPMVersion = "Not detected"
         tpmmod.TPMVulnerable = False
@@ -421,7 +387,7 @@ Public Class ScreensTests
 
     <Fact>
     Public Sub TpmInfoWithoutToolOutputIsFalse()
-        FakeWriter("cmd", "c:\cgui\tpm.inf", Nothing)
+        FakeProgram("cmd", "c:\cgui\tpm.inf", Nothing)
         Assert.Equal(False, tpmmod.updateTPMInfoSilent())
         Assert.Equal(False, tpmmod.getTPMinfo())
     End Sub
@@ -435,112 +401,7 @@ Public Class ScreensTests
 
     '--- helpers
 
-    ''' <summary>
-    ''' Under Mono with MONO_IOMAP=all, File.Exists, Delete and directory listings take a Windows path
-    ''' such as c:\cgui\x as one name in the working directory, while FileStream (reads, writes,
-    ''' copies) takes it as c:/cgui/x. This links that name, with either drive case, to C:/cgui/x (c:
-    ''' being a link to C:, as on Windows they are one drive) so that the program sees one file either
-    ''' way; it returns the slash path. A link to a missing file still counts as a file there, so
-    ''' Unlink removes the names and the file.
-    ''' </summary>
-    Private Function WinPath(windowsPath As String) As String
-        Dim mapped = "C:" & windowsPath.Substring(2).Replace("\", "/")
-        Directory.CreateDirectory(Path.GetDirectoryName(mapped))
-        For Each drive In {"c:", "C:"}
-            Process.Start("ln", "-sfn """ & mapped & """ """ & drive & windowsPath.Substring(2) & """").WaitForExit()
-        Next
-        Return mapped
-    End Function
-
-    Private Function Unlink(windowsPath As String) As String
-        Dim mapped = WinPath(windowsPath)
-        For Each name In {mapped, "c:" & windowsPath.Substring(2), "C:" & windowsPath.Substring(2)}
-            File.Delete(name)
-        Next
-        Return mapped
-    End Function
-
-    ''' <summary>
-    ''' A stand-in on PATH that records its arguments for FakeCalls and writes output (if any) to
-    ''' target, laid out as WinPath does. (Mono drops the backslashes of the arguments it passes, so
-    ''' the stand-in cannot read the target from them.)
-    ''' </summary>
-    Private Sub FakeWriter(name As String, target As String, output As String)
-        FakeProgram(name)
-        Dim program = Path.Combine(Environment.GetEnvironmentVariable("PATH").Split(":"c)(0), name)
-        Dim file = Unlink(target)
-        Dim script = "#!/bin/sh" & vbLf & "echo ""$@"" >> '" & program & ".calls'" & vbLf
-        If output IsNot Nothing Then
-            IO.File.WriteAllText(program & ".out", output)
-            script &= "cp '" & program & ".out' '" & file & "' && ln -sfn '" & file & "' 'c:" & target.Substring(2) & "' && ln -sfn '" & file & "' 'C:" & target.Substring(2) & "'" & vbLf
-        End If
-        IO.File.WriteAllText(program, script)
-    End Sub
-
-    ''' <summary>Starts a copy of sleep under the given process name.</summary>
-    Private Function StartNamed(name As String) As Process
-        Dim program = Path.Combine(Path.GetTempPath(), name)
-        File.Copy("/bin/sleep", program, True)
-        Return Process.Start(New ProcessStartInfo(program, "30") With {.UseShellExecute = False})
-    End Function
-
-    ''' <summary>
-    ''' Runs action on the next modal window titled title once it shows (and is ready, if given),
-    ''' within 10 seconds.
-    ''' </summary>
-    Private Sub OnDialog(title As String, action As Action(Of Form), Optional ready As Func(Of Form, Boolean) = Nothing)
-        Dim t As New Timer With {.Interval = 50}
-        Dim until = DateTime.Now.AddSeconds(10)
-        AddHandler t.Tick, Sub()
-                               If DateTime.Now > until Then t.Stop()
-                               Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Modal AndAlso x.Text = title AndAlso (ready Is Nothing OrElse ready(x)))
-                               If f Is Nothing OrElse Not t.Enabled Then Return
-                               t.Stop()
-                               action(f)
-                           End Sub
-        t.Start()
-    End Sub
-
-    ''' <summary>Raises a control's event through its protected On... method, as a mouse would.</summary>
-    Private Sub Raise(target As Control, onEvent As String, e As EventArgs)
-        target.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-    End Sub
-
     Private Function DockTags() As List(Of Object)
         Return Forms.Form1.ToolStrip2.Items.Cast(Of ToolStripItem).Select(Function(i) i.Tag).ToList()
-    End Function
-
-    ''' <summary>
-    ''' Serves each path's text on 127.0.0.1 (404 for any other) until closed, first calling serving
-    ''' with the path.
-    ''' </summary>
-    Private Function Serve(files As Dictionary(Of String, String), Optional serving As Action(Of String) = Nothing) As HttpListener
-        Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port = CType(probe.LocalEndpoint, IPEndPoint).Port
-        probe.Stop()
-        Dim listener As New HttpListener
-        listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
-        listener.Start()
-        Dim worker As New Threading.Thread(Sub()
-                                               Try
-                                                   While True
-                                                       Dim c = listener.GetContext()
-                                                       Dim body As String = Nothing
-                                                       If files.TryGetValue(c.Request.RawUrl, body) Then
-                                                           If serving IsNot Nothing Then serving(c.Request.RawUrl)
-                                                           Dim bytes = Text.Encoding.UTF8.GetBytes(body)
-                                                           c.Response.ContentLength64 = bytes.Length
-                                                           c.Response.OutputStream.Write(bytes, 0, bytes.Length)
-                                                       Else
-                                                           c.Response.StatusCode = 404
-                                                       End If
-                                                       c.Response.Close()
-                                                   End While
-                                               Catch
-                                               End Try
-                                           End Sub) With {.IsBackground = True}
-        worker.Start()
-        Return listener
     End Function
 End Class

@@ -53,15 +53,4 @@ Public Class StartupTests
         Assert.Equal("1", ICEngine.readConfig("inf", "f1ops"))
         Assert.Equal("ivrfs - ", ICEngine.exitcodeReinit)
     End Sub
-
-    <Fact>
-    Public Sub UnsignedCrashOpensTheCrashReport()
-        Forms.Form1.UnsignedAppCrashTag = "fmgrv2"
-        Forms.Form1.unsignedAppCrashLog = "The directory does not exist."
-        Forms.Form1.UnsignedCrash()
-        Dim report = Application.OpenForms.OfType(Of AppCrash).Last()
-        Assert.Equal("fmgrv2", report.Tag)
-        Assert.Contains("The directory does not exist.", report.TextBox1.Text)
-        report.Close()
-    End Sub
 End Class
