@@ -31,7 +31,7 @@ Partial Public Class CoreSettings
     ''' <summary>
     ''' Do-Quietly Process - Used to utilize external command-line tools without them showing.
     ''' </summary>
-    Private dqp As New Process
+    Private WithEvents dqp As New Process
     ''' <summary>
     ''' Do-Quietly Log - Shows output from <seealso cref="dqp"/>.
     ''' </summary>

@@ -45,7 +45,7 @@ Partial Public Class CoreSettings
         If My.Computer.Network.IsAvailable = True Then
             cs("[CoreSettings] [GLV] Local connection established, checking internet connection...")
             updateStatus = "Checking Internet Connection"
-            Dim DNS() As String = {"8.8.8.8", "8.8.4.4", "1.1.1.1"}
+            Dim DNS() As String = My.Settings.UpdateDnsServers.Split(","c)
             Dim canrun As Integer = 0
             For i = 0 To DNS.Length - 1
                 Try
@@ -73,27 +73,27 @@ Partial Public Class CoreSettings
 
 
                         'if the updater is not installed
-                        My.Computer.Network.DownloadFile("https://updates.example/instadl/ai/cgui/cguiaupd32/aarch32/v1.0.0/CGUIAUPDaarch32.exe", "c:\cgui\programs\OnlineUpdates\CGUIAUPD32.exe")
+                        My.Computer.Network.DownloadFile(My.Settings.UpdateBaseAddress + "/instadl/ai/cgui/cguiaupd32/aarch32/v1.0.0/CGUIAUPDaarch32.exe", "c:\cgui\programs\OnlineUpdates\CGUIAUPD32.exe")
 
 
                     End If
 
                     updateStatus = "Downloading Update Files...1 of 4"
-                    My.Computer.Network.DownloadFile("https://updates.example/instadl/ai/cgui/infdev/enterprise.txt", "c:\cgui\lver.txt")
+                    My.Computer.Network.DownloadFile(My.Settings.UpdateBaseAddress + "/instadl/ai/cgui/infdev/enterprise.txt", "c:\cgui\lver.txt")
                     latestversion = My.Computer.FileSystem.ReadAllText("c:\cgui\lver.txt")
                     cs("[CoreSettings] [GLV] Downloading required update files...1 of 4.")
                     updateStatus = "Downloading Update Files...2 of 4 (" + latestversion + ")"
-                    My.Computer.Network.DownloadFile("https://updates.example/instadl/ai/cgui/infdev/" + latestversion + "/latest.txt", "c:\cgui\ltyp.txt")
+                    My.Computer.Network.DownloadFile(My.Settings.UpdateBaseAddress + "/instadl/ai/cgui/infdev/" + latestversion + "/latest.txt", "c:\cgui\ltyp.txt")
                     latestbuildtype = My.Computer.FileSystem.ReadAllText("c:\cgui\ltyp.txt")
                     cs("[CoreSettings] [GLV] Downloading required update files...2 of 4.")
                     updateStatus = "Downloading Update Files...3 of 4"
-                    My.Computer.Network.DownloadFile("https://updates.example/instadl/ai/cgui/infdev/" + latestversion + "/" + latestbuildtype + "/latest.txt", "c:\cgui\lbui.txt")
+                    My.Computer.Network.DownloadFile(My.Settings.UpdateBaseAddress + "/instadl/ai/cgui/infdev/" + latestversion + "/" + latestbuildtype + "/latest.txt", "c:\cgui\lbui.txt")
                     lbui = My.Computer.FileSystem.ReadAllText("c:\cgui\lbui.txt")
                     cs("[CoreSettings] [GLV] Downloading required update files...3 of 4 (" + lbui + ")")
                     cs("[CoreSettings] [GLV] Determined latest build as CoreGUI " + latestversion + " build " + lbui)
                     Dim storageString As String = "CoreGUI " + latestversion + " build " + lbui
                     updateStatus = "Downloading Update Files...4 of 4 (" + storageString + ")"
-                    My.Computer.Network.DownloadFile("https://updates.example/instadl/ai/cgui/infdev/" + latestversion + "/" + latestbuildtype + "/" + lbui + "/coregui.exe", "c:\cgui\potupd.exe")
+                    My.Computer.Network.DownloadFile(My.Settings.UpdateBaseAddress + "/instadl/ai/cgui/infdev/" + latestversion + "/" + latestbuildtype + "/" + lbui + "/coregui.exe", "c:\cgui\potupd.exe")
                     cs("[CoreSettings] [GLV] Downloading required update files...4 of 4.")
                     updateStatus = "Migrating Files..."
                     Dim movef() As String = {"c:\cgui\lver.txt", "c:\cgui\ltyp.txt", "c:\cgui\lbui.txt", "c:\cgui\potupd.exe"}

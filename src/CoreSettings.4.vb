@@ -25,7 +25,6 @@ Partial Public Class CoreSettings
             dqp.StartInfo.RedirectStandardOutput = True
             dqp.StartInfo.CreateNoWindow = True
             ICEngine.log("[CoreSettings] [queryDrivers] Done. Starting now...")
-            AddHandler dqp.OutputDataReceived, AddressOf getDQdata
             ICEngine.log("[CoreSettings] [queryDrivers] DriverQuery Loading...")
             Dim f1autofrm As New F1AutomatedDockApp()
             f1autofrm.Tag = "driverquery"
@@ -75,7 +74,7 @@ Partial Public Class CoreSettings
     ''' Output handler for dqp. Each line is appended to the file instead of touching dqout, because
     ''' this runs off the UI thread.
     ''' </summary>
-    Sub getDQdata(sender As Object, e As DataReceivedEventArgs)
+    Sub getDQdata(sender As Object, e As DataReceivedEventArgs) Handles dqp.OutputDataReceived
         ' In VB, "= Nothing" on a String is true for both null and "". This skips the null that
         ' marks end of stream and also any blank lines.
         If e.Data = Nothing Then
@@ -335,23 +334,14 @@ Partial Public Class CoreSettings
     End Sub
 
     ''' <summary>
-    ''' Settings log line: goes to the system log and, while debugModeOn is set, is also appended
-    ''' to debugModePath.
+    ''' Settings log line: goes to the system log.
     ''' </summary>
     Sub cs(ByVal text As String)
         OngoingThing.Log(text)
-        If debugModeOn = True Then
-            Try
-                My.Computer.FileSystem.CreateDirectory(debugModeDir)
-                My.Computer.FileSystem.WriteAllText(debugModePath, DateTime.Now.ToString & " " & text & Environment.NewLine, True)
-            Catch ex As Exception
-            End Try
-        End If
     End Sub
 
     ''' <summary>
-    ''' Fills PCSpecs with this machine's specifications. They come from WMI; where WMI is not
-    ''' available they come from Environment and My.Computer.Info instead.
+    ''' Fills PCSpecs with this machine's specifications.
     ''' </summary>
     Sub getSpecs()
         Dim specs As New System.Text.StringBuilder
@@ -404,10 +394,8 @@ Partial Public Class CoreSettings
         Catch ex As Exception
             cs("[CoreSettings] Unable to add the dock button: " + ex.Message.ToString)
         End Try
-        ' appopacit stays 0 until an opacity is chosen; the screen then opens fully opaque.
-        Dim opacit As Double = If(Form1.appopacit * 1000 >= TrackBar1.Minimum, Form1.appopacit, 1)
-        Me.Opacity = opacit
-        TrackBar1.Value = opacit * 1000
+        Me.Opacity = Form1.appopacit
+        TrackBar1.Value = Form1.appopacit * 1000
         opacstat.Text = TrackBar1.Value / 10 & "%"
         If TabControl1.SelectedTab Is TabMainMenu Then
             switchSetTab("Main Menu")
@@ -415,11 +403,9 @@ Partial Public Class CoreSettings
             ' Form1 chose the page before Show (Connectivity, Display); the title follows it.
             Button13.Text = TabControl1.SelectedTab.Text
             alas.Text = TabControl1.SelectedTab.Text
+            If TabControl1.SelectedTab Is TabDisplay Then TabDisplay_Enter(TabDisplay, EventArgs.Empty)
         End If
-        If Form1.appname IsNot Nothing Then
-            produinfo.Text = Form1.appname & " v" & Form1.appver
-            branchversion.Text = Form1.apptyp & " (" & Form1.appcodename & ")"
-        End If
+        produinfo.Text = Form1.appname & " v" & Form1.appver
         Label14.Text = My.Computer.Name
         Try
             PCSpecs.Text = My.Computer.FileSystem.ReadAllText("c:\cgui\programs\coresettings\specs.inf")

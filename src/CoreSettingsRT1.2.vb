@@ -66,7 +66,7 @@ Partial Public Class CoreSettings
                 My.Computer.Network.Ping("localhost")
                 icon_network.BackColor = Color.DodgerBlue
                 Try
-                    My.Computer.Network.Ping("www.google.co.uk")
+                    My.Computer.Network.Ping(My.Settings.ConnectivityHost)
                     icon_internet.BackColor = Color.DodgerBlue
                 Catch ex As Exception
                     icon_internet.BackColor = Color.Crimson
@@ -240,7 +240,7 @@ Partial Public Class CoreSettings
 
                 End If
                 Try
-                    Process.Start("c:\cgui\cguiwp32.exe")
+                    Process.Start("c:\cgui\autostart\cguiwp32.exe")
                 Catch ex As Exception
 
                 End Try

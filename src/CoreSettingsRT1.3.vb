@@ -11,8 +11,6 @@ Partial Public Class CoreSettings
             'new function to check policy for sowarn
             CoreSettingsLog("Applications/Startup", "Verifying SOWARN policy now...")
             CoreSettingsLog("Applications/Startup", "Reading policy file...")
-            ' GetFileInfo reads the path as WriteAllText below writes it, also where "\" is no
-            ' separator; a check that missed the written file would repeat this without end.
             If My.Computer.FileSystem.GetFileInfo(policypath_sowarn).Exists Then
                 If ICEngine.CheckPolicy("SOWARN") = True Then
                     CheckBox3.CheckState = CheckState.Checked

@@ -1210,7 +1210,6 @@ Partial Class CoreSettings
         '
         'Button31
         '
-        Me.Button31.Enabled = False
         Me.Button31.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button31.Font = New System.Drawing.Font("Calibri", 8.0!)
         Me.Button31.Image = My.Resources.Resources.netcard

@@ -211,9 +211,11 @@ Partial Public Class Form1
         guestaccount = True
         Log("[F1] Calling BStrap to initiate init process, speed enhancement fix 07/03/2020")
         Log("[F1] bstrap start time: " & Date.Now)
+        bstrap.ShowDialog()
         InitSetup.CheckBox6.CheckState = CheckState.Indeterminate
         InitSetup.postCodeSet("FS")
         Log("[" & TimeOfDay & "] Initialising Registry now via reinit....")
+        reinit.ShowDialog()
         Log("[" & TimeOfDay & "] Initialising Registry now via reinit....done!")
         InitSetup.CheckBox6.CheckState = CheckState.Checked
         Log("Version [" & My.Application.Info.AssemblyName & "] ")
@@ -370,9 +372,9 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' "detect" checks MsMpEng, then WRSA, then mbamservice, and the first running one wins. When
-    ''' none is found, only the dock image changes, and curav and detectedAV keep their earlier
-    ''' values. "showgui" acts only when detectedAV is "wrsa". Any other arg, including Nothing,
-    ''' does nothing.
+    ''' none is found, the dock image changes and curav and detectedAV are cleared. A product is
+    ''' announced only when it was not the one detected before. "showgui" acts only when
+    ''' detectedAV is "wrsa". Any other arg, including Nothing, does nothing.
     ''' </summary>
     Public Sub Avmon(Optional arg As String = Nothing)
         Try
@@ -382,14 +384,14 @@ Partial Public Class Form1
                         avmondock.Image = My.Resources.avmongood
                         avpan.PictureBox1.Image = avmondock.Image
                         avpan.Label1.Text = "AV: Windows Defender"
-                        ICEngine.showNotifcation(My.Resources.about, "AV-Monitor", "Windows Defender detected", True, 5)
+                        If detectedAV <> "defender" Then ICEngine.showNotifcation(My.Resources.about, "AV-Monitor", "Windows Defender detected", True, 5)
                         curav = "defender"
                         detectedAV = "defender"
                     ElseIf DoesProcessExist("WRSA") Then
                         avmondock.Image = My.Resources.avmongood
                         avpan.PictureBox1.Image = avmondock.Image
                         avpan.Label1.Text = "AV: WebRoot SecureAnywhere"
-                        ICEngine.showNotifcation(My.Resources.wrsaico, "AV-Monitor", "WRSA detected", True, 15)
+                        If detectedAV <> "wrsa" Then ICEngine.showNotifcation(My.Resources.wrsaico, "AV-Monitor", "WRSA detected", True, 15)
                         curav = "wrsa"
                         ' This replaces the dock image after it was copied to the panel, so the
                         ' panel keeps avmongood while the dock shows wrsaico.
@@ -398,12 +400,14 @@ Partial Public Class Form1
                     ElseIf DoesProcessExist("mbamservice") Then
                         avmondock.Image = My.Resources.avmongood
                         avpan.PictureBox1.Image = avmondock.Image
-                        ICEngine.showNotifcation(My.Resources.about, "AV-Monitor", "MBAM detected", True, 5)
+                        If detectedAV <> "mbam" Then ICEngine.showNotifcation(My.Resources.about, "AV-Monitor", "MBAM detected", True, 5)
                         avpan.Label1.Text = "AV: Malwarebytes" & Environment.NewLine & "Anti-Malware"
                         curav = "mbam"
                         detectedAV = "mbam"
                     Else
                         avmondock.Image = My.Resources.avmonbad
+                        curav = ""
+                        detectedAV = ""
                     End If
                 Case "detectbyFile"
 

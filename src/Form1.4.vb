@@ -89,8 +89,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub batman_Tick(sender As Object, e As EventArgs) Handles batman.Tick
-        ' The PowerStatus object reads the live status on each property access, so it is taken once.
-        ' Where the platform has none (Mono on Linux throws), the indicator stops.
         If batsync Is Nothing Then
             Try
                 batsync = SystemInformation.PowerStatus

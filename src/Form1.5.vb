@@ -1358,6 +1358,7 @@ Partial Public Class Form1
         Me.ToolStripSeparator6.Size = New System.Drawing.Size(6, 39)
         'curscrnres
         Me.curscrnres.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.curscrnres.DoubleClickEnabled = True
         Me.curscrnres.Image = My.Resources.Resources.deskres32
         Me.curscrnres.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.curscrnres.Name = "curscrnres"

@@ -8,12 +8,21 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Builds the Apps menu while the splash is still up, then runs the start-up. In safe mode
-    ''' safeboot does its own set-up after showing the bar.
+    ''' safeboot does its own set-up after showing the bar. The windows' opacity is the one the
+    ''' settings slider saved, else reinit's default.
     ''' </summary>
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If ICEngine.isSafeMode Then Return
-        ConstructMenu()
-        Startup()
+        appname = My.Application.Info.ProductName
+        appver = My.Application.Info.Version.ToString()
+        If Not ICEngine.isSafeMode Then
+            ConstructMenu()
+            Startup()
+        End If
+        Try
+            appopacit = My.Computer.FileSystem.ReadAllText("c:\cgui\inf\f1ops.dll")
+        Catch ex As Exception
+            appopacit = ICEngine.readConfig("inf", "f1ops")
+        End Try
     End Sub
 
     ''' <summary>Opens the crash report with the tag and log that the failing screen set on Form1.</summary>
@@ -153,10 +162,13 @@ Partial Public Class Form1
         Me.BringToFront()
     End Sub
 
-    ''' <summary>Asks for a program and starts it; an empty answer (or Cancel) starts nothing.</summary>
+    ''' <summary>
+    ''' Asks for a program and starts its first word with the rest as arguments; an empty answer (or
+    ''' Cancel) starts nothing.
+    ''' </summary>
     Private Sub RunProgramToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RunProgramToolStripMenuItem.Click
-        Dim command As String = InputBox("Enter the program to run", "Run Program")
-        If command <> "" Then startProc(command, "")
+        Dim command() As String = InputBox("Enter the program to run", "Run Program").Split(New Char() {" "c}, 2)
+        If command(0) <> "" Then startProc(command(0), If(command.Length > 1, command(1), ""))
     End Sub
 
     ''' <summary>
@@ -286,21 +298,7 @@ Partial Public Class Form1
             Return
         End If
         ForceUpdateProcs()
-        If ICEngine.readConfig("programs\f1", "DoNotScanAV") <> 1 Then
-            Dim av As String = ""
-            If DoesProcessExist("MsMpEng") Then
-                av = "defender"
-            ElseIf DoesProcessExist("WRSA") Then
-                av = "wrsa"
-            ElseIf DoesProcessExist("mbamservice") Then
-                av = "mbam"
-            End If
-            If av <> detectedAV Then
-                Avmon("detect")
-                detectedAV = av
-                curav = av
-            End If
-        End If
+        If ICEngine.readConfig("programs\f1", "DoNotScanAV") <> 1 Then Avmon("detect")
         If ICEngine.readConfig("programs\f1", "DoNotScanScreenconnect") <> 1 Then
             Dim sc As Boolean = DoesProcessExist("ScreenConnect.ClientService") OrElse DoesProcessExist("ScreenConnect.WindowsClient")
             If sc <> ICEngine.isBackstagemode Then

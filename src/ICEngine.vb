@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Security.Cryptography
 Imports Microsoft.Win32
 
 ''' <summary>
@@ -107,8 +106,6 @@ Public Module ICEngine
         End Try
     End Function
 
-    ''' <summary>A policy is on when its file C:\CGUI\Programs\<name>\policy.cgui, which CoreSettings writes, holds TRUE
-    ''' (the policy folders are named in lower case, e.g. sowarn).</summary>
     Public Function CheckPolicy(ByVal name As String) As Boolean
         Try
             Return My.Computer.FileSystem.ReadAllText("C:\CGUI\Programs\" & name.ToLowerInvariant() & "\policy.cgui").Trim() = "TRUE"

@@ -98,6 +98,7 @@ Public Class RolesAndFeatures
                 gfeatures()
             Else
                 errorHandler("Server Manager", "Managing roles and features is only supported on server editions of Windows.")
+                waiter.Close()
                 Me.Close()
             End If
 

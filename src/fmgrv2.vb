@@ -256,7 +256,8 @@ Public Class fmgrv2
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-
+        Me.TextBox1.Text = lastlocation
+        Button3.PerformClick()
     End Sub
 
     ''' <summary>

@@ -110,10 +110,8 @@ Public Class personalisationRT
         End Try
         Try
             ' If the copy fails, Wallpaper keeps the original path and the previews load from it.
-            ' On success wploc points at the copy from then on.
             My.Computer.FileSystem.CopyFile(Wallpaper, "C:\cgui\temp.png")
-            wploc = "C:\cgui\temp.png"
-            Wallpaper = wploc
+            Wallpaper = "C:\cgui\temp.png"
 
         Catch ex As Exception
         End Try

@@ -20,6 +20,6 @@ Public Class sysprotviolation
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         log("[sysprotviolation] C:\cgui is missing, closing CoreGUI.")
-        Application.Exit()
+        End
     End Sub
 End Class

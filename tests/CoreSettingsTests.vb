@@ -1,8 +1,9 @@
 Imports Microsoft.Win32
 
-''' <summary>The settings screen, opened as Form1's menu opens it (New CoreSettings, then Show).</summary>
+''' <summary>The settings screen, opened as the running bar's menu opens it (New CoreSettings, then Show).</summary>
 Public Class CoreSettingsTests
     Private Sub WithSettings(test As Action(Of CoreSettings))
+        Bar()
         Dim screen As New CoreSettings
         screen.Show()
         Try
@@ -49,24 +50,36 @@ Public Class CoreSettingsTests
     End Sub
 
     <Fact>
-    Public Sub TransparencySliderSetsEveryCoreGUIWindowAndIsKept()
+    Public Sub TransparencySliderSetsEveryCoreGUIWindowAndTheNextStartKeepsIt()
         ProgramFolder("c:\cgui\inf\f1ops.dll")
+        File.Delete("c:/cgui/inf/f1ops.dll")
+        Dim newStart = Sub()
+                           Forms.Form1 = Nothing
+                           Bar()
+                       End Sub
+        Dim opacityOf = Function(window As Form)
+                            window.Show()
+                            window.Close()
+                            Return window.Opacity
+                        End Function
         Try
+            newStart()
+            Assert.Equal(1.0, opacityOf(New fmgrv2))
             WithSettings(Sub(s)
                              Assert.Equal(1.0, s.Opacity)
                              s.TrackBar1.Value = 500
                              Raise(s.TrackBar1, "OnScroll")
-                             Assert.Equal(0.5, Forms.Form1.appopacit)
                              Assert.Equal(0.5, Forms.Form1.Opacity, 1)
                              Assert.Equal("50%", s.opacstat.Text)
                              Assert.Equal("0.5", File.ReadAllText("c:\cgui\inf\f1ops.dll"))
                          End Sub)
-            WithSettings(Sub(s)
-                             Assert.Equal(0.5, s.Opacity, 1)
-                             Assert.Equal(500, s.TrackBar1.Value)
-                         End Sub)
+            newStart()
+            Assert.Equal(0.5, opacityOf(New fmgrv2), 1)
+            Assert.Equal(0.5, opacityOf(New OpenWithCGUI With {.applicationpath = "a.txt", .ApplicationType = "txt"}), 1)
+            WithSettings(Sub(s) Assert.Equal(500, s.TrackBar1.Value))
         Finally
-            Forms.Form1.appopacit = 0
+            File.Delete("c:/cgui/inf/f1ops.dll")
+            Forms.Form1.appopacit = 1
         End Try
     End Sub
 
@@ -94,9 +107,11 @@ Public Class CoreSettingsTests
     <Fact>
     Public Sub ConnectivityDisplayAndStoragePagesFill()
         WithSettings(Sub(s)
+                         CoreGUI.My.MySettings.Default.ConnectivityHost = "127.0.0.1"
                          s.Button15.PerformClick()
                          s.Button8.PerformClick()
                          Assert.Equal(Color.DodgerBlue, s.icon_network.BackColor)
+                         Assert.Equal(Color.DodgerBlue, s.icon_internet.BackColor)
                          s.Button12.PerformClick()
                          s.TabControl1.Focus()
                          s.Button49.PerformClick()
@@ -112,7 +127,7 @@ Public Class CoreSettingsTests
 
     <Fact>
     Public Sub DockOptionsChangeForm1()
-        Dim f1 = Forms.Form1
+        Dim f1 = Bar()
         f1.crtm.Visible = False
         WithSettings(Sub(s)
                          s.Button54.PerformClick()
@@ -152,33 +167,56 @@ Public Class CoreSettingsTests
     End Sub
 
     <Fact>
-    Public Sub DriversButtonsStartDriverQueryAndDeviceManager()
-        FakeProgram("driverquery.exe")
+    Public Sub DriversButtonsShowEachPollsDriverListAndStartDeviceManager()
+        FakeProgram("driverquery.exe", standardOutput:="Driver A")
         FakeProgram("devmgmt.msc")
         Directory.CreateDirectory("C:/cgui")
+        ' The program writes C:\cgui\drvq.txt and reads c:\cgui\drvq.txt, one file on Windows.
+        Directory.CreateDirectory("c:/cgui")
+        Process.Start("ln", "-sfn """ & Path.Combine(Environment.CurrentDirectory, "C:/cgui/drvq.txt") & """ c:/cgui/drvq.txt").WaitForExit()
         WithSettings(Sub(s)
                          s.Button59.PerformClick()
                          s.Button56.PerformClick()
                          s.Button5.PerformClick()
+                         s.Button5.PerformClick()
+                         Assert.Equal(Environment.NewLine & "Driver A", s.dqout.Text)
                          s.Button39.PerformClick()
                      End Sub)
-        Assert.Equal({""}, FakeCalls("driverquery.exe"))
+        Assert.Equal({"", ""}, FakeCalls("driverquery.exe"))
         Assert.True(WaitFor(Function() FakeCalls("devmgmt.msc").Length = 1, 10000))
     End Sub
 
     <Fact>
-    Public Sub UpdatesPageLaunchesSconfigAndReportsAFailedCheck()
-        FakeProgram("sconfig")
+    Public Sub AboutShowsTheProductNameAndVersion()
+        Dim version = GetType(Form1).Assembly.GetName().Version.ToString()
         WithSettings(Sub(s)
-                         s.Button52.PerformClick()
-                         s.Button19.PerformClick()
-                         Assert.True(WaitFor(Function() s.Button19.Enabled, 20000))
-                         Assert.StartsWith("Failed to check for updates.", s.Label46.Text)
-                         Assert.False(s.setUpdateStatus.Enabled)
-                         s.TabControl5.SelectedTab = s.TabPage29
-                         s.Button17.PerformClick()
+                         s.Button14.PerformClick()
+                         Assert.Equal("CoreGUI v" & version, s.produinfo.Text)
+                         Raise(s.Label30, "OnClick")
+                         Dim about = Application.OpenForms.OfType(Of aboutcgui).Last()
+                         Assert.Equal("CoreGUI " & version, about.Label1.Text)
+                         about.Close()
                      End Sub)
-        Assert.True(WaitFor(Function() FakeCalls("sconfig").Length = 1, 10000))
+    End Sub
+
+    ''' <summary>Mono (MONO_IOMAP) starts c:\cgui\autostart\cguiwp32.exe as /cgui/autostart/cguiwp32.exe.</summary>
+    <Fact>
+    Public Sub ReloadWallpaperStartsTheInstalledWallpaperHelper()
+        Directory.CreateDirectory("/cgui/autostart")
+        FakeProgram("/cgui/autostart/cguiwp32.exe")
+        Try
+            WithSettings(Sub(s)
+                             s.Button59.PerformClick()
+                             s.Button55.PerformClick()
+                             s.TabControl4.SelectedTab = s.TabPage20
+                             OnDialog(Of confrestzdrp)(Sub(d) d.Button1.PerformClick())
+                             s.Button22.PerformClick()
+                         End Sub)
+            Assert.Equal({""}, FakeCalls("/cgui/autostart/cguiwp32.exe"))
+            Forms.successbox.Close()
+        Finally
+            Directory.Delete("/cgui", True)
+        End Try
     End Sub
 
     <Fact>

@@ -57,14 +57,18 @@ Public Class FileManagerTests
     End Function
 
     <Fact>
-    Public Sub ListsATypedFolderAndGoesIntoFolders()
+    Public Sub ListsATypedFolderGoesIntoFoldersAndBack()
         Dim dir = NewDir("list")
         File.WriteAllText(Path.Combine(dir, "sub", "b.txt"), "b")
         Dim fm = OpenOn(dir)
         Assert.Equal({"sub"}, Names(fm.DataGridView1))
         Assert.Equal({"a.txt"}, Names(fm.DataGridView2))
+        Dim listed = fm.currentlocation
         DoubleClick(fm.DataGridView1, "sub")
         Assert.Contains(Names(fm.DataGridView2), Function(n) n.EndsWith("b.txt"))
+        fm.Button1.PerformClick()
+        Assert.Equal(listed, fm.currentlocation)
+        Assert.Contains(Names(fm.DataGridView2), Function(n) n.EndsWith("a.txt"))
         fm.Close()
     End Sub
 

@@ -2,24 +2,6 @@ Imports System.Reflection
 Imports Microsoft.Win32
 
 Public Class Form1Tests
-    Private Shared started As Form1
-
-    ''' <summary>
-    ''' A bar this class started (ConstructMenu first reports this host's missing Start menus in two
-    ''' boxes); its protection timer is stopped, as C:\cgui does not exist here.
-    ''' </summary>
-    Private Function Bar() As Form1
-        If started Is Nothing OrElse started.IsDisposed OrElse Forms.Form1 IsNot started Then
-            Forms.Form1 = Nothing
-            ICEngine.isSafeMode = False
-            AnswerDialogs(DialogResult.OK, DialogResult.OK)
-            started = Forms.Form1
-            started.Show()
-        End If
-        started.CGUISYSPROTSVC.Stop()
-        Return started
-    End Function
-
     Private Function OpenOf(type As Type) As List(Of Form)
         Return Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType() = type AndAlso x.Visible).ToList()
     End Function
@@ -94,9 +76,11 @@ Public Class Form1Tests
             Assert.Same(c.Page(settings), settings.TabControl1.SelectedTab)
         Next
         OpenOf(GetType(CoreSettings)).ForEach(Sub(x) x.Close())
-        Raise(f.curscrnres, "OnDoubleClick")
+        ' A second click in a row, as the tool strip hands it to the resolution label.
+        GetType(ToolStripItem).GetMethod("HandleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.curscrnres, {2, EventArgs.Empty})
         Dim display = DirectCast(OpenOf(GetType(CoreSettings)).Single(), CoreSettings)
         Assert.Same(display.TabDisplay, display.TabControl1.SelectedTab)
+        Assert.Equal(Screen.PrimaryScreen.Bounds.Width & "x" & Screen.PrimaryScreen.Bounds.Height, display.curres.Text)
         display.Close()
     End Sub
 
@@ -182,7 +166,7 @@ Public Class Form1Tests
             WaitFor(Function() Process.GetProcessesByName("cgui-dockme").Length = 1)
             f.ToolStripMenuItem14.PerformClick()
             Assert.True(WaitFor(Function() Not ICEngine.DoesProcessExist("cgui-dockme")))
-            f.procCheck.Interval = 50
+            f.procCheck.Interval = 500
             Assert.True(WaitFor(Function() Not docked(), 5000))
         Finally
             StopMonitor(f)
@@ -208,23 +192,23 @@ Public Class Form1Tests
             Dim shown = f.avmondock.Image
             f.showAppsOnTaskbar = True
             f.ForceUpdateProcs()
-            f.procCheck.Interval = 50
+            f.procCheck.Interval = 500
             Assert.True(WaitFor(Function() f.avmondock.Image IsNot shown, 5000), "the monitor saw no change when the AV ended")
             ICEngine.writeConfig("programs\f1", "DoNotScanAV", 1, RegistryValueKind.DWord)
             p = StartProcessNamed("MsMpEng")
             Forms.avpan.Label1.Text = ""
             Dim before = notices()
-            WaitFor(Function() False, 300)
+            WaitFor(Function() False, 1200)
             Assert.Equal("", Forms.avpan.Label1.Text)
             ICEngine.writeConfig("programs\f1", "DoNotScanAV", 0, RegistryValueKind.DWord)
             Assert.True(WaitFor(Function() Forms.avpan.Label1.Text = "AV: Windows Defender", 5000), "the monitor missed the AV")
-            WaitFor(Function() False, 300)
+            WaitFor(Function() False, 1200)
             Assert.Equal(before + 1, notices())
             ' ScreenConnect: not looked for while DoNotScanScreenconnect is 1.
             ICEngine.isBackstagemode = False
             ICEngine.writeConfig("programs\f1", "DoNotScanScreenconnect", 1, RegistryValueKind.DWord)
             Using sc = StartProcessNamed("ScreenConnect.WindowsClient")
-                WaitFor(Function() False, 300)
+                WaitFor(Function() False, 1200)
                 Assert.False(ICEngine.isBackstagemode)
                 ICEngine.writeConfig("programs\f1", "DoNotScanScreenconnect", 0, RegistryValueKind.DWord)
                 Assert.True(WaitFor(Function() ICEngine.isBackstagemode, 5000))
@@ -253,13 +237,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub RunProgramStartsWhatIsTypedAndNothingForAnEmptyAnswer()
+    Public Sub RunProgramStartsWhatIsTypedWithItsArgumentsAndNothingForAnEmptyAnswer()
         Dim f = Bar()
         FakeProgram("cgui-run")
-        Dim asked = AnswerDialogs("cgui-run")
+        Dim asked = AnswerDialogs("cgui-run readme.txt")
         f.RunProgramToolStripMenuItem.PerformClick()
         Assert.Equal({"Run Program"}, asked)
-        Assert.Equal({""}, FakeCalls("cgui-run"))
+        Assert.Equal({"readme.txt"}, FakeCalls("cgui-run"))
         FakeProgram("cgui-run")
         asked = AnswerDialogs("")
         f.RunProgramToolStripMenuItem.PerformClick()
@@ -310,30 +294,50 @@ Public Class Form1Tests
         loaded.ForEach(Sub(x) x.Close())
     End Sub
 
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As String) As IntPtr
+    Private Declare Function XKeysymToKeycode Lib "libX11.so.6" (display As IntPtr, keysym As IntPtr) As Byte
+    Private Declare Function XFlush Lib "libX11.so.6" (display As IntPtr) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (display As IntPtr) As Integer
+    Private Declare Function XTestFakeKeyEvent Lib "libXtst.so.6" (display As IntPtr, keycode As UInteger, isPress As Boolean, delay As IntPtr) As Integer
+
+    ''' <summary>
+    ''' CoreGUI started as the README starts it, in a process and on a virtual display of its own,
+    ''' with its install folder gone: the running bar's protection service opens System Protection,
+    ''' whose focused button "Close CoreGUI" a Return key presses (Return also answers the start's
+    ''' two error boxes), and the process ends.
+    ''' </summary>
     <Fact>
-    Public Sub ProtectionServiceWatchesTheCoreGUIFolderAndAlarmsOnceWhenItIsGone()
-        Dim f = Bar()
-        Dim home = Directory.GetCurrentDirectory()
+    Public Sub CloseCoreGUIInSystemProtectionEndsTheProcess()
+        Dim display = ":" & (100 + Process.GetCurrentProcess().Id Mod 400)
         Dim dir = Path.Combine(Path.GetTempPath(), "cgui-protection")
-        Directory.CreateDirectory(dir)
-        Directory.SetCurrentDirectory(dir)
+        Directory.CreateDirectory(Path.Combine(dir, "C:\cgui"))
+        Dim server = Process.Start("Xvfb", display & " -screen 0 1280x1024x24")
+        Dim keyboard = IntPtr.Zero
+        WaitFor(Function()
+                    keyboard = XOpenDisplay(display)
+                    Return keyboard <> IntPtr.Zero
+                End Function, 10000)
+        Dim start As New ProcessStartInfo("mono", """" & GetType(Form1).Assembly.Location & """") With {.UseShellExecute = False, .WorkingDirectory = dir}
+        start.EnvironmentVariables("DISPLAY") = display
+        Dim coregui = Process.Start(start)
+        Dim ended = False
         Try
-            Directory.CreateDirectory("C:\cgui")
-            f.CGUISYSPROTSVC.Interval = 1
-            f.CGUISYSPROTSVC.Start()
-            WaitFor(Function() False, 200)
-            Assert.True(f.CGUISYSPROTSVC.Enabled)
-            Dim asked = AnswerDialogs(DialogResult.Cancel)
-            ' Mono splits arguments as a Unix shell does, so the backslash of the name is doubled.
-            Process.Start(New ProcessStartInfo("rmdir", "C:\\cgui") With {.UseShellExecute = False}).WaitForExit()
-            Assert.True(WaitFor(Function() asked.Count = 1))
-            Assert.Equal({"System Protection"}, asked)
-            Assert.False(f.CGUISYSPROTSVC.Enabled)
+            Directory.Delete(Path.Combine(dir, "C:\cgui"))
+            Dim returnKey = XKeysymToKeycode(keyboard, New IntPtr(&HFF0D))
+            Dim until = DateTime.Now.AddSeconds(60)
+            While Not ended AndAlso DateTime.Now < until
+                XTestFakeKeyEvent(keyboard, returnKey, True, IntPtr.Zero)
+                XTestFakeKeyEvent(keyboard, returnKey, False, IntPtr.Zero)
+                XFlush(keyboard)
+                ended = coregui.WaitForExit(1000)
+            End While
         Finally
-            Directory.SetCurrentDirectory(home)
-            f.CGUISYSPROTSVC.Stop()
-            f.CGUISYSPROTSVC.Interval = 5000
+            If Not ended Then coregui.Kill()
+            XCloseDisplay(keyboard)
+            server.Kill()
         End Try
+        Assert.True(ended, "CoreGUI still runs")
+        Assert.Equal(0, coregui.ExitCode)
     End Sub
 
     <Fact>

@@ -65,6 +65,12 @@ Public Class ScreensTests
         Assert.True(shown)
         Assert.Equal(0.1, form.Opacity, 2)
         Assert.DoesNotContain("Personalisation", DockTags())
+        ' The settings screen opens the same window again.
+        OnDialog(Of personalisationRT)(Sub(f) form.Button60.PerformClick(), Function(f) f.Opacity > 0.84)
+        form.ShowDialog()
+        Assert.Equal("c:\cgui\wp32.png", form.wploc)
+        Assert.Equal(8, form.PictureBox2.Image.Width)
+        Assert.DoesNotContain(Application.OpenForms.OfType(Of AppCrash), Function(c) "Personalisation".Equals(c.Tag))
     End Sub
 
     <Fact>
@@ -102,8 +108,8 @@ Public Class ScreensTests
         form.Show()
         Assert.Equal({"Server Manager"}, refused)
         Assert.True(form.IsDisposed)
+        Assert.Empty(Application.OpenForms.OfType(Of waiter))
         Assert.DoesNotContain("Roles", DockTags())
-        Forms.waiter.Close()
     End Sub
 
     <Fact>
@@ -365,9 +371,65 @@ Public Class ScreensTests
                                         server.Close()
                                         CoreGUI.My.MySettings.Default.AdDepBaseAddress = address
                                     End Sub
-        form.Show()
+        ' Opened as the settings screen's Additional Dependancies page opens it, after its Yes.
+        Bar()
+        Dim settings As New CoreSettings
+        settings.Show()
+        settings.Button51.PerformClick()
+        OnDialog(Of confrestzdrp)(Sub(d) d.Button1.PerformClick())
+        settings.Button31.PerformClick()
+        settings.Close()
         Return form
     End Function
+
+    '--- CoreSettings' Updates page (Check for Updates: getUpdate)
+
+    <Fact>
+    Public Sub UpdatesPageReportsAFailedCheckFindsTheServedUpdateAndLaunchesSconfig()
+        FakeProgram("sconfig")
+        Const build = "/instadl/ai/cgui/infdev/"
+        Dim files As New Dictionary(Of String, String)
+        Dim savedAs As New Dictionary(Of String, String) From {{build & "enterprise.txt", "c:\cgui\lver.txt"},
+            {build & "v9.1/latest.txt", "c:\cgui\ltyp.txt"}, {build & "v9.1/stable/latest.txt", "c:\cgui\lbui.txt"}, {build & "v9.1/stable/2042/coregui.exe", "c:\cgui\potupd.exe"}}
+        ' As each file downloads, its Windows name is linked to where the download lands, so the program's File.Move
+        ' finds it. The leftovers' clean-up runs beside the check, so the first download waits until it is done.
+        Dim server = Serve(files, Sub(url)
+                                      If url.EndsWith("CGUIAUPDaarch32.exe") Then Threading.Thread.Sleep(2000)
+                                      If savedAs.ContainsKey(url) Then WinPath(savedAs(url))
+                                  End Sub)
+        CoreGUI.My.MySettings.Default.UpdateDnsServers = "127.0.0.1"
+        CoreGUI.My.MySettings.Default.UpdateBaseAddress = server.Prefixes.First().TrimEnd("/"c)
+        ProgramFolder("c:\cgui\programs\OnlineUpdates\CGUIAUPD32.exe")
+        ' The MD5 reads the moved build by its folder path, which links back to the name File.Move gave it.
+        Directory.CreateDirectory("c:/cgui/programs/onlineupdates")
+        Process.Start("ln", "-sfn """ & Path.Combine(Environment.CurrentDirectory, "c:\cgui\programs\onlineupdates\cgui.exe") & """ c:/cgui/programs/onlineupdates/cgui.exe").WaitForExit()
+        File.WriteAllText(WinPath("c:\cgui\coregui.exe"), "build in place")
+        Bar()
+        Dim s As New CoreSettings
+        s.Show()
+        Try
+            s.Button52.PerformClick()
+            s.Button19.PerformClick()
+            Assert.True(WaitFor(Function() s.Button19.Enabled, 20000))
+            Assert.StartsWith("Failed to check for updates." & Environment.NewLine & Environment.NewLine & "Unable to get latest CoreGUI version from server.", s.Label46.Text)
+            Assert.False(s.setUpdateStatus.Enabled)
+            files.Add("/instadl/ai/cgui/cguiaupd32/aarch32/v1.0.0/CGUIAUPDaarch32.exe", "updater")
+            files.Add(build & "enterprise.txt", "v9.1")
+            files.Add(build & "v9.1/latest.txt", "stable")
+            files.Add(build & "v9.1/stable/latest.txt", "2042")
+            files.Add(build & "v9.1/stable/2042/coregui.exe", "new build")
+            s.Button19.PerformClick()
+            Assert.True(WaitFor(Function() s.Button19.Enabled, 20000))
+            Assert.Equal("New update available!" & Environment.NewLine & "CoreGUI v9.1 build 2042", s.Label46.Text)
+            Assert.Equal("Install Update", s.Button19.Text)
+            s.TabControl5.SelectedTab = s.TabPage29
+            s.Button17.PerformClick()
+        Finally
+            s.Close()
+            server.Close()
+        End Try
+        Assert.True(WaitFor(Function() FakeCalls("sconfig").Length = 1, 10000))
+    End Sub
 
     '--- tpmmod, tsserver
 

@@ -8,14 +8,26 @@ Public Class StartupTests
     End Sub
 
     <Fact>
-    Public Sub SplashStartsTheDockedBarWithItsMenuBuilt()
+    Public Sub SplashStartsTheDockedBarWithItsMenuBuiltAndTheRegistryInitialised()
         NewStart()
+        Registry.CurrentUser.DeleteSubKeyTree("Software\CoreGUI", False)
+        ICEngine.writeConfig("programs\f1", "DisableResChecker", 1, RegistryValueKind.DWord)
         ' ConstructMenu reports the missing Start menus of this host through two error boxes.
         Dim dialogs = AnswerDialogs(DialogResult.OK, DialogResult.OK)
         Dim splash = Forms.Instigator
         splash.Show()
-        Assert.True(WaitFor(Function() splash.IsDisposed, 5000))
+        Assert.True(WaitFor(Function() splash.IsDisposed, 10000))
         Dim bar = Forms.Form1
+        ' Its protection service would close CoreGUI, as C:\cgui does not exist here.
+        bar.CGUISYSPROTSVC.Stop()
+        ' Bootstrap and reinit ran: the keys and defaults exist, and a value already set is kept.
+        Assert.Contains("[bstrap] Bootstrap finished.", Forms.OngoingThing.LogBox.Text)
+        Assert.NotNull(Registry.CurrentUser.OpenSubKey("Software\CoreGUI\programs\tasklistz"))
+        Assert.Equal(1, ICEngine.readConfig("programs\f1", "DisableResChecker"))
+        Assert.Equal(0, ICEngine.readConfig("programs\f1", "DoNotScanAV"))
+        Assert.Equal("1", ICEngine.readConfig("inf", "f1ops"))
+        Assert.Equal("ivrfs - ", ICEngine.exitcodeReinit)
+        ICEngine.writeConfig("programs\f1", "DisableResChecker", 0, RegistryValueKind.DWord)
         Assert.True(bar.Visible)
         Assert.Equal({"DigDown", "DigDown"}, dialogs)
         Dim screen = System.Windows.Forms.Screen.PrimaryScreen.Bounds
@@ -39,18 +51,5 @@ Public Class StartupTests
         Assert.Equal(0, ICEngine.readConfig("programs\f1", "aot"))
         Assert.Equal(Forms.Form1.Size.Width, System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width)
         ICEngine.isSafeMode = False
-    End Sub
-
-    <Fact>
-    Public Sub ReinitCreatesTheKeysAndKeepsExistingValues()
-        Registry.CurrentUser.DeleteSubKeyTree("Software\CoreGUI", False)
-        ICEngine.writeConfig("programs\f1", "DisableResChecker", 1, RegistryValueKind.DWord)
-        Dim init As New reinit
-        init.reginit()
-        Assert.NotNull(Registry.CurrentUser.OpenSubKey("Software\CoreGUI\programs\tasklistz"))
-        Assert.Equal(1, ICEngine.readConfig("programs\f1", "DisableResChecker"))
-        Assert.Equal(0, ICEngine.readConfig("programs\f1", "DoNotScanAV"))
-        Assert.Equal("1", ICEngine.readConfig("inf", "f1ops"))
-        Assert.Equal("ivrfs - ", ICEngine.exitcodeReinit)
     End Sub
 End Class

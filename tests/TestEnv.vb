@@ -13,6 +13,25 @@ Friend Module TestEnv
         End Get
     End Property
 
+    Private started As CoreGUI.Form1
+
+    ''' <summary>
+    ''' The running dock bar, started as the splash starts it when the tests have none (ConstructMenu
+    ''' first reports this host's missing Start menus in two boxes); its protection timer is
+    ''' stopped, as C:\cgui does not exist here.
+    ''' </summary>
+    Public Function Bar() As CoreGUI.Form1
+        If started Is Nothing OrElse started.IsDisposed OrElse Forms.Form1 IsNot started Then
+            Forms.Form1 = Nothing
+            ICEngine.isSafeMode = False
+            AnswerDialogs(DialogResult.OK, DialogResult.OK)
+            started = Forms.Form1
+            started.Show()
+        End If
+        started.CGUISYSPROTSVC.Stop()
+        Return started
+    End Function
+
     '--- dialogs
 
     ''' <summary>The titles of the dialogs AnswerDialogs answered, and the text of each.</summary>
@@ -112,8 +131,9 @@ Friend Module TestEnv
     ''' call's arguments, one line a call, which FakeCalls reads back. Given a Windows file, the
     ''' stand-in also writes fileText (if any) there, laid out as WinPath does; Mono drops the
     ''' backslashes of the arguments it passes, so the stand-in cannot read the file from them.
+    ''' It prints standardOutput, if any.
     ''' </summary>
-    Public Sub FakeProgram(name As String, Optional windowsFile As String = Nothing, Optional fileText As String = Nothing)
+    Public Sub FakeProgram(name As String, Optional windowsFile As String = Nothing, Optional fileText As String = Nothing, Optional standardOutput As String = Nothing)
         Dim program = name
         If Not Path.IsPathRooted(name) Then
             If fakeBin Is Nothing Then
@@ -131,6 +151,7 @@ Friend Module TestEnv
                 script &= "cp '" & program & ".out' '" & file & "' && ln -sfn '" & file & "' 'c:" & windowsFile.Substring(2) & "' && ln -sfn '" & file & "' 'C:" & windowsFile.Substring(2) & "'" & vbLf
             End If
         End If
+        If standardOutput IsNot Nothing Then script &= "echo '" & standardOutput & "'" & vbLf
         IO.File.WriteAllText(program, script)
         Process.Start("chmod", "+x """ & program & """").WaitForExit()
         IO.File.Delete(program & ".calls")

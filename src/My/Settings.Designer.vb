@@ -56,6 +56,45 @@ Namespace My
                 Me("AdDepBaseAddress") = value
             End Set
         End Property
+        
+        '''<summary>Host CoreSettings' Check Connectivity pings to test the internet connection.</summary>
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("www.google.co.uk")>  _
+        Public Property ConnectivityHost() As String
+            Get
+                Return CType(Me("ConnectivityHost"),String)
+            End Get
+            Set
+                Me("ConnectivityHost") = value
+            End Set
+        End Property
+        
+        '''<summary>DNS servers, comma-separated, that the update check pings before it downloads.</summary>
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("8.8.8.8,8.8.4.4,1.1.1.1")>  _
+        Public Property UpdateDnsServers() As String
+            Get
+                Return CType(Me("UpdateDnsServers"),String)
+            End Get
+            Set
+                Me("UpdateDnsServers") = value
+            End Set
+        End Property
+        
+        '''<summary>Address the update check downloads the latest version information and build from.</summary>
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example")>  _
+        Public Property UpdateBaseAddress() As String
+            Get
+                Return CType(Me("UpdateBaseAddress"),String)
+            End Get
+            Set
+                Me("UpdateBaseAddress") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
