@@ -61,8 +61,7 @@ Public Module ICEngine
 
     Public Function MoveFile(ByVal source As String, ByVal target As String, Optional ByVal overwrite As Boolean = False) As Boolean
         Try
-            If overwrite AndAlso File.Exists(target) Then File.Delete(target)
-            File.Move(source, target)
+            My.Computer.FileSystem.MoveFile(source, target, overwrite)
             Return True
         Catch ex As Exception
             log("[ICEngine] Unable to move " & source & " to " & target & ": " & ex.Message)

@@ -51,11 +51,6 @@ Public Class Form1Tests
             Assert.True(WaitFor(Function() OpenOf(c.Screen).Any()), c.Item.Text & " opened no " & c.Screen.Name)
             OpenOf(c.Screen).ForEach(Sub(x) x.Close())
         Next
-        ' Roles and Features opens and, this host being no server, says so and closes.
-        Dim refused = AnswerDialogs(DialogResult.OK)
-        f.ToolStripMenuItem23.PerformClick()
-        Assert.True(WaitFor(Function() refused.Count = 1))
-        Assert.Equal({"Server Manager"}, refused)
         ' F1-Taskbar brings the bar itself back.
         f.Hide()
         f.F1ToolStripMenuItem.PerformClick()

@@ -102,10 +102,11 @@ Public Class ScreensTests
     <Fact>
     Public Sub RolesAndFeaturesRefusesANonServerSystemWithoutTheBypass()
         ICEngine.devBypassState = False
+        Dim dockBar = Bar()
         Dim refused = AnswerDialogs(DialogResult.OK)
         Forms.RolesAndFeatures = Nothing
         Dim form = Forms.RolesAndFeatures
-        form.Show()
+        dockBar.ToolStripMenuItem23.PerformClick()
         Assert.Equal({"Server Manager"}, refused)
         Assert.True(form.IsDisposed)
         Assert.Empty(Application.OpenForms.OfType(Of waiter))
@@ -389,20 +390,13 @@ Public Class ScreensTests
         FakeProgram("sconfig")
         Const build = "/instadl/ai/cgui/infdev/"
         Dim files As New Dictionary(Of String, String)
-        Dim savedAs As New Dictionary(Of String, String) From {{build & "enterprise.txt", "c:\cgui\lver.txt"},
-            {build & "v9.1/latest.txt", "c:\cgui\ltyp.txt"}, {build & "v9.1/stable/latest.txt", "c:\cgui\lbui.txt"}, {build & "v9.1/stable/2042/coregui.exe", "c:\cgui\potupd.exe"}}
-        ' As each file downloads, its Windows name is linked to where the download lands, so the program's File.Move
-        ' finds it. The leftovers' clean-up runs beside the check, so the first download waits until it is done.
+        ' The leftovers' clean-up runs beside the check, so the first download waits until it is done.
         Dim server = Serve(files, Sub(url)
                                       If url.EndsWith("CGUIAUPDaarch32.exe") Then Threading.Thread.Sleep(2000)
-                                      If savedAs.ContainsKey(url) Then WinPath(savedAs(url))
                                   End Sub)
         CoreGUI.My.MySettings.Default.UpdateDnsServers = "127.0.0.1"
         CoreGUI.My.MySettings.Default.UpdateBaseAddress = server.Prefixes.First().TrimEnd("/"c)
         ProgramFolder("c:\cgui\programs\OnlineUpdates\CGUIAUPD32.exe")
-        ' The MD5 reads the moved build by its folder path, which links back to the name File.Move gave it.
-        Directory.CreateDirectory("c:/cgui/programs/onlineupdates")
-        Process.Start("ln", "-sfn """ & Path.Combine(Environment.CurrentDirectory, "c:\cgui\programs\onlineupdates\cgui.exe") & """ c:/cgui/programs/onlineupdates/cgui.exe").WaitForExit()
         File.WriteAllText(WinPath("c:\cgui\coregui.exe"), "build in place")
         Bar()
         Dim s As New CoreSettings
