@@ -49,7 +49,7 @@ Partial Public Class CoreSettings
             Dim canrun As Integer = 0
             For i = 0 To DNS.Length - 1
                 Try
-                    My.Computer.Network.Ping(DNS(i))
+                    If Not My.Computer.Network.Ping(DNS(i)) Then Throw New TimeoutException()
                     canrun = 1
                     cs("[CoreSettings] [GLV] Successful ping for internet connection test: " + DNS(i).ToString)
                 Catch ex As Exception

@@ -66,7 +66,7 @@ Partial Public Class CoreSettings
                 My.Computer.Network.Ping("localhost")
                 icon_network.BackColor = Color.DodgerBlue
                 Try
-                    My.Computer.Network.Ping(My.Settings.ConnectivityHost)
+                    If Not My.Computer.Network.Ping(My.Settings.ConnectivityHost) Then Throw New TimeoutException()
                     icon_internet.BackColor = Color.DodgerBlue
                 Catch ex As Exception
                     icon_internet.BackColor = Color.Crimson
@@ -142,9 +142,9 @@ Partial Public Class CoreSettings
         Try
             If My.Computer.FileSystem.DirectoryExists(confilex) Then
                 Try
-                    My.Computer.Network.DownloadFile("http://www.downloads.example/instadl/ai/cgui/cguiwp32/v1.0.2/cguiwp32.exe", "c:\cgui\autostart\cguiwp32.exe")
+                    My.Computer.Network.DownloadFile("https://www.downloads.example/instadl/ai/cgui/cguiwp32/v1.0.2/cguiwp32.exe", "c:\cgui\autostart\cguiwp32.exe")
                     My.Computer.Network.DownloadFile("http://www.downloads.example/instadl/ai/cgui/cguiwp32/def/wp32.png", "c:\cgui\wp32.png")
-                    My.Computer.Network.DownloadFile("http://www.downloads.example/instadl/ai/cgui/cguiupd/CGUIUPD.exe", "c:\cgui\CGUIUPD.exe")
+                    My.Computer.Network.DownloadFile("https://www.downloads.example/instadl/ai/cgui/cguiupd/CGUIUPD.exe", "c:\cgui\CGUIUPD.exe")
 
                     If My.Computer.FileSystem.FileExists("c:\cgui\wp32.png") Then
 
@@ -154,7 +154,7 @@ Partial Public Class CoreSettings
 
                     MsgBox("Additional Dependancies successfully installed")
                 Catch ex As Exception
-
+                    MsgBox("Failure to install Additional Dependancies: " & ex.Message.ToString)
                 End Try
             Else
                 Try
@@ -553,7 +553,7 @@ Partial Public Class CoreSettings
                 ordinal = ordinal + 1
                 OngoingThing.Log(currentdiskcountvar & "Getting disk information for disk " & ordinal & "(" & ordinal - 1 & ")...")
                 currentDiskNumberDisc = ordinal & " (" & ordinal - 1 & ")"
-                If drive.VolumeLabel = Nothing Then
+                If Not drive.IsReady OrElse drive.VolumeLabel = Nothing Then
                     dtlabel = "Not Set"
                 Else
                     dtlabel = drive.VolumeLabel.ToString
@@ -573,7 +573,8 @@ Partial Public Class CoreSettings
                     msfreez = msfreez / 1024
                     mstotalz = mstotalz / 1024
                 Catch ex As Exception
-
+                    msfreez = 0
+                    mstotalz = 0
                     OngoingThing.Log(currentdiskcountvar & "Error caught. " & ex.Message.ToString & "! Please report this to the developers.")
 
                 End Try

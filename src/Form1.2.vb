@@ -421,9 +421,9 @@ Partial Public Class Form1
                     'try the nested
                     For Each folderN As String In My.Computer.FileSystem.GetDirectories(folder)
                         Dim tempfN = folderN.Replace(startmenuhasdir, Nothing)
-                        ' The parent folder name is removed first, then every backslash. For
-                        ' example, "Tools\Sub" becomes "Sub".
-                        tempfN = tempfN.Replace(digdowntemp.Text.ToString, Nothing)
+                        ' "Parent\" is removed first, then every backslash. For example,
+                        ' "Tools\Sub" becomes "Sub".
+                        tempfN = tempfN.Replace(digdowntemp.Text.ToString & "\", Nothing)
                         tempfN = tempfN.Replace("\", Nothing)
 
                         'this will break anytime a mainmenu > submenu > submenu2next_one

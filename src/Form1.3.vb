@@ -39,6 +39,7 @@ Partial Public Class Form1
                 Dim curIc = Icon.ExtractAssociatedIcon("c:\windows\explorer.exe")
                 Try
                     Dim coolBMP As Image = curIc.ToBitmap
+                    curIc.Dispose()
                     OPENAPPITemm.Image = coolBMP
                     OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Bst2Alas completed successfully.")
                 Catch ex As Exception
@@ -78,6 +79,7 @@ Partial Public Class Form1
                 Dim curIc = Icon.ExtractAssociatedIcon(applocation)
                 Try
                     Dim coolBMP As Image = curIc.ToBitmap
+                    curIc.Dispose()
                     OPENAPPITemm.Image = coolBMP
                     OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Bst2Alas completed successfully.")
                 Catch ex As Exception
@@ -143,6 +145,7 @@ Partial Public Class Form1
             Dim curIc = Icon.ExtractAssociatedIcon(path)
             Try
                 Dim coolBMP As Image = curIc.ToBitmap
+                curIc.Dispose()
                 tt.Image = coolBMP
                 OngoingThing.Log("[F1AutomatedDockApp] [" & path & "] Bst2Alas completed successfully.")
             Catch ex As Exception
@@ -253,10 +256,13 @@ Partial Public Class Form1
             Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem")
             ' When several instances are returned, model holds the last one. The default "Nothing"
             ' matches none of the checks below.
-            For Each managementBaseObject As ManagementBaseObject In searcher.Get()
+            Dim results = searcher.Get()
+            For Each managementBaseObject As ManagementBaseObject In results
                 model = managementBaseObject("model").ToString()
                 Log("[F1] Gathering information...")
             Next
+            results.Dispose()
+            searcher.Dispose()
             vmModel = model
             InitSetup.postCodeSet("VM")
             If model.Contains("Virtual Machine") Then

@@ -100,8 +100,7 @@ Partial Public Class Form1
         End If
         ' BatteryLifePercent is a fraction from 0 to 1, so 0.87 becomes 87 here.
         batstat = (batsync.BatteryLifePercent * 100)
-        ' 100 is full, below 20 red, 20 to 39 orange, 40 to 59 half, 60 to 98 the 70 icon. 99
-        ' matches no branch and keeps the previous tick's icon.
+        ' 100 is full, below 20 red, 20 to 39 orange, 40 to 59 half, 60 to 99 the 70 icon.
         If batstat = 100 Then
             batmon.Image = My.Resources.batfull
         ElseIf batstat < 20 Then
@@ -110,7 +109,7 @@ Partial Public Class Form1
             batmon.Image = My.Resources.batorange
         ElseIf batstat < 60 Then
             batmon.Image = My.Resources.bathalf
-        ElseIf batstat < 99 Then
+        ElseIf batstat < 100 Then
             batmon.Image = My.Resources.bat70
         End If
 
@@ -456,12 +455,14 @@ Partial Public Class Form1
         Dim foo As New Form
         With foo
             .FormBorderStyle = Windows.Forms.FormBorderStyle.None
+            .StartPosition = FormStartPosition.Manual
             .Location = New Point(0, 0)
             .BackColor = Color.Black
             ' Covers the whole screen from the top-left corner with a borderless black window.
             .Size = New Point(GetScreenWidth(), GetScreenHeight())
         End With
         foo.Show()
+        foo.Refresh()
         ' The cover stays for one second. The sleep runs on the UI thread, so the dock takes no
         ' input meanwhile.
         System.Threading.Thread.Sleep(1000)

@@ -19,7 +19,7 @@ Public Class InstAdDep_S1
         End If
     End Sub
 
-    Public Sub iAD()
+    Public Async Sub iAD()
         curstat.AppendText(Environment.NewLine & "Welcome to iAD...")
         curstat.AppendText(Environment.NewLine & "Defining...")
         Dim diradDepCGUI As String = "c:\cgui\autostart"
@@ -34,27 +34,27 @@ Public Class InstAdDep_S1
                     If My.Computer.FileSystem.FileExists("c:\cgui\autostart\cguiwp32.exe") Then
                         curstat.AppendText(Environment.NewLine & "Downloading files...0 of 3...File already exists!")
                     Else
-                        My.Computer.Network.DownloadFile(My.Settings.AdDepBaseAddress & "/instadl/ai/cgui/cguiwp32/v1.0.5%20dev/cguiwp32.exe", "c:\cgui\autostart\cguiwp32.exe")
+                        Await Task.Run(Sub() My.Computer.Network.DownloadFile(My.Settings.AdDepBaseAddress & "/instadl/ai/cgui/cguiwp32/v1.0.5%20dev/cguiwp32.exe", "c:\cgui\autostart\cguiwp32.exe"))
                     End If
                     curstat.AppendText(Environment.NewLine & "Downloading files...1 of 3")
                     If My.Computer.FileSystem.FileExists("c:\cgui\wp32.png") Then
                         curstat.AppendText(Environment.NewLine & "Downloading files...1 of 3...File already exists!")
                     Else
                         ' wp32.png comes over plain http from the same address.
-                        My.Computer.Network.DownloadFile(My.Settings.AdDepBaseAddress.Replace("https://", "http://") & "/instadl/ai/cgui/cguiwp32/def/wp32.png", "c:\cgui\wp32.png")
+                        Await Task.Run(Sub() My.Computer.Network.DownloadFile(My.Settings.AdDepBaseAddress.Replace("https://", "http://") & "/instadl/ai/cgui/cguiwp32/def/wp32.png", "c:\cgui\wp32.png"))
                     End If
                     curstat.AppendText(Environment.NewLine & "Downloading files...2 of 3")
                     If My.Computer.FileSystem.FileExists("c:\cgui\CGUIUPD.exe") Then
                         curstat.AppendText(Environment.NewLine & "Downloading files...2 of 3...File already exists!")
                     Else
-                        My.Computer.Network.DownloadFile(My.Settings.AdDepBaseAddress & "/instadl/ai/cgui/cguiupd/infdev/v1.0.3/1620/CGUIUPD.exe", "c:\cgui\CGUIUPD.exe")
+                        Await Task.Run(Sub() My.Computer.Network.DownloadFile(My.Settings.AdDepBaseAddress & "/instadl/ai/cgui/cguiupd/infdev/v1.0.3/1620/CGUIUPD.exe", "c:\cgui\CGUIUPD.exe"))
                     End If
                     curstat.AppendText(Environment.NewLine & "Downloading files...3 of 3")
                     curstat.AppendText(Environment.NewLine & "Downloading CGUIMD v0.0.1 b1844")
                     If My.Computer.FileSystem.FileExists("c:\cgui\CGUIMD.exe") Then
                         curstat.AppendText(Environment.NewLine & "Downloading files...3 of 3...File already exists!")
                     Else
-                        My.Computer.Network.DownloadFile(My.Settings.AdDepBaseAddress & "/instadl/ai/cgui/cguimd/v0.0.1/1844/CGUIMD.exe", "c:\cgui\CGUIMD.exe")
+                        Await Task.Run(Sub() My.Computer.Network.DownloadFile(My.Settings.AdDepBaseAddress & "/instadl/ai/cgui/cguimd/v0.0.1/1844/CGUIMD.exe", "c:\cgui\CGUIMD.exe"))
                     End If
                     If My.Computer.FileSystem.FileExists("c:\cgui\wp32.png") Then
                         curstat.AppendText(Environment.NewLine & "Downloading files...complete!")

@@ -59,11 +59,11 @@ Public Class OpenWithCGUI
                 ' The first line holds comma-separated display names and the second holds the
                 ' matching program paths in the same order.
                 Dim ActionLines() As String = AllText.Split({vbCrLf, vbLf}, StringSplitOptions.None)
-                Dim cmptargets() As String = ActionLines(0).Split(",")
-                Dim cmpdirs() As String = ActionLines(1).Split(",")
                 Try
-                    ' If the second line has fewer entries than the first, reading cmpdirs(i)
-                    ' throws, and the Catch below stops the loop, so later names are not added.
+                    Dim cmptargets() As String = ActionLines(0).Split(",")
+                    Dim cmpdirs() As String = ActionLines(1).Split(",")
+                    ' If the second line is missing, or has fewer entries than the first, reading
+                    ' it throws, and the Catch below stops the loop, so later names are not added.
                     For i = 0 To cmptargets.Length - 1
                         log("[OwCGUI] Reading array for " + cmptargets(i).ToString + " ---> located at ---> " + cmpdirs(i))
 
@@ -196,6 +196,8 @@ Public Class OpenWithCGUI
         If applicationpath = Nothing Then
             Exit Sub
         End If
+        ' Quoted, so that a path with spaces reaches the program as one argument.
+        Dim quotedpath As String = """" & applicationpath & """"
         ' Matching is on the displayed text, so a user entry with one of these names runs the
         ' built-in branch instead of its own path.
         Select Case Me.DataGridView1.CurrentCell.Value.ToString
@@ -203,35 +205,35 @@ Public Class OpenWithCGUI
                 defaultproclaunch()
                 Me.Close()
             Case "Notepad"
-                startproc("notepad", applicationpath)
+                startproc("notepad", quotedpath)
                 Me.Close()
             Case "Windows Command Prompt"
-                startproc("cmd", applicationpath)
+                startproc("cmd", "/k " & quotedpath)
                 Me.Close()
             Case "CoreGUI Application Launcher"
-                startproc(basedir & "CoreGUI-MAL.exe", applicationpath)
+                startproc(basedir & "CoreGUI-MAL.exe", quotedpath)
                 Me.Close()
             Case "CoreGUI MD5-Gen"
-                startproc(basedir & "cguimd.exe", applicationpath)
+                startproc(basedir & "cguimd.exe", quotedpath)
                 Me.Close()
             Case "Modularity"
                 Modularity.loadwDLL(applicationpath, System.IO.Path.GetFileNameWithoutExtension(applicationpath))
                 Me.Close()
             Case "CoreGUI Photos App"
-                startproc(basedir & "cpa.exe", applicationpath)
+                startproc(basedir & "cpa.exe", quotedpath)
                 Me.Close()
             Case "CoreGUI Text Viewer"
                 Dim f = New parsetext()
                 f.init(applicationpath)
                 Me.Close()
             Case "7-Zip File Manager"
-                startproc("C:\Program Files\7-Zip\7zFM.exe", applicationpath)
+                startproc("C:\Program Files\7-Zip\7zFM.exe", quotedpath)
                 Me.Close()
             Case Else
                 log("Trying to launch with a user-added program...")
                 Try
-                    ' The paths come from ext.conf again rather than from row.Tag. Any read or
-                    ' parse failure is swallowed, and the form still closes.
+                    ' The paths come from ext.conf again rather than from row.Tag. A read or parse
+                    ' failure is reported, and the form still closes.
                     Dim AllText As String = My.Computer.FileSystem.ReadAllText("c:\cgui\programs\openwithcgui\ext\" + ApplicationType + "\ext.conf")
                     log("[OwCGUI] Config loaded into memory, working on it...")
 
@@ -242,7 +244,7 @@ Public Class OpenWithCGUI
                         ' Only the first entry with a matching name is started.
                         If DataGridView1.CurrentCell.Value = cmptargets(i) Then
                             Try
-                                Process.Start(cmpdirs(i), applicationpath)
+                                Process.Start(cmpdirs(i), quotedpath)
                                 ' This check runs after the start attempt and only writes to the
                                 ' log.
                                 If My.Computer.FileSystem.FileExists(cmpdirs(i)) Then log("exists") Else log(cmpdirs(i) + "does not exist")
@@ -254,7 +256,7 @@ Public Class OpenWithCGUI
                         End If
                     Next
                 Catch ex As Exception
-
+                    callowcg_error("OWCG-->UA", ex.Message.ToString)
                 End Try
                 Me.Close()
         End Select

@@ -63,6 +63,7 @@ Public Class RolesAndFeatures
             ' This blocks the UI thread until PowerShell exits; the file is read only after this
             ' so it is complete.
             featurrl.WaitForExit()
+            featurrl.Dispose()
             log("Get winfeatures...exited.")
             waiter.Label3.Visible = False
             waiter.Close()
@@ -75,6 +76,7 @@ Public Class RolesAndFeatures
                 Me.Close()
             End If
         Catch s As Exception
+            waiter.Close()
             errorHandler("loader", s.Message.ToString)
         End Try
     End Sub

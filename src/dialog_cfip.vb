@@ -23,11 +23,13 @@ Public Class dialog_cfip
         Label2.Text = "Source: " & sourcelocation.ToString
         Label3.Text = "Destination: " & destinationpath
 
-        ' On this path neither the copy nor Timer1 starts.
+        ' On this path neither the copy nor Timer1 starts: the error is shown and the dialog closes.
         If CheckForFile(destinationpath) Then
             Dim successbox = New successbox
             successbox.Label1.Text = "Error"
             successbox.Label2.Text = "The file already exists."
+            successbox.Show()
+            Me.Close()
             Exit Sub
         End If
 
@@ -94,11 +96,11 @@ Public Class dialog_cfip
         'Check for weirdness like the source and destination being the same
         If sourcelocation = destinationpath & filename Then
             log("[dialog-cfip] [dcf] Error, the source IS the destination, notifying user.")
-            Dim dialog_yn As New diag_cfyn
+            Dim dialog_yn As diag_cfyn = Me.Invoke(Function() New diag_cfyn)
             dialog_yn.questiontext = "File Copy cannot continue because the source and destination are the same place."
             dialog_yn.Button1.Text = "OK" 'text and function remapping
             dialog_yn.Button2.Hide()
-            dialog_yn.ShowDialog()
+            Me.Invoke(Sub() dialog_yn.ShowDialog(Me))
             ' "Finished" rather than "error", so only this notice is shown.
             currentstate = "Finished"
             log("[dialog-cfip] [dcf] set cs state to finished.")
@@ -112,10 +114,10 @@ Public Class dialog_cfip
             If CheckForFile(destinationpath & filename) Then
 
                 log("[dialog-cfip] [dcf] the destination already has a file with the same name. what do you want to do?")
-                Dim dialog_y As New diag_cfyn
+                Dim dialog_y As diag_cfyn = Me.Invoke(Function() New diag_cfyn)
                 dialog_y.questiontext = "A file already exists in the place you're trying to copy to. Do you want to overwrite it?"
                 log("[dialog-cfip] [dcf] requesting...")
-                dialog_y.ShowDialog()
+                Me.Invoke(Sub() dialog_y.ShowDialog(Me))
                 log("[dialog-cfip] [dcf] request completed.")
                 If dialog_y.response = True Then
 

@@ -3,7 +3,7 @@ Imports System.ComponentModel
 
 Public Class fmgrv2
     ''' <summary>
-    ''' Within this form it is only added to once per drive found and written to debug output.
+    ''' Counted again on each reload, once per drive found, and written to debug output.
     ''' </summary>
     Public avdisks As String = 0
 
@@ -138,6 +138,7 @@ Public Class fmgrv2
         Dim drivers As String = "a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z"
         Dim dril() As String = drivers.Split(",")
         Me.playground.AppendText(System.Environment.NewLine & "Identifying drives...")
+        avdisks = 0
         For Each driv In dril
             Try
                 Debug.Write("Checking & " & driv)
@@ -163,8 +164,8 @@ Public Class fmgrv2
         Debug.WriteLine(avdisks & " disks detected.")
         Try
             Debug.WriteLine("[fmrg] [SuperReload] Searching...")
-            ' A failure to enumerate folders is swallowed silently. For files, only timeout and
-            ' access errors are reported.
+            ' A failure to enumerate folders is swallowed silently. A failure to enumerate files is
+            ' reported.
             For Each foundDir As String In My.Computer.FileSystem.GetDirectories(currentlocation, FileIO.SearchOption.SearchTopLevelOnly)
                 Try
                     Dim foundDirt As String = foundDir
@@ -203,8 +204,9 @@ Public Class fmgrv2
             Form1.unsignedAppCrashLog = errorSTRs.noaccess
             Form1.UnsignedCrash()
         Catch exxx As Exception
-
-
+            Form1.UnsignedAppCrashTag = "ssreload"
+            Form1.unsignedAppCrashLog = exxx.Message.ToString
+            Form1.UnsignedCrash()
         End Try
         Me.playground.AppendText(System.Environment.NewLine & "Sort DGV's...")
         Me.driview.Sort(driview.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
@@ -339,9 +341,8 @@ Public Class fmgrv2
                     Catch ex As Exception
                         Dim d2 As New OpenWithCGUI
                         d2.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString
-                        ' Takes the last three characters of the name as the type. For example,
-                        ' "notes.txt" gives "txt", but "a.js" gives ".js".
-                        d2.ApplicationType = DataGridView2.CurrentCell.Value.ToString.Substring(DataGridView2.CurrentCell.Value.ToString.Length - 3)
+                        ' The extension without its dot is the type. For example, "notes.txt" gives "txt".
+                        d2.ApplicationType = System.IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).Replace(".", Nothing)
 
                         d2.ShowDialog()
                     End Try
@@ -555,7 +556,9 @@ Public Class fmgrv2
             ICEngine.log("[fmgrv2] applicationtype set to " + ext.ToString)
             a.Show()
         Catch ex As Exception
-
+            Form1.unsignedAppCrashLog = ex.Message.ToString
+            Form1.UnsignedAppCrashTag = "fmgrv2"
+            Form1.UnsignedCrash()
         End Try
 
     End Sub
@@ -588,7 +591,7 @@ Public Class fmgrv2
             Try
                 ' RenameFile takes only the new name, not a path, so the file stays in the same
                 ' folder.
-                My.Computer.FileSystem.RenameFile(TextBox1.Text + DataGridView2.CurrentCell.Value.ToString, a.gotnm)
+                My.Computer.FileSystem.RenameFile(currentlocation + DataGridView2.CurrentCell.Value.ToString, a.gotnm)
                 superreload2()
             Catch ex As Exception
                 Dim c As New successbox
@@ -603,12 +606,12 @@ Public Class fmgrv2
         'DOUBLE CHECK
         Dim d As New fmgrv2_df
         ' Adds the full target path to the dialog's existing prompt.
-        d.Label2.Text = d.Label2.Text & System.Environment.NewLine & TextBox1.Text + DataGridView2.CurrentCell.Value.ToString
+        d.Label2.Text = d.Label2.Text & System.Environment.NewLine & currentlocation + DataGridView2.CurrentCell.Value.ToString
 
         d.ShowDialog()
         If d.a2t = True Then
             Try
-                My.Computer.FileSystem.DeleteFile(TextBox1.Text + DataGridView2.CurrentCell.Value.ToString)
+                My.Computer.FileSystem.DeleteFile(currentlocation + DataGridView2.CurrentCell.Value.ToString)
                 ICEngine.timedInformationBox("fmgrv2", "The file has been deleted.", 3000)
             Catch ex As Exception
                 ICEngine.timedInformationBox("fmgrv2", "The file was not deleted: " & ex.Message.ToString, 5000)
@@ -655,7 +658,7 @@ Public Class fmgrv2
                         is2 = is2.Replace(My.Computer.Name + "\", Nothing)
                         TextBox1.Text = "C:\users\" + is2 + "\Downloads\"
                     Else
-                        TextBox1.Text = "C:\users\" + My.User.Name + "\Downloads\"
+                        TextBox1.Text = "C:\users\" + My.User.Name.Split("\").Last + "\Downloads\"
                     End If
                 Case Else
                     TextBox1.Text = TextBox1.Text
@@ -708,13 +711,13 @@ Public Class fmgrv2
     End Sub
 
     Private Sub CMDHereToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CMDHereToolStripMenuItem.Click
-        'cmd.exe /k cd "[PATH]"
-        ICEngine.startProc("cmd", "/k cd """ & currentlocation & """")
+        'cmd.exe /k cd /d "[PATH]"
+        ICEngine.startProc("cmd", "/k cd /d """ & currentlocation & """")
     End Sub
 
     Private Sub PowershellHereToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PowershellHereToolStripMenuItem.Click
-        'Powershell -noexit -command "set-location [PATH]"
-        ICEngine.startProc("powershell", "-noexit -command 'set-location " & currentlocation.Replace("'", "''") & "'")
+        'Powershell -noexit -command "set-location '[PATH]'"
+        ICEngine.startProc("powershell", "-noexit -command ""set-location '" & currentlocation.Replace("'", "''") & "'""")
     End Sub
 
     Private Sub driview_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles driview.CellContentClick

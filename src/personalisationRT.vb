@@ -193,10 +193,10 @@ Public Class personalisationRT
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Debug.WriteLine(Me.Opacity)
-        ' The stop test compares invariant-culture text, so the user's decimal separator cannot
-        ' change the match. Opacity starts at 0.1 in the designer and rises 0.05 per 10 ms tick,
-        ' so it reaches 0.85 after 15 ticks, about 150 ms.
-        If Me.Opacity.ToString(System.Globalization.CultureInfo.InvariantCulture) = "0.85" Then
+        ' The stop test rounds to two places, so the error the sums gather cannot carry it past
+        ' the target. Opacity starts at 0.1 in the designer and rises 0.05 per 10 ms tick, so it
+        ' reaches 0.85 after 15 ticks, about 150 ms.
+        If Math.Round(Me.Opacity, 2) >= 0.85 Then
             Timer1.Stop()
             Exit Sub
         End If

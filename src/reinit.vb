@@ -38,7 +38,8 @@ Public Class reinit
             logreinit("Validating " + path + items(int))
             ' Only missing keys are created. Keys that already exist are logged and left as they
             ' are.
-            If My.Computer.Registry.CurrentUser.OpenSubKey(path + items(int)) Is Nothing Then
+            Dim existingkey = My.Computer.Registry.CurrentUser.OpenSubKey(path + items(int))
+            If existingkey Is Nothing Then
                 log("reinit: Non-existant key: " + items(int))
 
                 If createConfigKey(path + items(int)) = True Then
@@ -55,6 +56,7 @@ Public Class reinit
                 ' maximum of 100.
                 ProgressBar1.Increment(6)
             Else
+                existingkey.Close()
                 log("reinit: key success: " + items(int))
             End If
         Next

@@ -61,7 +61,7 @@ Public Class safeboot
         upd("Relocating F1...")
         Form1.Location = New Point(0, fsasize)
         Form1.Size = New Point(width, 40)
-        Form1.ToolStrip1.Size = Me.Size
+        Form1.ToolStrip1.Size = Form1.Size
         upd("Starting AUPD modules...")
         Form1.AutoUpdateCheck.Start()
         upd("Complete.")

@@ -75,12 +75,12 @@ Public Class sapmgr
     End Sub
 
     Private Sub cgapps_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles cgapps.CellContentDoubleClick
-        If CheckForFile("c:\cgui\autostart\" & Me.cgapps.CurrentCell.Value) = True Then
+        If CheckForFile("c:\cgui\autostart\" & Me.cgapps.Rows(e.RowIndex).Cells(0).Value) = True Then
             Dim control As sapmgrctrl = New CoreGUI.sapmgrctrl
 
             Dim md5path As String = Nothing
 
-            md5path = eMD5this("c:\cgui\autostart\" & Me.cgapps.CurrentCell.Value)
+            md5path = eMD5this("c:\cgui\autostart\" & Me.cgapps.Rows(e.RowIndex).Cells(0).Value)
             ' A file with no saved setting opens no dialog, so only configured entries can be
             ' changed here.
             If readConfig("autostart", md5path) = False Then
@@ -107,6 +107,7 @@ Public Class sapmgr
                     Case Else
                 End Select
             End If
+            control.Dispose()
         End If
 
         ' Rescans even when nothing changed, so the grid matches the saved settings.

@@ -187,6 +187,7 @@ Public Class seccent
         Try
             Process.Start(updpath, updpathargs)
         Catch ex As Exception
+            errorHandler("Security Centre", ex.Message.ToString)
         End Try
     End Sub
 
@@ -194,6 +195,7 @@ Public Class seccent
         Try
             Process.Start(guipath, guipathargs)
         Catch ex As Exception
+            errorHandler("Security Centre", ex.Message.ToString)
         End Try
     End Sub
 

@@ -39,6 +39,7 @@ Public Class shelldet
                     Try
                         process.Kill()
                     Catch ex As Exception
+                        ICEngine.errorHandler("shelldet", "Unable to close the requested Shell: " & ex.Message.ToString)
                         Try
                             process.Close()
                         Catch ex2 As Exception

@@ -153,7 +153,7 @@ Public Class testcent
                     cgapps.Rows.Insert(0, queryArry(i).ToString, line(0), line(1))
                 ElseIf liner = 2 Then
                     cgapps.Rows.Insert(0, queryArry(i).ToString, line(0), line(1), line(2))
-                ElseIf liner = 3 Then
+                ElseIf liner >= 3 Then
                     cgapps.Rows.Insert(0, queryArry(i).ToString, line(0), line(1), line(2), line(3))
                 End If
                 liner = 0
@@ -161,7 +161,7 @@ Public Class testcent
 
 
         Catch ex As Exception
-
+            OngoingThing.Log("[" & Text & "] [ERROR] " & ex.Message.ToString)
         End Try
     End Function
 

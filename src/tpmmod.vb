@@ -30,6 +30,7 @@ Module tpmmod
         tpmProcess.Start()
         ' This blocks the caller until tpmtool exits, so the file is complete before it is read.
         tpmProcess.WaitForExit()
+        tpmProcess.Dispose()
         If CheckForFile("C:\cgui\tpm.inf") Then
             Try
                 Dim tpminfo As String = My.Computer.FileSystem.ReadAllText("C:\cgui\tpm.inf")
@@ -70,6 +71,7 @@ Module tpmmod
         tpmProcess.StartInfo = startInfo
         tpmProcess.Start()
         tpmProcess.WaitForExit()
+        tpmProcess.Dispose()
         If CheckForFile("C:\cgui\tpm.inf") Then
             Try
                 Dim tpminfo As String = My.Computer.FileSystem.ReadAllText("C:\cgui\tpm.inf")

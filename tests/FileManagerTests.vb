@@ -159,19 +159,24 @@ Public Class FileManagerTests
     <Fact>
     Public Sub RenameDeleteAndCreateWorkOnDisk()
         Dim dir = NewDir("edit")
+        File.WriteAllText(Path.Combine(dir, "sub", "b.txt"), "sub")
         Dim fm = OpenOn(dir)
         SelectFile(fm, "a.txt")
+        ' A folder typed into the address box but not gone to leaves the listed folder's files the ones acted on.
+        fm.TextBox1.Text = Path.Combine(dir, "sub") & sep
         OnDialog(Of fmgrv2_newdir)(Sub(d) Answer(d.Button1, d.TextBox1, "b.txt"))
         fm.RenameToolStripMenuItem.PerformClick()
         Assert.Equal({"b.txt"}, Directory.GetFiles(dir).Select(Function(f) Path.GetFileName(f)))
         Go(fm, dir)
         SelectFile(fm, "b.txt")
+        fm.TextBox1.Text = Path.Combine(dir, "sub") & sep
         OnDialog(Of fmgrv2_df)(Sub(d) d.Button2.PerformClick())
         fm.DeleteToolStripMenuItem.PerformClick()
         Assert.Single(Directory.GetFiles(dir))
         OnDialog(Of fmgrv2_df)(Sub(d) d.Button1.PerformClick())
         fm.DeleteToolStripMenuItem.PerformClick()
         Assert.Empty(Directory.GetFiles(dir))
+        Assert.True(File.Exists(Path.Combine(dir, "sub", "b.txt")))
         OnDialog(Of fmgrv2_newdir)(Sub(d) Answer(d.Button1, d.TextBox1, "made"))
         fm.ToolStripMenuItem8.PerformClick()
         OnDialog(Of fmgrv2_newdir)(Sub(d) Answer(d.Button1, d.TextBox1, "made2"))
@@ -217,11 +222,24 @@ Public Class FileManagerTests
         Assert.True(fm.PasteToolStripMenuItem.Enabled)
         fm.filemenu.Close()
         DoubleClick(fm.DataGridView1, "sub")
-        OnDialog(Of diag_cfyn)(Sub(d) d.Button1.PerformClick())
+        Dim asked As Form = Nothing
+        OnDialog(Of diag_cfyn)(Sub(d)
+                                   asked = d.Owner
+                                   d.Button1.PerformClick()
+                               End Sub)
         fm.PasteToolStripMenuItem.PerformClick()
+        Dim copying = OpenForm(Of dialog_cfip)()
         Assert.True(WaitFor(Function() OpenForm(Of dialog_cfip)() Is Nothing, 5000))
+        Assert.Same(copying, asked)
         Assert.Equal("abc", File.ReadAllText(Path.Combine(dir, "sub", "a.txt")))
         fm.Close()
+        ' A destination that is a file is refused at once.
+        Dim refused As New dialog_cfip With {.filename = "a.txt", .sourcelocation = Path.Combine(dir, "a.txt"), .destinationpath = Path.Combine(dir, "sub", "a.txt")}
+        refused.Show()
+        Dim box = OpenForm(Of successbox)()
+        Assert.Equal("The file already exists.", box.Label2.Text)
+        Assert.True(refused.IsDisposed)
+        box.Close()
     End Sub
 
     <Fact>
@@ -258,8 +276,8 @@ Public Class FileManagerTests
         fm.Button3.PerformClick()
         fm.CMDHereToolStripMenuItem.PerformClick()
         fm.PowershellHereToolStripMenuItem.PerformClick()
-        Assert.StartsWith("/k cd " & dir, FakeCalls("cmd")(0))
-        Assert.Contains("set-location " & dir, FakeCalls("powershell")(0))
+        Assert.StartsWith("/k cd /d " & dir, FakeCalls("cmd")(0))
+        Assert.Contains("-command set-location '" & dir, FakeCalls("powershell")(0))
         fm.Close()
     End Sub
 
@@ -316,8 +334,8 @@ Public Class FileManagerTests
         Registry.CurrentUser.DeleteSubKeyTree("Software\CoreGUI\programs\OpenWithCGUI", False)
         Dim dir = NewDir("assoc")
         Dim tool = Path.Combine(dir, "tool.sh")
-        FakeProgram(tool)
-        Dim target = Path.Combine(dir, "a.txt")
+        FakeProgram(tool, arguments:="""$1""")
+        Dim target = Path.Combine(Directory.CreateDirectory(Path.Combine(dir, "my files")).FullName, "a.txt")
         Dim ow = OpenWith(target)
         ow.AddAnApplicationToolStripMenuItem.PerformClick()
         Dim editor = OpenForm(Of ExtensionAssociationEditor)()
@@ -350,6 +368,22 @@ Public Class FileManagerTests
         Assert.Equal({one, two}, {"One", "Two"}.Select(Function(n) rows.First(Function(r) CStr(r.Cells(0).Value) = n).Tag))
         DoubleClick(ow.DataGridView1, "One")
         Assert.Equal({Path.Combine(dir, "a.txt")}, FakeCalls(one))
+        ' A conf of one line adds nothing.
+        My.Computer.FileSystem.WriteAllText(NewExtensionConf("cgcrlf"), "Solo", False)
+        Dim solo = OpenWith(Path.Combine(dir, "a.txt"), "cgcrlf")
+        Assert.EndsWith("[OwCGUI] Initialisation completed." & Environment.NewLine, Forms.OngoingThing.LogBox.Text)
+        Assert.DoesNotContain("Solo", Names(solo.DataGridView1))
+        solo.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CommandPromptRunsTheFile()
+        File.WriteAllText(WinPath("c:\windows\system32\cmd.exe"), "")
+        FakeProgram("cmd", arguments:="""$1|$2""")
+        Dim target = Path.Combine(Directory.CreateDirectory(Path.Combine(NewDir("cmd"), "my files")).FullName, "run.bat")
+        DoubleClick(OpenWith(target, "bat").DataGridView1, "Windows Command Prompt")
+        Unlink("c:\windows\system32\cmd.exe")
+        Assert.Equal({"/k|" & target}, FakeCalls("cmd"))
     End Sub
 
     <Fact>

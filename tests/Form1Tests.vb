@@ -58,6 +58,35 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ScreenCoverBlacksOutTheWholeScreenForASecond()
+        Dim f = Bar()
+        Dim backdrop As New Form With {.BackColor = Color.White, .FormBorderStyle = FormBorderStyle.None, .StartPosition = FormStartPosition.Manual, .Bounds = New Rectangle(0, 0, 200, 200)}
+        backdrop.Show()
+        backdrop.Refresh()
+        Dim spot = New Point(100, 100)
+        Dim pixel = Function()
+                        Using shot As New Bitmap(1, 1), g = Graphics.FromImage(shot)
+                            g.CopyFromScreen(spot, Point.Empty, New Size(1, 1))
+                            Return shot.GetPixel(0, 0).ToArgb()
+                        End Using
+                    End Function
+        Dim before = pixel()
+        Dim bounds As Rectangle, covered As Integer
+        Dim watcher As New Threading.Thread(Sub()
+                                                Threading.Thread.Sleep(500)
+                                                bounds = Application.OpenForms(Application.OpenForms.Count - 1).Bounds
+                                                covered = pixel()
+                                            End Sub)
+        watcher.Start()
+        f.ToolStripMenuItem57.PerformClick()
+        watcher.Join()
+        Assert.Equal(Screen.PrimaryScreen.Bounds, bounds)
+        Assert.Equal(Color.Black.ToArgb(), covered)
+        Assert.True(WaitFor(Function() pixel() = before))
+        backdrop.Close()
+    End Sub
+
+    <Fact>
     Public Sub SettingsItemsOpenCoreSettingsOnTheirPage()
         Dim f = Bar()
         Dim pages As (Item As ToolStripItem, Page As Func(Of CoreSettings, TabPage))() = {

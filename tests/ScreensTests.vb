@@ -336,8 +336,19 @@ Public Class ScreensTests
 
     <Fact>
     Public Sub AdditionalDependanciesDownloadAllFourFromTheConfiguredAddress()
-        Dim form = InstallDependencies(dependencies.Keys)
+        ' The window keeps handling its messages (a timer's ticks here) while a download is held up.
+        Dim ticks = 0, ticked = 0
+        Dim pump As New Timer With {.Interval = 20}
+        AddHandler pump.Tick, Sub() ticks += 1
+        pump.Start()
+        Dim form = InstallDependencies(dependencies.Keys, Sub()
+                                                              Dim before = ticks
+                                                              Threading.Thread.Sleep(500)
+                                                              ticked = Math.Max(ticked, ticks - before)
+                                                          End Sub)
         Assert.True(WaitFor(Function() form.IsDisposed, 8000))
+        pump.Stop()
+        Assert.True(ticked > 5, ticked & " ticks")
         Assert.True(Forms.successbox.Visible)
         For Each d In dependencies
             Assert.Equal(d.Key, File.ReadAllText(WinPath(d.Value)))
@@ -356,13 +367,16 @@ Public Class ScreensTests
         crash.Close()
     End Sub
 
-    Private Function InstallDependencies(served As IEnumerable(Of String)) As InstAdDep_S1
+    Private Function InstallDependencies(served As IEnumerable(Of String), Optional serving As Action = Nothing) As InstAdDep_S1
         Directory.CreateDirectory(WinPath("c:\cgui\autostart"))
         For Each target In dependencies.Values
             Unlink(target)
         Next
         ' As each file downloads, its Windows name is linked to where the download lands.
-        Dim server = Serve(served.ToDictionary(Function(k) k, Function(k) k), Sub(url) WinPath(dependencies(url)))
+        Dim server = Serve(served.ToDictionary(Function(k) k, Function(k) k), Sub(url)
+                                                                                  WinPath(dependencies(url))
+                                                                                  If serving IsNot Nothing Then serving()
+                                                                              End Sub)
         Dim address = CoreGUI.My.MySettings.Default.AdDepBaseAddress
         CoreGUI.My.MySettings.Default.AdDepBaseAddress = server.Prefixes.First().TrimEnd("/"c)
         Forms.successbox = Nothing

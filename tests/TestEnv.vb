@@ -131,9 +131,9 @@ Friend Module TestEnv
     ''' call's arguments, one line a call, which FakeCalls reads back. Given a Windows file, the
     ''' stand-in also writes fileText (if any) there, laid out as WinPath does; Mono drops the
     ''' backslashes of the arguments it passes, so the stand-in cannot read the file from them.
-    ''' It prints standardOutput, if any.
+    ''' It prints standardOutput, if any. A call's line is what echo makes of arguments ("$@", all of them, by default).
     ''' </summary>
-    Public Sub FakeProgram(name As String, Optional windowsFile As String = Nothing, Optional fileText As String = Nothing, Optional standardOutput As String = Nothing)
+    Public Sub FakeProgram(name As String, Optional windowsFile As String = Nothing, Optional fileText As String = Nothing, Optional standardOutput As String = Nothing, Optional arguments As String = """$@""")
         Dim program = name
         If Not Path.IsPathRooted(name) Then
             If fakeBin Is Nothing Then
@@ -143,7 +143,7 @@ Friend Module TestEnv
             End If
             program = Path.Combine(fakeBin, name)
         End If
-        Dim script = "#!/bin/sh" & vbLf & "echo ""$@"" >> '" & program & ".calls'" & vbLf
+        Dim script = "#!/bin/sh" & vbLf & "echo " & arguments & " >> '" & program & ".calls'" & vbLf
         If windowsFile IsNot Nothing Then
             Dim file = Unlink(windowsFile)
             If fileText IsNot Nothing Then
