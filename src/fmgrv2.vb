@@ -531,9 +531,8 @@ Public Class fmgrv2
 
     Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
         Try
-            ' The path is built from TextBox1, so text typed into the address box without
-            ' navigating changes the target. Rename and Delete do the same.
-            Process.Start(TextBox1.Text & DataGridView2.CurrentCell.Value.ToString)
+            ' The path is built from the listed folder, as in Rename and Delete.
+            Process.Start(currentlocation & DataGridView2.CurrentCell.Value.ToString)
         Catch ex As System.NullReferenceException
             OngoingThing.Log("[" & Me.Text & "] ERROR! Nothing to select. NRE encountered, this can't be good.")
         Catch ex As Exception
@@ -629,7 +628,7 @@ Public Class fmgrv2
         If f.a2t = "write" Then
             Try
                 ' Append is False, so an existing file with the same name is overwritten.
-                My.Computer.FileSystem.WriteAllText(TextBox1.Text + f.TextBox1.Text, f.TextBox2.Text, False)
+                My.Computer.FileSystem.WriteAllText(currentlocation + f.TextBox1.Text, f.TextBox2.Text, False)
             Catch ex As Exception
                 Dim g As New successbox
                 g.Label2.Text = "Failed to write new file: " & ex.Message.ToString
@@ -795,13 +794,14 @@ Public Class fmgrv2
 
         Else
             Try
-                ' The first attempt adds a separator and the retry uses TextBox1 as it is. Because
-                ' TextBox1 normally ends in "\", the retry is usually the form that matches.
-                My.Computer.FileSystem.CreateDirectory(TextBox1.Text + "\" + a.gotnm)
+                ' The first attempt adds a separator and the retry uses currentlocation as it is.
+                ' Because currentlocation normally ends in "\", the retry is usually the form that
+                ' matches.
+                My.Computer.FileSystem.CreateDirectory(currentlocation + "\" + a.gotnm)
                 superreload2()
             Catch ex As Exception
                 Try
-                    My.Computer.FileSystem.CreateDirectory(TextBox1.Text + a.gotnm)
+                    My.Computer.FileSystem.CreateDirectory(currentlocation + a.gotnm)
                     superreload2()
                 Catch exa As Exception
                     Dim b As New successbox
@@ -840,7 +840,7 @@ Public Class fmgrv2
         ' overwritten, and the grid reloads even on cancel.
         If f.a2t = "write" Then
             Try
-                My.Computer.FileSystem.WriteAllText(TextBox1.Text + f.TextBox1.Text, f.TextBox2.Text, False)
+                My.Computer.FileSystem.WriteAllText(currentlocation + f.TextBox1.Text, f.TextBox2.Text, False)
             Catch ex As Exception
                 Dim g As New successbox
                 g.Label2.Text = "Failed to write new file: " & ex.Message.ToString
@@ -862,11 +862,11 @@ Public Class fmgrv2
             Try
                 ' Same two-step attempt as FolderToolStripMenuItem_Click: first with an added
                 ' separator, then without.
-                My.Computer.FileSystem.CreateDirectory(TextBox1.Text + "\" + a.gotnm)
+                My.Computer.FileSystem.CreateDirectory(currentlocation + "\" + a.gotnm)
                 superreload2()
             Catch ex As Exception
                 Try
-                    My.Computer.FileSystem.CreateDirectory(TextBox1.Text + a.gotnm)
+                    My.Computer.FileSystem.CreateDirectory(currentlocation + a.gotnm)
                     superreload2()
                 Catch exa As Exception
                     Dim b As New successbox

@@ -145,6 +145,7 @@ Public Class FileManagerTests
         FakeProgram(tool)
         Dim fm = OpenOn(dir)
         SelectFile(fm, "tool.sh")
+        fm.TextBox1.Text = Path.Combine(dir, "sub") & sep
         fm.OpenToolStripMenuItem.PerformClick()
         Assert.Equal({""}, FakeCalls(tool))
         FakeProgram(tool)
@@ -182,6 +183,7 @@ Public Class FileManagerTests
         OnDialog(Of fmgrv2_newdir)(Sub(d) Answer(d.Button1, d.TextBox1, "made2"))
         fm.FolderToolStripMenuItem.PerformClick()
         Assert.True(Directory.Exists(Path.Combine(dir, "made")) And Directory.Exists(Path.Combine(dir, "made2")))
+        fm.TextBox1.Text = Path.Combine(dir, "sub") & sep
         OnDialog(Of fmgrv2_cnf)(Sub(d) Answer(d.Button1, d.TextBox1, "new.txt", d.TextBox2, "hello"))
         fm.CreateNewFileToolStripMenuItem.PerformClick()
         OnDialog(Of fmgrv2_cnf)(Sub(d) Answer(d.Button1, d.TextBox1, "new2.txt", d.TextBox2, "hi"))
