@@ -40,7 +40,7 @@ Partial Public Class CoreSettings
                 dqp.BeginOutputReadLine()
             Catch load As Exception
                 errload = True
-                ICEngine.errorHandler("CoreSettings DriverQuery Module", "An error occurred trying to start the driver query module: " & load.Message.ToString & Environment.NewLine & "Please try restarting CoreSettings and try again.")
+                ICEngine.errorHandler("CoreSettings DriverQuery Module", "An error occurred trying to start the driver query module: " & load.Message & Environment.NewLine & "Please try restarting CoreSettings and try again.")
             End Try
             If errload = True Then
                 Exit Sub
@@ -57,7 +57,7 @@ Partial Public Class CoreSettings
                 dqout.Text = My.Computer.FileSystem.ReadAllText("c:\cgui\drvq.txt")
                 ICEngine.log("[CoreSettings] [queryDrivers] Complete.")
             Catch eread As Exception
-                ICEngine.log("[CoreSettings] [queryDrivers] Error reading output..." & eread.Message.ToString)
+                ICEngine.log("[CoreSettings] [queryDrivers] Error reading output..." & eread.Message)
             End Try
             ICEngine.log("[CoreSettings] [queryDrivers] End of queryDrivers.")
             Try
@@ -66,8 +66,8 @@ Partial Public Class CoreSettings
 
             End Try
         Catch ex As Exception
-            ICEngine.log("[CoreSettings] [queryDrivers] Failed: " & ex.Message.ToString)
-            ICEngine.errorHandler("CoreSettings DriverQuery Module", "An error occurred trying to start the driver query module: " & ex.Message.ToString & Environment.NewLine & "Please try restarting CoreSettings and try again.")
+            ICEngine.log("[CoreSettings] [queryDrivers] Failed: " & ex.Message)
+            ICEngine.errorHandler("CoreSettings DriverQuery Module", "An error occurred trying to start the driver query module: " & ex.Message & Environment.NewLine & "Please try restarting CoreSettings and try again.")
         End Try
     End Sub
     ''' <summary>
@@ -85,7 +85,7 @@ Partial Public Class CoreSettings
             ' line.
             My.Computer.FileSystem.WriteAllText("C:\cgui\drvq.txt", Environment.NewLine & e.Data.ToString, True)
         Catch eout As Exception
-            ICEngine.log("[CoreSettings] [queryDrivers] Error writing output..." & eout.Message.ToString)
+            ICEngine.log("[CoreSettings] [queryDrivers] Error writing output..." & eout.Message)
         End Try
     End Sub
     Sub updDQPbox(data As String)
@@ -362,7 +362,7 @@ Partial Public Class CoreSettings
                 specs.AppendLine("Display adapter: " & Convert.ToString(item("Name")))
             Next
         Catch ex As Exception
-            cs("[CoreSettings] Unable to read specifications through WMI: " + ex.Message.ToString)
+            cs("[CoreSettings] Unable to read specifications through WMI: " + ex.Message)
             specs.Clear()
             specs.AppendLine("Computer name: " & Environment.MachineName)
             specs.AppendLine("Operating system: " & Environment.OSVersion.VersionString & If(Environment.Is64BitOperatingSystem, " 64-bit", " 32-bit"))
@@ -392,7 +392,7 @@ Partial Public Class CoreSettings
             AddHandler alas.Click, AddressOf alas_click
             Form1.ToolStrip2.Items.Add(alas)
         Catch ex As Exception
-            cs("[CoreSettings] Unable to add the dock button: " + ex.Message.ToString)
+            cs("[CoreSettings] Unable to add the dock button: " + ex.Message)
         End Try
         Me.Opacity = Form1.appopacit
         TrackBar1.Value = Form1.appopacit * 1000
@@ -446,7 +446,7 @@ Partial Public Class CoreSettings
                 adapters.AppendLine(Convert.ToString(item("Name")) & " (driver " & Convert.ToString(item("DriverVersion")) & ")")
             Next
         Catch ex As Exception
-            adapters.AppendLine("Unable to read the display adapters: " + ex.Message.ToString)
+            adapters.AppendLine("Unable to read the display adapters: " + ex.Message)
         End Try
         disapt.Text = adapters.ToString
     End Sub

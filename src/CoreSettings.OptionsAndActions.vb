@@ -154,7 +154,7 @@ Partial Public Class CoreSettings
 
                     MsgBox("Additional Dependancies successfully installed")
                 Catch ex As Exception
-                    MsgBox("Failure to install Additional Dependancies: " & ex.Message.ToString)
+                    MsgBox("Failure to install Additional Dependancies: " & ex.Message)
                 End Try
             Else
                 Try
@@ -412,7 +412,7 @@ Partial Public Class CoreSettings
             Try
                 My.Computer.FileSystem.WriteAllText(confilex & "AutomaticUpdates\policy.cgui", "DisableChecker=true", False)
             Catch ex As Exception
-                bstrap.cs(ex.Message.ToString)
+                bstrap.cs(ex.Message)
             End Try
         Else
             bstrap.cs("Turning automatic update checker on...")
@@ -420,7 +420,7 @@ Partial Public Class CoreSettings
                 My.Computer.FileSystem.WriteAllText(confilex & "AutomaticUpdates\policy.cgui", "DisableChecker=false", False)
 
             Catch ex As Exception
-                bstrap.cs(ex.Message.ToString)
+                bstrap.cs(ex.Message)
             End Try
         End If
 
@@ -448,7 +448,7 @@ Partial Public Class CoreSettings
             Dim dialog As New aboutcgui
             dialog.Show()
         Catch ex As Exception
-            Form1.unsignedAppCrashLog = ex.Message.ToString
+            Form1.unsignedAppCrashLog = ex.Message
             Form1.UnsignedAppCrashTag = "CoreSettings"
             Form1.UnsignedCrash()
         End Try
@@ -473,14 +473,14 @@ Partial Public Class CoreSettings
                 OngoingThing.middleman("dock-remove", multithreadedDockLink)
                 Form1.ToolStrip2.Items.Remove(multithreadedDockLink)
             Catch ex As Exception
-                OngoingThing.Log("[CoreSettings] Error occurred whilst removing the dock icons in Multithreaded mode whilst closing. The specific error was: " & ex.Message.ToString)
+                OngoingThing.Log("[CoreSettings] Error occurred whilst removing the dock icons in Multithreaded mode whilst closing. The specific error was: " & ex.Message)
             End Try
         Else
             'no multi-thread mode, let's do things the old school way.
             Try
                 Form1.ToolStrip2.Items.Remove(alas)
             Catch ex As Exception
-                ExMsg("[CoreSettings] (Not Multithreaded) " & ex.Message.ToString & " whilst closing.")
+                ExMsg("[CoreSettings] (Not Multithreaded) " & ex.Message & " whilst closing.")
             End Try
         End If
     End Sub
@@ -575,7 +575,7 @@ Partial Public Class CoreSettings
                 Catch ex As Exception
                     msfreez = 0
                     mstotalz = 0
-                    OngoingThing.Log(currentdiskcountvar & "Error caught. " & ex.Message.ToString & "! Please report this to the developers.")
+                    OngoingThing.Log(currentdiskcountvar & "Error caught. " & ex.Message & "! Please report this to the developers.")
 
                 End Try
                 driview.Rows.Insert(0, New Object() {currentDiskNumberDisc, drive.Name, dtlabel, msfreez & " GB", mstotalz & " GB", drive.DriveType.ToString})
@@ -584,7 +584,7 @@ Partial Public Class CoreSettings
             Next
             OngoingThing.Log(currentdiskcountvar & "Getting disk information now...done!")
         Catch ex As Exception
-            OngoingThing.Log(currentdiskcountvar & "Getting Disk Information was cancelled due to a fatal error: " & ex.Message.ToString & "! Please report this to the developers.")
+            OngoingThing.Log(currentdiskcountvar & "Getting Disk Information was cancelled due to a fatal error: " & ex.Message & "! Please report this to the developers.")
 
         End Try
     End Sub
@@ -601,7 +601,7 @@ Partial Public Class CoreSettings
             End If
             CoreSettingsLog("Applications/Startup", "Policy update complete.")
         Catch ex As Exception
-            CoreSettingsLog("Applications/Startup", "Updating SOWARN policy failed. ERROR Caught @ " & ex.Message.ToString)
+            CoreSettingsLog("Applications/Startup", "Updating SOWARN policy failed. ERROR Caught @ " & ex.Message)
         End Try
     End Sub
 

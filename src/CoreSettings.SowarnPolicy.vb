@@ -23,11 +23,11 @@ Partial Public Class CoreSettings
                     My.Computer.FileSystem.WriteAllText(policypath_sowarn, "TRUE", False)
                     checkpolicy_SOWARN()
                 Catch eX As Exception
-                    CoreSettingsLog("Applications/Startup", "POLICY ERROR! Please RESTART CoreGUI: " + eX.Message.ToString)
+                    CoreSettingsLog("Applications/Startup", "POLICY ERROR! Please RESTART CoreGUI: " + eX.Message)
                 End Try
             End If
         Catch ex As Exception
-            CoreSettingsLog("Applications/Startup", "Check Policy Verification failed! Error caught @ " + ex.Message.ToString)
+            CoreSettingsLog("Applications/Startup", "Check Policy Verification failed! Error caught @ " + ex.Message)
         End Try
     End Sub
 

@@ -153,8 +153,8 @@ Partial Public Class CoreSettings
                         updateFailed = False
                     End If
                 Catch ex As Exception
-                    cs("[CoreSettings] [GLV] [ERROR] Unable to get latest version information: " + ex.Message.ToString())
-                    updateFailureReason = "Unable to get latest CoreGUI version from server. Please check your connectivity and try again. " + ex.Message.ToString()
+                    cs("[CoreSettings] [GLV] [ERROR] Unable to get latest version information: " + ex.Message())
+                    updateFailureReason = "Unable to get latest CoreGUI version from server. Please check your connectivity and try again. " + ex.Message()
                     updateFailed = True
                 End Try
             Else
@@ -262,7 +262,7 @@ Partial Public Class CoreSettings
                     cs("[Rename Computer] Starting netdom renamecomputer %computername% /newname " + ren.gotnm.ToString + " /force")
                     Process.Start("netdom", "renamecomputer " + My.Computer.Name + " /newname " + ren.gotnm.ToString + " /force")
                 Catch ex As Exception
-                    cs("[RenameComputer] Unable to start NETDOM: " + ex.Message.ToString)
+                    cs("[RenameComputer] Unable to start NETDOM: " + ex.Message)
                 End Try
             End If
         End If
@@ -447,7 +447,7 @@ Partial Public Class CoreSettings
                     Process.Start("C:\cgui\programs\rweverything\rw\win32\portable\rw.exe")
                     Label25.Text = "RWEverything is starting now..."
                 Catch ex As Exception
-                    Label25.Text = "Unable to start RWEverything: " + ex.Message.ToString
+                    Label25.Text = "Unable to start RWEverything: " + ex.Message
                 End Try
             Else
                 checkRWInstall()
@@ -484,7 +484,7 @@ Partial Public Class CoreSettings
             Threading.Thread.Sleep(1200)
             Process.Start("powershell", "C:\cgui\programs\rweverything\rwinst.ps1")
         Catch ex As Exception
-            ICEngine.log("Failed to install RWEveryhing: Error: " + ex.Message.ToString)
+            ICEngine.log("Failed to install RWEveryhing: Error: " + ex.Message)
         End Try
     End Sub
 

@@ -42,7 +42,7 @@ Public Class CoreSettingsV4
             Form1.ToolStrip2.Items.Add(alas)
         Catch ex As Exception
             ' On failure the form stays open with no dock button.
-            ICEngine.errorHandler("CSv4-Beta", "CoreSettings V4 Beta was unable to mount to F1/Dock. The error tripped was: " & ex.Message.ToString)
+            ICEngine.errorHandler("CSv4-Beta", "CoreSettings V4 Beta was unable to mount to F1/Dock. The error tripped was: " & ex.Message)
         End Try
     End Sub
 
@@ -63,7 +63,7 @@ Public Class CoreSettingsV4
                 ' toolbar.
                 Form1.ToolStrip2.Items.Remove(alas)
             Catch ex As Exception
-                ICEngine.log("[CoreSettings] (Not Multithreaded) " & ex.Message.ToString & " whilst closing.")
+                ICEngine.log("[CoreSettings] (Not Multithreaded) " & ex.Message & " whilst closing.")
             End Try
         End If
 

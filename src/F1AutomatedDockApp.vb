@@ -19,7 +19,7 @@ Public Class F1AutomatedDockApp
         Try
             Form1.SetToolStripIcon(Process.GetProcessesByName(processname)(0).MainModule.FileName, DockButton)
         Catch ex As Exception
-            OngoingThing.Log("[F1AutomatedDockApp] [" & processname & "] No icon: " & ex.Message.ToString)
+            OngoingThing.Log("[F1AutomatedDockApp] [" & processname & "] No icon: " & ex.Message)
         End Try
         Form1.ToolStrip2.Items.Add(DockButton)
         OngoingThing.Log("[F1AutomatedDockApp] [" & processname & "] Docked.")
@@ -38,7 +38,7 @@ Public Class F1AutomatedDockApp
         Try
             AppActivate(Process.GetProcessesByName(processname)(0).Id)
         Catch ex As Exception
-            OngoingThing.Log("[F1AutomatedDockApp] [" & processname & "] Unable to activate: " & ex.Message.ToString)
+            OngoingThing.Log("[F1AutomatedDockApp] [" & processname & "] Unable to activate: " & ex.Message)
         End Try
     End Sub
 End Class

@@ -85,7 +85,7 @@ Partial Public Class Form1
                     SetToolStripIcon(SysPaths(s), SysPathItems(s))
                     OngoingThing.Log("Found, attempting to set icon...complete!")
                 Catch ex As Exception
-                    OngoingThing.Log("Found, attempting to set icon...failed! " & ex.Message.ToString)
+                    OngoingThing.Log("Found, attempting to set icon...failed! " & ex.Message)
                 End Try
             Else
                 ' The comparison is on the lowercased path, so it matches regardless of casing.
@@ -391,8 +391,8 @@ Partial Public Class Form1
         Catch ex As Exception
             ' One exception ends the whole all-users scan, leaving any remaining folders unlisted.
             ' The per-user scan below still runs because it has its own Try.
-            Log("Caught error whilst digging down. " & ex.Message.ToString)
-            ICEngine.errorHandler("DigDown", ex.Message.ToString)
+            Log("Caught error whilst digging down. " & ex.Message)
+            ICEngine.errorHandler("DigDown", ex.Message)
         End Try
 
         'Scan current users, globally matched
@@ -475,8 +475,8 @@ nexttier:
         Catch ex As Exception
             ' As with the all-users scan, an exception here stops the rest of the per-user scan
             ' and is passed to errorHandler.
-            Log("Caught error whilst digging down. " & ex.Message.ToString)
-            ICEngine.errorHandler("DigDown", ex.Message.ToString)
+            Log("Caught error whilst digging down. " & ex.Message)
+            ICEngine.errorHandler("DigDown", ex.Message)
         End Try
 
         Instigator.curstat.Text = "Preparing..."

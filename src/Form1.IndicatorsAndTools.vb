@@ -266,7 +266,7 @@ Partial Public Class Form1
                 Process.Start("C:\Program Files (x86)\Webroot\WRSA.exe")
                 showNotifcation(My.Resources.wrsaico, "WRSA", "WRSA started", True, 5)
             Catch ex As Exception
-                errorHandler("WRSA Module", "WebRoot SecureAnywhere could not start. The specific error is: " & ex.Message.ToString)
+                errorHandler("WRSA Module", "WebRoot SecureAnywhere could not start. The specific error is: " & ex.Message)
             End Try
         Else
             showNotifcation(My.Resources.noentry, "WRSA", "WRSA was not found or could not be started.", True, 20)
@@ -280,7 +280,7 @@ Partial Public Class Form1
                 Process.Start("C:\Program Files (x86)\Webroot\WRSA.exe", "/poll")
                 showNotifcation(My.Resources.wrsaico, "WRSA", "WRSA started (/poll)", True, 5)
             Catch ex As Exception
-                errorHandler("WRSA Module", "WebRoot SecureAnywhere could not start. The specific error is: " & ex.Message.ToString)
+                errorHandler("WRSA Module", "WebRoot SecureAnywhere could not start. The specific error is: " & ex.Message)
             End Try
         Else
             showNotifcation(My.Resources.noentry, "WRSA", "WRSA was not found or could not be started.", True, 20)
@@ -337,7 +337,7 @@ Partial Public Class Form1
                     Process.Start("C:\Program Files (x86)\Hewlett Packard Enterprise\HPE iLO Integrated Remote Console\HPLOCONS.exe")
             End Select
         Catch ex As Exception
-            errorHandler("HP iLO Remote Console Launcher", "Unable to start HPE iLO RMC: " & ex.Message.ToString)
+            errorHandler("HP iLO Remote Console Launcher", "Unable to start HPE iLO RMC: " & ex.Message)
         End Try
 
     End Sub
@@ -347,7 +347,7 @@ Partial Public Class Form1
             ' Started by name alone, so it only works if the name resolves without a folder.
             Process.Start("chrome")
         Catch ex As Exception
-            errorHandler("Chrome Launcher", "Unable to start Google Chrome. Perhaps it's not added to the environment's PATH variable. " & Environment.NewLine & ex.Message.ToString)
+            errorHandler("Chrome Launcher", "Unable to start Google Chrome. Perhaps it's not added to the environment's PATH variable. " & Environment.NewLine & ex.Message)
         End Try
 
     End Sub

@@ -43,16 +43,16 @@ Partial Public Class Form1
                     OPENAPPITemm.Image = coolBMP
                     OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Bst2Alas completed successfully.")
                 Catch ex As Exception
-                    OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Failed conversion to bitmap. " & ex.Message.ToString)
+                    OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Failed conversion to bitmap. " & ex.Message)
                 End Try
                 OngoingThing.Log("[STSI] for " & appname & " started...done!")
             Catch ex As Exception
-                OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Procedure GetIcon failed at " & ex.Message.ToString)
+                OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Procedure GetIcon failed at " & ex.Message)
             End Try
             menuName.DropDownItems.Add(OPENAPPITemm)
             Return OPENAPPITemm
         Catch exx As Exception
-            OngoingThing.Log("[cMI DigDown] for " & appname & " failed..." & exx.Message.ToString)
+            OngoingThing.Log("[cMI DigDown] for " & appname & " failed..." & exx.Message)
             Return False
         End Try
     End Function
@@ -83,16 +83,16 @@ Partial Public Class Form1
                     OPENAPPITemm.Image = coolBMP
                     OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Bst2Alas completed successfully.")
                 Catch ex As Exception
-                    OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Failed conversion to bitmap. " & ex.Message.ToString)
+                    OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Failed conversion to bitmap. " & ex.Message)
                 End Try
                 OngoingThing.Log("[STSI] for " & appname & " started...done!")
             Catch ex As Exception
-                OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Procedure GetIcon failed at " & ex.Message.ToString)
+                OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Procedure GetIcon failed at " & ex.Message)
             End Try
             menuName.DropDownItems.Add(OPENAPPITemm)
             Return True
         Catch exx As Exception
-            OngoingThing.Log("[cMI] for " & appname & " failed..." & exx.Message.ToString)
+            OngoingThing.Log("[cMI] for " & appname & " failed..." & exx.Message)
             Return False
         End Try
     End Function
@@ -105,7 +105,7 @@ Partial Public Class Form1
         Try
             Process.Start(sender.tag)
         Catch ex As Exception
-            OngoingThing.Log("[LMA] Failed to launch: " & ex.Message.ToString & " from " & e.ToString & " " & sender.ToString & " The requested file(s) was: " & sender.tag.ToString)
+            OngoingThing.Log("[LMA] Failed to launch: " & ex.Message & " from " & e.ToString & " " & sender.ToString & " The requested file(s) was: " & sender.tag.ToString)
             If ICEngine.CheckForDir(sender.tag) = True Then
                 Dim fm As New fmgrv2
                 ' currentlocation must be set before superreload2 so the reload uses this
@@ -149,12 +149,12 @@ Partial Public Class Form1
                 tt.Image = coolBMP
                 OngoingThing.Log("[F1AutomatedDockApp] [" & path & "] Bst2Alas completed successfully.")
             Catch ex As Exception
-                OngoingThing.Log("[F1AutomatedDockApp] [" & path & "] Failed conversion to bitmap. " & ex.Message.ToString)
+                OngoingThing.Log("[F1AutomatedDockApp] [" & path & "] Failed conversion to bitmap. " & ex.Message)
             End Try
             OngoingThing.Log("[F1AutomatedDockApp] [" & path & "] Init finished. If no image was displayed, there was a problem reading the file.")
             Return True
         Catch ex As Exception
-            OngoingThing.Log("[F1AutomatedDockApp] [" & path & "] Procedure GetIcon failed at " & ex.Message.ToString)
+            OngoingThing.Log("[F1AutomatedDockApp] [" & path & "] Procedure GetIcon failed at " & ex.Message)
             Return False
         End Try
     End Function
@@ -370,7 +370,7 @@ Partial Public Class Form1
         Catch ex As Exception
             Try
                 CoreGUIUserToolStripMenuItem.Text = My.User.Name
-                OngoingThing.Log("Attempting to retrive user name...defaulted. Error occured: " & ex.Message.ToString)
+                OngoingThing.Log("Attempting to retrive user name...defaulted. Error occured: " & ex.Message)
             Catch exx As Exception
                 OngoingThing.Log("Attempting to retrive user name...failed!")
             End Try
@@ -433,7 +433,7 @@ Partial Public Class Form1
         Catch ex As Exception
             ' Any failure is reported through errorHandler instead of reaching the caller, so
             ' Startup goes on.
-            errorHandler("Antivirus Monitor", "Antivirus Monitor ran into an issue. " & ex.Message.ToString)
+            errorHandler("Antivirus Monitor", "Antivirus Monitor ran into an issue. " & ex.Message)
         End Try
     End Sub
 #End Region

@@ -67,7 +67,7 @@ Public Class InstAdDep_S1
                     End If
                 Catch ex As Exception
                     unsignedAppCrashLog = "An unexpected error caused the installer to crash and didn't report where the error occurred. " &
-                        Environment.NewLine & "More specifically, " & ex.Message.ToString
+                        Environment.NewLine & "More specifically, " & ex.Message
                     unsignedCrash()
                 End Try
             Else
@@ -76,13 +76,13 @@ Public Class InstAdDep_S1
                     iAD()
                 Catch ex As Exception
                     unsignedAppCrashLog = "Required directories could not be created. Please check file permissions for the CGUI folder." &
-                        Environment.NewLine & "More specifically, " & ex.Message.ToString
+                        Environment.NewLine & "More specifically, " & ex.Message
                     unsignedCrash()
                 End Try
             End If
         Catch ex As Exception
             unsignedAppCrashLog = "An unexpected error caused the installer to crash and didn't report where the error occurred. " &
-                Environment.NewLine & "More specifically, " & ex.Message.ToString
+                Environment.NewLine & "More specifically, " & ex.Message
             unsignedCrash()
         End Try
     End Sub

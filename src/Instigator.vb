@@ -65,7 +65,7 @@ Public Class Instigator
 
                 Catch ex As Exception
 
-                    ICEngine.errorHandler("instigator", "Error while parsing " & args(i).ToString & " --> " & ex.Message.ToString)
+                    ICEngine.errorHandler("instigator", "Error while parsing " & args(i).ToString & " --> " & ex.Message)
 
 
                 End Try

@@ -106,7 +106,7 @@ Public Class OpenWithCGUI
                     Next
                     log("[OwCGUI] Array parse completed.")
                 Catch ex As Exception
-                    log("[OwCGUI] Array error: " + ex.Message.ToString)
+                    log("[OwCGUI] Array error: " + ex.Message)
                 End Try
 
             Else
@@ -251,12 +251,12 @@ Public Class OpenWithCGUI
                                 Exit For
                             Catch ex As Exception
                                 MsgBox("Unable to find " + cmpdirs(i))
-                                log(ex.Message.ToString)
+                                log(ex.Message)
                             End Try
                         End If
                     Next
                 Catch ex As Exception
-                    callowcg_error("OWCG-->UA", ex.Message.ToString)
+                    callowcg_error("OWCG-->UA", ex.Message)
                 End Try
                 Me.Close()
         End Select
@@ -270,7 +270,7 @@ Public Class OpenWithCGUI
             Process.Start(applicationpath)
             Me.Close()
         Catch ex As Exception
-            callowcg_error("DPL", ex.Message.ToString)
+            callowcg_error("DPL", ex.Message)
         End Try
 
     End Sub
@@ -282,7 +282,7 @@ Public Class OpenWithCGUI
             Process.Start(appath, appargs)
             Return True
         Catch ex As Exception
-            callowcg_error("OWCG-->SP", ex.Message.ToString)
+            callowcg_error("OWCG-->SP", ex.Message)
             Return False
         End Try
     End Function
@@ -320,7 +320,7 @@ Public Class OpenWithCGUI
                         log("[OpenWithCGUI] No idea why this fixes it but it does. Sad.")
                     Catch exx As Exception
                         ' Both failure messages are combined into one crash report.
-                        Form1.unsignedAppCrashLog = "Attempt 1: " & ex.Message.ToString + Environment.NewLine + Environment.NewLine + "Attempt 2: " & exx.Message.ToString
+                        Form1.unsignedAppCrashLog = "Attempt 1: " & ex.Message + Environment.NewLine + Environment.NewLine + "Attempt 2: " & exx.Message
                         Form1.UnsignedAppCrashTag = "OWCG/aOJ"
                         Form1.UnsignedCrash()
                         log("[OpenWithCGUI] Error adding. Trying a secondary method to resolve this. Failed.")
@@ -343,7 +343,7 @@ Public Class OpenWithCGUI
             DataGridView1.Rows.Insert(0, appnm)
             Return True
         Catch ex As Exception
-            Form1.unsignedAppCrashLog = ex.Message.ToString
+            Form1.unsignedAppCrashLog = ex.Message
             Form1.UnsignedAppCrashTag = "OWCG/aOJ"
             Form1.UnsignedCrash()
             Return False
@@ -387,7 +387,7 @@ Public Class OpenWithCGUI
             Return True
         Catch ex As Exception
             Try
-                log("[DAAE] Severe error not handled: " + ex.Message.ToString + Environment.NewLine + "Please report this error.")
+                log("[DAAE] Severe error not handled: " + ex.Message + Environment.NewLine + "Please report this error.")
             Catch
             End Try
             Me.Close()

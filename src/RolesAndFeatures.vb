@@ -77,7 +77,7 @@ Public Class RolesAndFeatures
             End If
         Catch s As Exception
             waiter.Close()
-            errorHandler("loader", s.Message.ToString)
+            errorHandler("loader", s.Message)
         End Try
     End Sub
     Private Sub RolesAndFeatures_Load(sender As Object, e As EventArgs) Handles MyBase.Load

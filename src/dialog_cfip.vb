@@ -131,7 +131,7 @@ Public Class dialog_cfip
                     Catch ex As Exception
                         log("[dialog-cfip] [dcf] cancelled by user, or, an error occurred.")
                         currentstate = "error"
-                        errormessage = ex.Message.ToString
+                        errormessage = ex.Message
                     End Try
                 Else
                     log("[dialog-cfip] [dcf] cancelled by user. nothing to do.")
@@ -152,8 +152,8 @@ Public Class dialog_cfip
                     log("[dialog-cfip] [dcf] finished!")
                 Catch ex As Exception
                     currentstate = "error"
-                    errormessage = ex.Message.ToString
-                    log("[dialog-cfip] [dcf] error: " & ex.Message.ToString)
+                    errormessage = ex.Message
+                    log("[dialog-cfip] [dcf] error: " & ex.Message)
                     log("[dialog-cfip] [dcf] this will likely be passed to icengine's errorhandler.")
                 End Try
             End If

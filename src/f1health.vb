@@ -17,7 +17,7 @@ Public Class f1health
             cgapps.Rows.Insert(0, "CGUISYSPROTSVC", Form1.CGUISYSPROTSVC.Enabled.ToString, Form1.CGUISYSPROTSVC.Interval)
             cgapps.Rows.Insert(0, "batman", Form1.batman.Enabled.ToString, Form1.batman.Interval)
         Catch ex As Exception
-            ICEngine.errorHandler(Me.Text, ex.Message.ToString)
+            ICEngine.errorHandler(Me.Text, ex.Message)
         End Try
     End Sub
 
@@ -36,7 +36,7 @@ Public Class f1health
             cgapps.Rows.Insert(0, "CGUISYSPROTSVC", Form1.CGUISYSPROTSVC.Enabled.ToString, Form1.CGUISYSPROTSVC.Interval)
             cgapps.Rows.Insert(0, "batman", Form1.batman.Enabled.ToString, Form1.batman.Interval)
         Catch ex As Exception
-            ICEngine.errorHandler(Me.Text, ex.Message.ToString)
+            ICEngine.errorHandler(Me.Text, ex.Message)
         End Try
     End Sub
 End Class

@@ -77,7 +77,7 @@ Public Class fmgrv2
                 ' Rows(0) is the row just inserted, because Insert(0, ...) puts it at the top.
                 DataGridView3.Rows(0).Height = 35
             Catch ex As Exception
-                Form1.unsignedAppCrashLog = ex.Message.ToString
+                Form1.unsignedAppCrashLog = ex.Message
                 Form1.UnsignedAppCrashTag = "fmgrv2"
                 Form1.UnsignedCrash()
             End Try
@@ -151,7 +151,7 @@ Public Class fmgrv2
 
                 End If
             Catch ex As Exception
-                Form1.unsignedAppCrashLog = ex.Message.ToString
+                Form1.unsignedAppCrashLog = ex.Message
                 Form1.UnsignedAppCrashTag = "fmgrv2"
                 Form1.UnsignedCrash()
             End Try
@@ -205,7 +205,7 @@ Public Class fmgrv2
             Form1.UnsignedCrash()
         Catch exxx As Exception
             Form1.UnsignedAppCrashTag = "ssreload"
-            Form1.unsignedAppCrashLog = exxx.Message.ToString
+            Form1.unsignedAppCrashLog = exxx.Message
             Form1.UnsignedCrash()
         End Try
         Me.playground.AppendText(System.Environment.NewLine & "Sort DGV's...")
@@ -462,7 +462,7 @@ Public Class fmgrv2
             Form1.UnsignedCrash()
         Catch exxx As Exception
             Form1.UnsignedAppCrashTag = "f1/mssreload"
-            Form1.unsignedAppCrashLog = "An unexpected error occurred which could not be handled: " & exxx.Message.ToString
+            Form1.unsignedAppCrashLog = "An unexpected error occurred which could not be handled: " & exxx.Message
             Form1.UnsignedCrash()
         End Try
     End Sub
@@ -508,7 +508,7 @@ Public Class fmgrv2
                 End If
 
             Catch ex As Exception
-                Debug.WriteLine("Unable to check " + driv + " " + ex.Message.ToString)
+                Debug.WriteLine("Unable to check " + driv + " " + ex.Message)
 
             End Try
 
@@ -536,7 +536,7 @@ Public Class fmgrv2
         Catch ex As System.NullReferenceException
             OngoingThing.Log("[" & Me.Text & "] ERROR! Nothing to select. NRE encountered, this can't be good.")
         Catch ex As Exception
-            OngoingThing.Log("[" & Me.Text & "] " & ex.Message.ToString)
+            OngoingThing.Log("[" & Me.Text & "] " & ex.Message)
         End Try
     End Sub
 
@@ -555,7 +555,7 @@ Public Class fmgrv2
             ICEngine.log("[fmgrv2] applicationtype set to " + ext.ToString)
             a.Show()
         Catch ex As Exception
-            Form1.unsignedAppCrashLog = ex.Message.ToString
+            Form1.unsignedAppCrashLog = ex.Message
             Form1.UnsignedAppCrashTag = "fmgrv2"
             Form1.UnsignedCrash()
         End Try
@@ -594,7 +594,7 @@ Public Class fmgrv2
                 superreload2()
             Catch ex As Exception
                 Dim c As New successbox
-                c.Label2.Text = "Unable to rename file: " & ex.Message.ToString
+                c.Label2.Text = "Unable to rename file: " & ex.Message
                 c.Show()
             End Try
 
@@ -613,7 +613,7 @@ Public Class fmgrv2
                 My.Computer.FileSystem.DeleteFile(currentlocation + DataGridView2.CurrentCell.Value.ToString)
                 ICEngine.timedInformationBox("fmgrv2", "The file has been deleted.", 3000)
             Catch ex As Exception
-                ICEngine.timedInformationBox("fmgrv2", "The file was not deleted: " & ex.Message.ToString, 5000)
+                ICEngine.timedInformationBox("fmgrv2", "The file was not deleted: " & ex.Message, 5000)
             End Try
             ' Reloads whether or not the delete succeeded.
             superreload2()
@@ -631,7 +631,7 @@ Public Class fmgrv2
                 My.Computer.FileSystem.WriteAllText(currentlocation + f.TextBox1.Text, f.TextBox2.Text, False)
             Catch ex As Exception
                 Dim g As New successbox
-                g.Label2.Text = "Failed to write new file: " & ex.Message.ToString
+                g.Label2.Text = "Failed to write new file: " & ex.Message
                 g.Show()
             End Try
 
@@ -667,7 +667,7 @@ Public Class fmgrv2
             ' are shared. Case Else just navigates to the current text again.
             Button3.PerformClick()
         Catch ex As Exception
-            Form1.unsignedAppCrashLog = ex.Message.ToString
+            Form1.unsignedAppCrashLog = ex.Message
             Form1.UnsignedAppCrashTag = "fmgrv2"
             Form1.UnsignedCrash()
         End Try
@@ -691,7 +691,7 @@ Public Class fmgrv2
         Catch ex As Exception
             Dim crash As New AppCrash
             crash.Tag = "Embedded MD5 This"
-            crash.TextBox1.Text = crash.TextBox1.Text & System.Environment.NewLine & "An error occurred whilst loading eMD5 This Module: " & ex.Message.ToString
+            crash.TextBox1.Text = crash.TextBox1.Text & System.Environment.NewLine & "An error occurred whilst loading eMD5 This Module: " & ex.Message
             crash.Show()
         End Try
     End Sub
@@ -805,7 +805,7 @@ Public Class fmgrv2
                     superreload2()
                 Catch exa As Exception
                     Dim b As New successbox
-                    b.Label2.Text = "Unable to create folder: " & ex.Message.ToString
+                    b.Label2.Text = "Unable to create folder: " & ex.Message
                     b.Show()
                 End Try
 
@@ -843,7 +843,7 @@ Public Class fmgrv2
                 My.Computer.FileSystem.WriteAllText(currentlocation + f.TextBox1.Text, f.TextBox2.Text, False)
             Catch ex As Exception
                 Dim g As New successbox
-                g.Label2.Text = "Failed to write new file: " & ex.Message.ToString
+                g.Label2.Text = "Failed to write new file: " & ex.Message
                 g.Show()
             End Try
 
@@ -870,7 +870,7 @@ Public Class fmgrv2
                     superreload2()
                 Catch exa As Exception
                     Dim b As New successbox
-                    b.Label2.Text = "Unable to create folder: " & ex.Message.ToString
+                    b.Label2.Text = "Unable to create folder: " & ex.Message
                     b.Show()
                 End Try
 

@@ -21,7 +21,7 @@ Public Class loader
             Try
                 OSName = My.Computer.Info.OSFullName
             Catch ex As Exception
-                errorHandler("loader", ex.Message.ToString)
+                errorHandler("loader", ex.Message)
             End Try
             Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
         End If

@@ -17,7 +17,7 @@ Public Class parsetext
                 Me.Text = "parsetext | " & file
                 log("[parsetext] init finished!")
             Catch ex As Exception
-                log("[parsetext] an error occurred loading the file..." & ex.Message.ToString)
+                log("[parsetext] an error occurred loading the file..." & ex.Message)
             End Try
         Else
             errorHandler("parsetext text viewer", "The file requested could not be found. It may have been moved or deleted.")

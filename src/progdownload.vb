@@ -27,10 +27,10 @@ Module progdownload
         Catch ex As Exception
             ' This only catches errors raised before the transfer starts, such as a malformed url
             ' from New Uri.
-            log("progdownload --> Download failed: " & ex.Message.ToString)
+            log("progdownload --> Download failed: " & ex.Message)
             downloadFailure = True
             downloadfinished = True
-            downloadFailureReason = ex.Message.ToString
+            downloadFailureReason = ex.Message
         End Try
     End Sub
     Private Sub DownloadProgress(sender As Object, e As DownloadProgressChangedEventArgs)
@@ -40,9 +40,9 @@ Module progdownload
     Private Sub DownloadComplete(sender As Object, e As ComponentModel.AsyncCompletedEventArgs)
         Console.WriteLine("Download complete.")
         If e.Error IsNot Nothing Then
-            log("progdownload --> Download failed: " & e.Error.Message.ToString)
+            log("progdownload --> Download failed: " & e.Error.Message)
             downloadFailure = True
-            downloadFailureReason = e.Error.Message.ToString
+            downloadFailureReason = e.Error.Message
         End If
         downloadfinished = True
     End Sub

@@ -187,7 +187,7 @@ Public Class seccent
         Try
             Process.Start(updpath, updpathargs)
         Catch ex As Exception
-            errorHandler("Security Centre", ex.Message.ToString)
+            errorHandler("Security Centre", ex.Message)
         End Try
     End Sub
 
@@ -195,7 +195,7 @@ Public Class seccent
         Try
             Process.Start(guipath, guipathargs)
         Catch ex As Exception
-            errorHandler("Security Centre", ex.Message.ToString)
+            errorHandler("Security Centre", ex.Message)
         End Try
     End Sub
 
@@ -209,7 +209,7 @@ Public Class seccent
                     showNotifcation(My.Resources.wrsaico, "Scan Started", "Scan of C:\ Started.", True, 5000)
                 Catch ex As Exception
                     showNotifcation(My.Resources.wrsaico, "Scan failed.", "See system log for info.", True, 5000)
-                    log("Unable to start system scan using " & monav & ". The returned error was " & ex.Message.ToString)
+                    log("Unable to start system scan using " & monav & ". The returned error was " & ex.Message)
                 End Try
             Case "Webroot SecureAnywhere Antivirus (WOW64)"
                 Try
@@ -217,7 +217,7 @@ Public Class seccent
                     showNotifcation(My.Resources.wrsaico, "Scan Started", "Scan of C:\ Started.", True, 5000)
                 Catch ex As Exception
                     showNotifcation(My.Resources.wrsaico, "Scan failed.", "See system log for info.", True, 5000)
-                    log("Unable to start system scan using " & monav & ". The returned error was " & ex.Message.ToString)
+                    log("Unable to start system scan using " & monav & ". The returned error was " & ex.Message)
                 End Try
             Case "Microsoft Windows Defender"
                 Try

@@ -39,7 +39,7 @@ Public Class shelldet
                     Try
                         process.Kill()
                     Catch ex As Exception
-                        ICEngine.errorHandler("shelldet", "Unable to close the requested Shell: " & ex.Message.ToString)
+                        ICEngine.errorHandler("shelldet", "Unable to close the requested Shell: " & ex.Message)
                         Try
                             process.Close()
                         Catch ex2 As Exception

@@ -130,19 +130,19 @@ Public Class testcent
 
                     Catch ex As Exception
                         If liner = 0 Then
-                            line(0) = ex.Message.ToString
+                            line(0) = ex.Message
                             liner += 1
                         ElseIf liner = 1 Then
-                            line(1) = ex.Message.ToString
+                            line(1) = ex.Message
                             liner += 1
                         ElseIf liner = 2 Then
-                            line(2) = ex.Message.ToString
+                            line(2) = ex.Message
                             liner += 1
                         ElseIf liner = 3 Then
-                            line(3) = ex.Message.ToString
+                            line(3) = ex.Message
                             liner += 1
                         End If
-                        OngoingThing.Log("[" & Text & "] [ERROR] During " & queryArry(i).ToString & " == " & ex.Message.ToString)
+                        OngoingThing.Log("[" & Text & "] [ERROR] During " & queryArry(i).ToString & " == " & ex.Message)
                     End Try
                 Next
                 If liner = 0 Then
@@ -161,7 +161,7 @@ Public Class testcent
 
 
         Catch ex As Exception
-            OngoingThing.Log("[" & Text & "] [ERROR] " & ex.Message.ToString)
+            OngoingThing.Log("[" & Text & "] [ERROR] " & ex.Message)
         End Try
     End Function
 
@@ -186,13 +186,13 @@ Public Class testcent
 
                     MsgBox(itema.ToString)
                 Catch ex As Exception
-                    OngoingThing.Log("[" & Text & "] [ERROR] During " & TextBox1.Text & " == " & ex.Message.ToString)
+                    OngoingThing.Log("[" & Text & "] [ERROR] During " & TextBox1.Text & " == " & ex.Message)
                 End Try
             Next
 
 
         Catch ex As Exception
-            OngoingThing.Log("[" & Text & "] [ERROR] During " & TextBox1.Text & " == " & ex.Message.ToString)
+            OngoingThing.Log("[" & Text & "] [ERROR] During " & TextBox1.Text & " == " & ex.Message)
         End Try
     End Sub
 End Class

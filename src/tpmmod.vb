@@ -14,7 +14,7 @@ Module tpmmod
             Try
                 DeleteFile("c:\cgui\tpm.inf")
             Catch ex As Exception
-                log("[tpmmod] Unable to delete old tpm info file. Latest information might be wrong. " & ex.Message.ToString)
+                log("[tpmmod] Unable to delete old tpm info file. Latest information might be wrong. " & ex.Message)
             End Try
         End If
         Dim tpmProcess As New Process
@@ -41,7 +41,7 @@ Module tpmmod
                 If tpminfo.Contains("-TPM Has Vulnerable Firmware: True") Then TPMVulnerable = True
                 Return True
             Catch ex As Exception
-                log("[tpmmod] Unable to read TPM information: " & ex.Message.ToString)
+                log("[tpmmod] Unable to read TPM information: " & ex.Message)
                 Return False
             End Try
         Else
@@ -58,7 +58,7 @@ Module tpmmod
             Try
                 DeleteFile("c:\cgui\tpm.inf")
             Catch ex As Exception
-                log("[tpmmod] Unable to delete old tpm info file. Latest information might be wrong. " & ex.Message.ToString)
+                log("[tpmmod] Unable to delete old tpm info file. Latest information might be wrong. " & ex.Message)
             End Try
         End If
         Dim tpmProcess As New Process
@@ -77,7 +77,7 @@ Module tpmmod
                 Dim tpminfo As String = My.Computer.FileSystem.ReadAllText("C:\cgui\tpm.inf")
                 Return tpminfo
             Catch ex As Exception
-                log("[tpmmod] Unable to read TPM information: " & ex.Message.ToString)
+                log("[tpmmod] Unable to read TPM information: " & ex.Message)
                 Return False
             End Try
         Else
