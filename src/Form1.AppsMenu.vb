@@ -76,7 +76,7 @@ Partial Public Class Form1
         Dim SysPaths As String() = {iSysPath & "cmmon32.exe", "c:\windows\notepad.exe", iSysPath & "iscsicpl.exe", iSysPath & "lusrmgr.msc", iSysPath & "taskmgr.exe", iSysPath & "dvdplay.exe", iSysPath & "certmgr.msc", iSysPath & "compmgmt.msc", iSysPath & "diskpart.exe", iSysPath & "diskmgmt.msc", iSysPath & "devmgmt.msc", iSysPath & "eventvwr.exe", iSysPath & "mstsc.exe"}
         Dim SysPathItems As ToolStripMenuItem() = {RunProgramToolStripMenuItem, ToolStripMenuItem40, ToolStripMenuItem51, ToolStripMenuItem53, WindowsTaskManagerToolStripMenuItem, ToolStripMenuItem48, ToolStripMenuItem31, ToolStripMenuItem33, ToolStripMenuItem30, ToolStripMenuItem32, ToolStripMenuItem35, ToolStripMenuItem34, ToolStripMenuItem38}
         For s = 0 To SysPaths.Length - 1
-            OngoingThing.Log("Checking for " & SysPaths(s).ToString)
+            OngoingThing.Log("Checking for " & SysPaths(s))
             If ICEngine.CheckForFile(SysPaths(s)) = True Then
                 OngoingThing.Log("Found, attempting to set icon...")
                 ' A failure to read one icon is only logged, so the remaining system tools are
@@ -155,15 +155,15 @@ Partial Public Class Form1
         "avant",
         "C:\Program Files\Internet Explorer\iexplore.exe"}
         For l As Integer = 0 To LocalAppName.Length - 1
-            OngoingThing.Log("[F1] Detecting " & LocalAppName(l).ToString)
+            OngoingThing.Log("[F1] Detecting " & LocalAppName(l))
             If ICEngine.CheckForFile(LocalAppPath(l)) Then
-                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l))
                 ' Menu entries are created only for files that exist at the moment this method
                 ' runs.
                 CreateMenuItem(MenuInternet, LocalAppName(l), LocalAppPath(l))
 
             Else
-                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l))
             End If
         Next
 
@@ -176,13 +176,13 @@ Partial Public Class Form1
         "c:\cgui\coregui-mal.exe",
         "c:\cgui\mbstrap.exe"}
         For l As Integer = 0 To LocalAppName.Length - 1
-            OngoingThing.Log("[F1] Detecting " & LocalAppName(l).ToString)
+            OngoingThing.Log("[F1] Detecting " & LocalAppName(l))
             If ICEngine.CheckForFile(LocalAppPath(l)) Then
-                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l))
                 CreateMenuItem(MenuCoreGUI, LocalAppName(l), LocalAppPath(l))
 
             Else
-                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l))
             End If
         Next
 
@@ -194,12 +194,12 @@ Partial Public Class Form1
         "C:\Program Files\SteelSeries\SteelSeries Engine 3\SteelSeriesEngine3Client.exe",
         "C:\Program Files (x86)\MSI Afterburner\MSIAfterburner.exe"}
         For l As Integer = 0 To LocalAppName.Length - 1
-            OngoingThing.Log("[F1] Detecting " & LocalAppName(l).ToString)
+            OngoingThing.Log("[F1] Detecting " & LocalAppName(l))
             If ICEngine.CheckForFile(LocalAppPath(l)) Then
-                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l))
                 CreateMenuItem(MenuHWControl, LocalAppName(l), LocalAppPath(l))
             Else
-                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l))
             End If
         Next
 
@@ -207,12 +207,12 @@ Partial Public Class Form1
         LocalAppName = {"CrystalDiskInfo", "CrystalDiskMark", "Disk Management", "Diskpart", "Kingston SSD Manager", "KIOXIA SSD Utility", "WD/SanDisk SSD Dashboard", "WinDirStat", "TreeSize Free"}
         LocalAppPath = {"C:\Program Files\CrystalDiskMark8\DiskInfo64.exe", "C:\Program Files\CrystalDiskMark8\DiskMark64.exe", "c:\windows\system32\diskmgmt.msc", "c:\windows\system32\diskpart.exe", "C:\Program Files (x86)\Kingston_SSD_Manager\KSM.exe", "C:\Program Files (x86)\KIOXIA Corporation\SSD Utility\SSDUtility.exe", "C:\Program Files (x86)\Western Digital\SSD Dashboard\Dashboard.exe", "c:\program files (x86)\windirstat\windirstat.exe", "c:\program files (x86)\JAM Software\TreeSize Free\TreeSizeFree.exe"}
         For l As Integer = 0 To LocalAppName.Length - 1
-            OngoingThing.Log("[F1] Detecting " & LocalAppName(l).ToString)
+            OngoingThing.Log("[F1] Detecting " & LocalAppName(l))
             If ICEngine.CheckForFile(LocalAppPath(l)) Then
-                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l))
                 CreateMenuItem(MenuDiskManagement, LocalAppName(l), LocalAppPath(l))
             Else
-                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l))
             End If
         Next
 
@@ -220,13 +220,13 @@ Partial Public Class Form1
         LocalAppName = {"7-Zip", "FileZilla FTP Client", "Windows Explorer"}
         LocalAppPath = {"C:\Program Files\7-Zip\7zFM.exe", "C:\Program Files\FileZilla FTP Client\filezilla.exe", "c:\windows\explorer.exe"}
         For l As Integer = 0 To LocalAppName.Length - 1
-            OngoingThing.Log("[F1] Detecting " & LocalAppName(l).ToString)
+            OngoingThing.Log("[F1] Detecting " & LocalAppName(l))
             If ICEngine.CheckForFile(LocalAppPath(l)) Then
-                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l))
                 CreateMenuItem(MenuFileAndCompression, LocalAppName(l), LocalAppPath(l))
 
             Else
-                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l))
             End If
         Next
 
@@ -234,12 +234,12 @@ Partial Public Class Form1
         LocalAppName = {"Resource Hacker", "Visual Studio 2022 (Community)"}
         LocalAppPath = {"c:\program files (x86)\Resource Hacker\ResourceHacker.exe", "C:\Program Files\Microsoft Visual Studio\2022\Community\Common7\IDE\devenv.exe"}
         For l As Integer = 0 To LocalAppName.Length - 1
-            OngoingThing.Log("[F1] Detecting " & LocalAppName(l).ToString)
+            OngoingThing.Log("[F1] Detecting " & LocalAppName(l))
             If ICEngine.CheckForFile(LocalAppPath(l)) Then
-                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l))
                 CreateMenuItem(MenuDevelopment, LocalAppName(l), LocalAppPath(l))
             Else
-                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l))
             End If
         Next
 
@@ -247,12 +247,12 @@ Partial Public Class Form1
         LocalAppName = {"Advanced IP Scanner", "WireShark"}
         LocalAppPath = {"C:\Program Files (x86)\Advanced IP Scanner\advanced_ip_scanner.exe", "c:\program files\wireshark\wireshark.exe"}
         For l As Integer = 0 To LocalAppName.Length - 1
-            OngoingThing.Log("[F1] Detecting " & LocalAppName(l).ToString)
+            OngoingThing.Log("[F1] Detecting " & LocalAppName(l))
             If ICEngine.CheckForFile(LocalAppPath(l)) Then
-                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l))
                 CreateMenuItem(MenuNetwork, LocalAppName(l), LocalAppPath(l))
             Else
-                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l))
             End If
         Next
 
@@ -260,12 +260,12 @@ Partial Public Class Form1
         LocalAppName = {"APC Device IP Configuration Utility"}
         LocalAppPath = {"C:\Program Files (x86)\Schneider Electric\Device IP Utility\Device IP Configuration Utility.exe"}
         For l As Integer = 0 To LocalAppName.Length - 1
-            OngoingThing.Log("[F1] Detecting " & LocalAppName(l).ToString)
+            OngoingThing.Log("[F1] Detecting " & LocalAppName(l))
             If ICEngine.CheckForFile(LocalAppPath(l)) Then
-                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l))
                 CreateMenuItem(MenuUPS, LocalAppName(l), LocalAppPath(l))
             Else
-                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l))
             End If
         Next
 
@@ -273,12 +273,12 @@ Partial Public Class Form1
         LocalAppName = {"HandBrake", "OBS Studio (32-Bit)", "Windows Media Player", "VEGAS Pro 17.0", "VLC Media Player"}
         LocalAppPath = {"C:\Program Files\HandBrake\HandBrake.exe", "C:\Program Files (x86)\obs-studio\bin\32bit\obs32.exe", "C:\Program Files\Windows Media Player\wmplayer.exe", "C:\Program Files\VEGAS\VEGAS Pro 17.0\vegas170.exe", "C:\Program Files\VideoLAN\VLC\vlc.exe"}
         For l As Integer = 0 To LocalAppName.Length - 1
-            OngoingThing.Log("[F1] Detecting " & LocalAppName(l).ToString)
+            OngoingThing.Log("[F1] Detecting " & LocalAppName(l))
             If ICEngine.CheckForFile(LocalAppPath(l)) Then
-                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l))
                 CreateMenuItem(MenuVideo, LocalAppName(l), LocalAppPath(l))
             Else
-                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l))
             End If
         Next
 
@@ -286,12 +286,12 @@ Partial Public Class Form1
         LocalAppName = {"MSINFO32", "Notepad", "Windows File Explorer", "Command Prompt", "Control Panel"}
         LocalAppPath = {"c:\windows\system32\msinfo32.exe", "c:\windows\notepad.exe", "C:\windows\explorer.exe", "C:\windows\system32\cmd.exe", "C:\windows\system32\control.exe"}
         For l As Integer = 0 To LocalAppName.Length - 1
-            OngoingThing.Log("[F1] Detecting " & LocalAppName(l).ToString)
+            OngoingThing.Log("[F1] Detecting " & LocalAppName(l))
             If ICEngine.CheckForFile(LocalAppPath(l)) Then
-                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l))
                 CreateMenuItem(MenuSystem, LocalAppName(l), LocalAppPath(l))
             Else
-                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l))
             End If
         Next
 
@@ -300,12 +300,12 @@ Partial Public Class Form1
         LocalAppName = {"Microsoft Access", "Microsoft Excel", "Microsoft Publisher", "Microsoft OneNote", "Microsoft Outlook", "Microsoft PowerPoint", "Microsoft Word"}
         LocalAppPath = {OfficePath & "MSACCESS.exe", OfficePath & "EXCEL.EXE", OfficePath & "MSPUB.exe", OfficePath & "ONENOTE.exe", OfficePath & "OUTLOOK.EXE", OfficePath & "POWERPNT.exe", OfficePath & "WINWORD.exe"}
         For l As Integer = 0 To LocalAppName.Length - 1
-            OngoingThing.Log("[F1] Detecting " & LocalAppName(l).ToString)
+            OngoingThing.Log("[F1] Detecting " & LocalAppName(l))
             If ICEngine.CheckForFile(LocalAppPath(l)) Then
-                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l))
                 CreateMenuItem(MenuOffice, LocalAppName(l), LocalAppPath(l))
             Else
-                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l))
             End If
         Next
 
@@ -313,12 +313,12 @@ Partial Public Class Form1
         LocalAppName = {"Audacity", "iTunes", "WinAMP"}
         LocalAppPath = {"c:\Program Files (x86)\Audacity\Audacity.exe", "C:\Program Files\iTunes\iTunes.exe", "C:\Program Files (x86)\Winamp\winamp.exe"}
         For l As Integer = 0 To LocalAppName.Length - 1
-            OngoingThing.Log("[F1] Detecting " & LocalAppName(l).ToString)
+            OngoingThing.Log("[F1] Detecting " & LocalAppName(l))
             If ICEngine.CheckForFile(LocalAppPath(l)) Then
-                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Detected, polling: " & LocalAppName(l))
                 CreateMenuItem(MenuAudio, LocalAppName(l), LocalAppPath(l))
             Else
-                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l).ToString)
+                OngoingThing.Log("[F1] Not Detected: " & LocalAppName(l))
             End If
         Next
 
@@ -347,22 +347,22 @@ Partial Public Class Form1
             ' This reads the all-users Start menu; the entries go under ToolStripMenuItem27. If
             ' the Programs folder is missing, GetDirectories throws and the Catch below logs it.
             Dim startmenutopdir As String = Environment.GetFolderPath(Environment.SpecialFolder.CommonStartMenu)
-            Dim startmenuhasdir As String = startmenutopdir & "\Programs\"
+            Dim programsDir As String = startmenutopdir & "\Programs\"
 
-            For Each folder As String In My.Computer.FileSystem.GetDirectories(startmenuhasdir)
+            For Each folder As String In My.Computer.FileSystem.GetDirectories(programsDir)
                 ' Strips the Programs prefix to leave the folder name, e.g.
                 ' "C:\ProgramData\Microsoft\Windows\Start Menu\Programs\Accessories" becomes
                 ' "Accessories". Replace removes every occurrence, not just the leading one.
-                Dim tempf = folder.Replace(startmenuhasdir, Nothing)
+                Dim folderName = folder.Replace(programsDir, Nothing)
                 ' CreateMenuItemDigDown returns the submenu that the folder's files are added to.
-                Dim digdowntemp As ToolStripMenuItem = CreateMenuItemDigDown(ToolStripMenuItem27, tempf.ToString, folder.ToString)
+                Dim folderMenu As ToolStripMenuItem = CreateMenuItemDigDown(ToolStripMenuItem27, folderName, folder)
 
                 'check nests?
                 'https://www.dreamincode.net/forums/topic/270244-getting-a-files-full-path/
                 Dim files As Integer = 0
 
-                For Each File As String In My.Computer.FileSystem.GetFiles(folder)
-                    CreateMenuItem(digdowntemp, Path.GetFileNameWithoutExtension(File.ToString), File.ToString) 'create NOT digdown (nested two levels in)
+                For Each shortcut As String In My.Computer.FileSystem.GetFiles(folder)
+                    CreateMenuItem(folderMenu, Path.GetFileNameWithoutExtension(shortcut), shortcut) 'create NOT digdown (nested two levels in)
                     files = files + 1
                 Next
 
@@ -372,16 +372,16 @@ Partial Public Class Form1
 
                     'try the nested
                     For Each folderN As String In My.Computer.FileSystem.GetDirectories(folder)
-                        Dim tempfN = folderN.Replace(startmenuhasdir, Nothing)
+                        Dim subfolderName = folderN.Replace(programsDir, Nothing)
                         ' Removes "Parent\" from the relative path, e.g. "Accessories\System
                         ' Tools" becomes "System Tools".
-                        tempfN = tempfN.Replace(digdowntemp.Text.ToString & "\", Nothing)
+                        subfolderName = subfolderName.Replace(folderMenu.Text & "\", Nothing)
 
                         'this will break anytime a mainmenu > submenu > submenu2next_one
-                        Dim digdowntempN As ToolStripMenuItem = CreateMenuItemDigDown(digdowntemp, tempfN.ToString, folderN.ToString)
+                        Dim subfolderMenu As ToolStripMenuItem = CreateMenuItemDigDown(folderMenu, subfolderName, folderN)
 
-                        For Each File As String In My.Computer.FileSystem.GetFiles(folderN)
-                            CreateMenuItem(digdowntempN, Path.GetFileNameWithoutExtension(File.ToString), File.ToString) 'create NOT digdown (nested two levels in)
+                        For Each shortcut As String In My.Computer.FileSystem.GetFiles(folderN)
+                            CreateMenuItem(subfolderMenu, Path.GetFileNameWithoutExtension(shortcut), shortcut) 'create NOT digdown (nested two levels in)
                         Next
                     Next
                 End If
@@ -401,18 +401,18 @@ Partial Public Class Form1
             ' folders go under ToolStripMenuItem54, the same parent that was pruned for empty
             ' menus above.
             Dim startmenutopdir As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
-            Dim startmenuhasdir As String = startmenutopdir & "\Microsoft\Windows\Start Menu\Programs\"
+            Dim programsDir As String = startmenutopdir & "\Microsoft\Windows\Start Menu\Programs\"
 
-            For Each folder As String In My.Computer.FileSystem.GetDirectories(startmenuhasdir)
-                Dim tempf = folder.Replace(startmenuhasdir, Nothing)
-                Dim digdowntemp As ToolStripMenuItem = CreateMenuItemDigDown(ToolStripMenuItem54, tempf.ToString, folder.ToString)
+            For Each folder As String In My.Computer.FileSystem.GetDirectories(programsDir)
+                Dim folderName = folder.Replace(programsDir, Nothing)
+                Dim folderMenu As ToolStripMenuItem = CreateMenuItemDigDown(ToolStripMenuItem54, folderName, folder)
 
                 'check nests?
                 'https://www.dreamincode.net/forums/topic/270244-getting-a-files-full-path/
                 Dim files As Integer = 0
 
-                For Each File As String In My.Computer.FileSystem.GetFiles(folder)
-                    CreateMenuItem(digdowntemp, Path.GetFileNameWithoutExtension(File.ToString), File.ToString) 'create NOT digdown (nested two levels in)
+                For Each shortcut As String In My.Computer.FileSystem.GetFiles(folder)
+                    CreateMenuItem(folderMenu, Path.GetFileNameWithoutExtension(shortcut), shortcut) 'create NOT digdown (nested two levels in)
                     files = files + 1
                 Next
 
@@ -420,29 +420,29 @@ Partial Public Class Form1
 
                     'try the nested
                     For Each folderN As String In My.Computer.FileSystem.GetDirectories(folder)
-                        Dim tempfN = folderN.Replace(startmenuhasdir, Nothing)
+                        Dim subfolderName = folderN.Replace(programsDir, Nothing)
                         ' "Parent\" is removed first, then every backslash. For example,
                         ' "Tools\Sub" becomes "Sub".
-                        tempfN = tempfN.Replace(digdowntemp.Text.ToString & "\", Nothing)
-                        tempfN = tempfN.Replace("\", Nothing)
+                        subfolderName = subfolderName.Replace(folderMenu.Text & "\", Nothing)
+                        subfolderName = subfolderName.Replace("\", Nothing)
 
                         'this will break anytime a mainmenu > submenu > submenu2next_one
-                        Dim digdowntempN As ToolStripMenuItem = CreateMenuItemDigDown(digdowntemp, tempfN.ToString, folderN.ToString)
+                        Dim subfolderMenu As ToolStripMenuItem = CreateMenuItemDigDown(folderMenu, subfolderName, folderN)
 
-                        For Each File As String In My.Computer.FileSystem.GetFiles(folderN)
-                            CreateMenuItem(digdowntempN, Path.GetFileNameWithoutExtension(File.ToString), File.ToString) 'create NOT digdown (nested two levels in)
+                        For Each shortcut As String In My.Computer.FileSystem.GetFiles(folderN)
+                            CreateMenuItem(subfolderMenu, Path.GetFileNameWithoutExtension(shortcut), shortcut) 'create NOT digdown (nested two levels in)
                         Next
 
                         'Determine if a triple level directory is detected here. Then a nested within a nested is needed.
-                        Dim deepdivefiles As Integer = 0
+                        Dim thirdLevelDirCount As Integer = 0
                         ' Only this per-user scan goes a third level deep. The count tells whether
                         ' any third-level folders exist under folderN.
                         Log("Checking for triple level directories...")
-                        For Each deepdivef As String In My.Computer.FileSystem.GetDirectories(folderN)
-                            Log("Checking for triple level directories..." & deepdivef.ToString)
-                            deepdivefiles = deepdivefiles + 1
+                        For Each thirdLevelDir As String In My.Computer.FileSystem.GetDirectories(folderN)
+                            Log("Checking for triple level directories..." & thirdLevelDir)
+                            thirdLevelDirCount = thirdLevelDirCount + 1
                         Next
-                        If deepdivefiles = 0 Then
+                        If thirdLevelDirCount = 0 Then
                             Log("Checking for triple level directories...none found")
                             ' nexttier sits at the end of the folderN loop body, so this jumps
                             ' straight to the next second-level folder.
@@ -450,20 +450,20 @@ Partial Public Class Form1
                         End If
 
                         'digdown the tier, aka do the next tier down to see if there is a file or folder..
-                        For Each deepdivef As String In My.Computer.FileSystem.GetDirectories(folderN)
-                            Log("Deep dive: " & deepdivef.ToString & " [[[[IN DIR]]]] " & folderN.ToString)
+                        For Each thirdLevelDir As String In My.Computer.FileSystem.GetDirectories(folderN)
+                            Log("Deep dive: " & thirdLevelDir & " [[[[IN DIR]]]] " & folderN)
                             ' The Programs prefix, the top-level folder name and all backslashes
                             ' are removed from the third-level path to form the submenu text.
-                            Dim tempdeepdive = deepdivef.Replace(startmenuhasdir, Nothing)
-                            tempdeepdive = tempdeepdive.Replace(digdowntemp.Text.ToString, Nothing)
-                            tempdeepdive = tempdeepdive.Replace("\", Nothing)
+                            Dim thirdLevelName = thirdLevelDir.Replace(programsDir, Nothing)
+                            thirdLevelName = thirdLevelName.Replace(folderMenu.Text, Nothing)
+                            thirdLevelName = thirdLevelName.Replace("\", Nothing)
 
                             'this will break anytime a mainmenu > submenu > submenu2next_one
-                            Dim digdowntempdeepdive As ToolStripMenuItem = CreateMenuItemDigDown(digdowntempN, tempdeepdive.ToString, deepdivef.ToString)
+                            Dim thirdLevelMenu As ToolStripMenuItem = CreateMenuItemDigDown(subfolderMenu, thirdLevelName, thirdLevelDir)
 
-                            For Each File As String In My.Computer.FileSystem.GetFiles(deepdivef)
-                                Log("Deep dive file discovery: " & File.ToString & " [[[[IN DIR]]]] " & deepdivef.ToString)
-                                CreateMenuItem(digdowntempdeepdive, Path.GetFileNameWithoutExtension(File.ToString), File.ToString) 'create NOT digdown (nested two levels in)
+                            For Each shortcut As String In My.Computer.FileSystem.GetFiles(thirdLevelDir)
+                                Log("Deep dive file discovery: " & shortcut & " [[[[IN DIR]]]] " & thirdLevelDir)
+                                CreateMenuItem(thirdLevelMenu, Path.GetFileNameWithoutExtension(shortcut), shortcut) 'create NOT digdown (nested two levels in)
                             Next
                         Next
 nexttier:

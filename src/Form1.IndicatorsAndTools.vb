@@ -14,12 +14,12 @@ Partial Public Class Form1
     Private Sub ToolStripMenuItem16_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem16.Click
         '' This detects wine.
 
-        Dim iswineEnvDetected As Integer = DetermineIfWineResults() '' Host new function to detect wine.
+        Dim wineChecksPassed As Integer = DetermineIfWineResults() '' Host new function to detect wine.
         ' Only 4 or 5 of the 5 checks count as Wine, so 3/5 is still reported as not Wine.
-        If iswineEnvDetected > 3 Then
-            MsgBox("CoreGUI determined that this system IS running Wine. " & CStr(iswineEnvDetected) & "/5 results passed.", vbOKOnly)
+        If wineChecksPassed > 3 Then
+            MsgBox("CoreGUI determined that this system IS running Wine. " & wineChecksPassed & "/5 results passed.", vbOKOnly)
         Else
-            MsgBox("CoreGUI determined that this system is NOT running Wine. " & CStr(iswineEnvDetected) & "/5 results passed.", vbOKOnly)
+            MsgBox("CoreGUI determined that this system is NOT running Wine. " & wineChecksPassed & "/5 results passed.", vbOKOnly)
         End If
 
 
@@ -41,9 +41,9 @@ Partial Public Class Form1
 
     Private Sub ModularityTestToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ModularityTestToolStripMenuItem.Click
         ' Cancel on either prompt returns an empty string, and that value is passed on unchecked.
-        Dim dpth As String = InputBox("Enter DLL location")
-        Dim appid As String = InputBox("Enter application name")
-        lowDLL(dpth, appid, True)
+        Dim dllPath As String = InputBox("Enter DLL location")
+        Dim applicationName As String = InputBox("Enter application name")
+        lowDLL(dllPath, applicationName, True)
     End Sub
 #End Region
     Private Sub curnet_Click_1(sender As Object, e As EventArgs) Handles curnet.Click, NetworkSettingsToolStripMenuItem.Click
@@ -164,8 +164,8 @@ Partial Public Class Form1
 
     Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs)
         ' Each click creates a new window, so repeated clicks open several copies.
-        Dim nou As New dockwatch
-        nou.Show()
+        Dim window As New dockwatch
+        window.Show()
     End Sub
 
     Private Sub curscrnres_DoubleClick(sender As Object, e As EventArgs) Handles curscrnres.DoubleClick
@@ -184,8 +184,8 @@ Partial Public Class Form1
 
     '' Parse MD5
     Private Sub ToolStripMenuItem29_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem29.Click
-        Dim hsh As New MD5_This
-        hsh.Show()
+        Dim window As New MD5_This
+        window.Show()
     End Sub
 
 
@@ -291,8 +291,8 @@ Partial Public Class Form1
         If curav = "wrsa" Then
             ContextMenuStrip2.Show(Cursor.Position)
         Else
-            Dim foo As New seccent
-            foo.Show()
+            Dim window As New seccent
+            window.Show()
         End If
     End Sub
 
@@ -320,8 +320,8 @@ Partial Public Class Form1
         CoreSettingsV4.Show()
     End Sub
     Private Sub AVToolkitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AVToolkitToolStripMenuItem.Click
-        Dim foo As New seccent
-        foo.Show()
+        Dim window As New seccent
+        window.Show()
     End Sub
 
     Private Sub hpiloconsMenuItem_Click(sender As Object, e As EventArgs) Handles hpiloconsMenuItem.Click
@@ -362,13 +362,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripMenuItem40_Click(sender As Object, e As EventArgs)
-        Dim foo As New KnownIssues
-        foo.Show()
+        Dim window As New KnownIssues
+        window.Show()
     End Sub
 
     Private Sub ToolStripMenuItem40_Click_1(sender As Object, e As EventArgs) Handles ToolStripMenuItem40.Click
-        Dim foo As New notespad
-        foo.Show()
+        Dim window As New notespad
+        window.Show()
     End Sub
 
 
@@ -424,8 +424,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Fmgrv3ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Fmgrv3ToolStripMenuItem.Click
-        Dim foo As New fmgrv2
-        foo.Show()
+        Dim window As New fmgrv2
+        window.Show()
     End Sub
 
     Private Sub ToolStripMenuItem55_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem55.Click
@@ -452,22 +452,22 @@ Partial Public Class Form1
 
     Private Sub ToolStripMenuItem57_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem57.Click
         '' DO SCREENCOVER
-        Dim foo As New Form
-        With foo
+        Dim cover As New Form
+        With cover
             .FormBorderStyle = Windows.Forms.FormBorderStyle.None
             .StartPosition = FormStartPosition.Manual
             .Location = New Point(0, 0)
             .BackColor = Color.Black
             ' Covers the whole screen from the top-left corner with a borderless black window.
-            .Size = New Point(GetScreenWidth(), GetScreenHeight())
+            .Size = New Size(GetScreenWidth(), GetScreenHeight())
         End With
-        foo.Show()
-        foo.Refresh()
+        cover.Show()
+        cover.Refresh()
         ' The cover stays for one second. The sleep runs on the UI thread, so the dock takes no
         ' input meanwhile.
         System.Threading.Thread.Sleep(1000)
-        foo.Close()
-        foo.Dispose()
+        cover.Close()
+        cover.Dispose()
 
     End Sub
 
@@ -480,8 +480,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripMenuItem58_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem58.Click
-        Dim foo As New opmv2
-        foo.Show()
+        Dim window As New opmv2
+        window.Show()
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -27,10 +27,10 @@ Partial Public Class Form1
 
     ''' <summary>Opens the crash report with the tag and log that the failing screen set on Form1.</summary>
     Public Sub UnsignedCrash()
-        Dim b As New AppCrash
-        b.Tag = UnsignedAppCrashTag
-        b.TextBox1.AppendText(Environment.NewLine & unsignedAppCrashLog)
-        b.Show()
+        Dim crashReport As New AppCrash
+        crashReport.Tag = UnsignedAppCrashTag
+        crashReport.TextBox1.AppendText(Environment.NewLine & unsignedAppCrashLog)
+        crashReport.Show()
     End Sub
 
     ''' <summary>
@@ -300,10 +300,10 @@ Partial Public Class Form1
         ForceUpdateProcs()
         If ICEngine.readConfig("programs\f1", "DoNotScanAV") <> 1 Then Avmon("detect")
         If ICEngine.readConfig("programs\f1", "DoNotScanScreenconnect") <> 1 Then
-            Dim sc As Boolean = DoesProcessExist("ScreenConnect.ClientService") OrElse DoesProcessExist("ScreenConnect.WindowsClient")
-            If sc <> ICEngine.isBackstagemode Then
-                ICEngine.isBackstagemode = sc
-                If sc Then ICEngine.showNotifcation(My.Resources.about, "ScreenConnect", "ScreenConnect detected.", True, 8)
+            Dim screenConnectRunning As Boolean = DoesProcessExist("ScreenConnect.ClientService") OrElse DoesProcessExist("ScreenConnect.WindowsClient")
+            If screenConnectRunning <> ICEngine.isBackstagemode Then
+                ICEngine.isBackstagemode = screenConnectRunning
+                If screenConnectRunning Then ICEngine.showNotifcation(My.Resources.about, "ScreenConnect", "ScreenConnect detected.", True, 8)
             End If
         End If
     End Sub

@@ -15,14 +15,14 @@ Partial Public Class Form1
     ''' must check its type. The icon always comes from explorer.exe, whatever applocation points
     ''' to.
     ''' </summary>
-    Public Function CreateMenuItemDigDown(menuName As ToolStripMenuItem, appname As String, applocation As String)
+    Public Function CreateMenuItemDigDown(parentMenu As ToolStripMenuItem, appname As String, applocation As String)
         If modernloader.Visible = True Then
             modernloader.label2.Text = "DigDown: " & appname
         End If
         Try
             OngoingThing.Log("[cMI] for " & appname & " started...")
-            Dim OPENAPPITemm As New ToolStripMenuItem
-            With OPENAPPITemm
+            Dim menuItem As New ToolStripMenuItem
+            With menuItem
                 ' LaunchMenuApp passes Tag to Process.Start. If applocation or appname is Nothing,
                 ' ToString throws and the outer Catch returns False without adding the item.
                 .Tag = applocation.ToString
@@ -31,16 +31,16 @@ Partial Public Class Form1
                 .ForeColor = Color.White
                 .ImageScaling = ToolStripItemImageScaling.None
             End With
-            AddHandler OPENAPPITemm.Click, AddressOf LaunchMenuApp
-            AddHandler OPENAPPITemm.MouseEnter, AddressOf InvertText
-            AddHandler OPENAPPITemm.MouseLeave, AddressOf RevertText
+            AddHandler menuItem.Click, AddressOf LaunchMenuApp
+            AddHandler menuItem.MouseEnter, AddressOf InvertText
+            AddHandler menuItem.MouseLeave, AddressOf RevertText
             Try
                 OngoingThing.Log("[STSI] for " & appname & " started...")
-                Dim curIc = Icon.ExtractAssociatedIcon("c:\windows\explorer.exe")
+                Dim extractedIcon = Icon.ExtractAssociatedIcon("c:\windows\explorer.exe")
                 Try
-                    Dim coolBMP As Image = curIc.ToBitmap
-                    curIc.Dispose()
-                    OPENAPPITemm.Image = coolBMP
+                    Dim iconBitmap As Image = extractedIcon.ToBitmap
+                    extractedIcon.Dispose()
+                    menuItem.Image = iconBitmap
                     OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Bst2Alas completed successfully.")
                 Catch ex As Exception
                     OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Failed conversion to bitmap. " & ex.Message)
@@ -49,8 +49,8 @@ Partial Public Class Form1
             Catch ex As Exception
                 OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Procedure GetIcon failed at " & ex.Message)
             End Try
-            menuName.DropDownItems.Add(OPENAPPITemm)
-            Return OPENAPPITemm
+            parentMenu.DropDownItems.Add(menuItem)
+            Return menuItem
         Catch exx As Exception
             OngoingThing.Log("[cMI DigDown] for " & appname & " failed..." & exx.Message)
             Return False
@@ -60,27 +60,27 @@ Partial Public Class Form1
     ''' Returns True or False rather than the item. The icon is read from applocation itself. If
     ''' that read fails, the item is still added, just without an image.
     ''' </summary>
-    Public Function CreateMenuItem(menuName As ToolStripMenuItem, appname As String, applocation As String)
+    Public Function CreateMenuItem(parentMenu As ToolStripMenuItem, appname As String, applocation As String)
         Try
             OngoingThing.Log("[cMI] for " & appname & " started...")
-            Dim OPENAPPITemm As New ToolStripMenuItem
-            With OPENAPPITemm
+            Dim menuItem As New ToolStripMenuItem
+            With menuItem
                 .Tag = applocation.ToString
                 .Text = appname.ToString
                 .BackColor = Color.FromArgb(25, 25, 25)
                 .ForeColor = Color.White
                 .ImageScaling = ToolStripItemImageScaling.None
             End With
-            AddHandler OPENAPPITemm.Click, AddressOf LaunchMenuApp
-            AddHandler OPENAPPITemm.MouseEnter, AddressOf InvertText
-            AddHandler OPENAPPITemm.MouseLeave, AddressOf RevertText
+            AddHandler menuItem.Click, AddressOf LaunchMenuApp
+            AddHandler menuItem.MouseEnter, AddressOf InvertText
+            AddHandler menuItem.MouseLeave, AddressOf RevertText
             Try
                 OngoingThing.Log("[STSI] for " & appname & " started...")
-                Dim curIc = Icon.ExtractAssociatedIcon(applocation)
+                Dim extractedIcon = Icon.ExtractAssociatedIcon(applocation)
                 Try
-                    Dim coolBMP As Image = curIc.ToBitmap
-                    curIc.Dispose()
-                    OPENAPPITemm.Image = coolBMP
+                    Dim iconBitmap As Image = extractedIcon.ToBitmap
+                    extractedIcon.Dispose()
+                    menuItem.Image = iconBitmap
                     OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Bst2Alas completed successfully.")
                 Catch ex As Exception
                     OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Failed conversion to bitmap. " & ex.Message)
@@ -89,7 +89,7 @@ Partial Public Class Form1
             Catch ex As Exception
                 OngoingThing.Log("[F1AutomatedDockApp] [" & applocation & "] Procedure GetIcon failed at " & ex.Message)
             End Try
-            menuName.DropDownItems.Add(OPENAPPITemm)
+            parentMenu.DropDownItems.Add(menuItem)
             Return True
         Catch exx As Exception
             OngoingThing.Log("[cMI] for " & appname & " failed..." & exx.Message)
@@ -139,14 +139,14 @@ Partial Public Class Form1
     ''' Returns True even when the bitmap conversion fails. It returns False only when the icon
     ''' cannot be read from path at all.
     ''' </summary>
-    Public Function SetToolStripIcon(path As String, tt As ToolStripItem)
+    Public Function SetToolStripIcon(path As String, item As ToolStripItem)
         Try
             OngoingThing.Log("[F1AutomatedDockApp] [" & path & "] GetIcon Procedure is running now...")
-            Dim curIc = Icon.ExtractAssociatedIcon(path)
+            Dim extractedIcon = Icon.ExtractAssociatedIcon(path)
             Try
-                Dim coolBMP As Image = curIc.ToBitmap
-                curIc.Dispose()
-                tt.Image = coolBMP
+                Dim iconBitmap As Image = extractedIcon.ToBitmap
+                extractedIcon.Dispose()
+                item.Image = iconBitmap
                 OngoingThing.Log("[F1AutomatedDockApp] [" & path & "] Bst2Alas completed successfully.")
             Catch ex As Exception
                 OngoingThing.Log("[F1AutomatedDockApp] [" & path & "] Failed conversion to bitmap. " & ex.Message)
@@ -227,7 +227,7 @@ Partial Public Class Form1
         Dim yh As Integer = My.Computer.Screen.Bounds.Height - 40
         Dim xw As Integer = My.Computer.Screen.Bounds.Width
         Me.Location = New Point(0, yh)
-        Me.Size = New Point(xw, 40)
+        Me.Size = New Size(xw, 40)
         ToolStrip1.Size = Me.Size
         Me.TopMost = True
         Me.BringToFront()
@@ -238,16 +238,16 @@ Partial Public Class Form1
         Log("[" & My.Application.Info.AssemblyName & "] [F1] [devapphost] is verifying...")
         InitSetup.CheckBox8.CheckState = CheckState.Indeterminate
         Log("[F1] Performing Virtual Machine Check....")
-        Dim s As Boolean
+        Dim showVmWarning As Boolean
         ' Only a value equal to 1 hides the VM warning. Any other value shows it, including False.
         Select Case ICEngine.readConfig("inf", "disVM")
             Case False
-                s = True
+                showVmWarning = True
             Case 1
-                s = False
+                showVmWarning = False
                 Log("[F1] [VMDetect] Reinit returns not to show the VMDetect warning box.")
             Case Else
-                s = True
+                showVmWarning = True
         End Select
         Log("[F1] Checking Win32 api now...")
         Try
@@ -288,7 +288,7 @@ Partial Public Class Form1
             ' isVM is set to True only in the branches above. vmbox is created even when nothing
             ' is shown.
             If isVM = True Then
-                If s = True Then
+                If showVmWarning = True Then
                     vmbox.TopMost = True
                     vmbox.Show()
                 Else
@@ -336,8 +336,8 @@ Partial Public Class Form1
         LuiHandler.Start()
         ' Sizes are fixed here so the bar cannot grow past its docked size. The panel is capped at
         ' the bar's width and 100 pixels high.
-        Me.MaximumSize = New Point(Me.Size.Width, Me.Size.Height)
-        Me.TableLayoutPanel1.MaximumSize = New Point(Me.Size.Width, 100)
+        Me.MaximumSize = New Size(Me.Size.Width, Me.Size.Height)
+        Me.TableLayoutPanel1.MaximumSize = New Size(Me.Size.Width, 100)
         Avmon("detect")
 
         ' Either ScreenConnect process sets isBackstagemode. Because of the ElseIf, at most one
@@ -354,13 +354,13 @@ Partial Public Class Form1
         Me.TopMost = True
         Try
             OngoingThing.Log("Attempting to retrive user name...")
-            Dim UEL As String = My.User.Name
+            Dim userName As String = My.User.Name
             OngoingThing.Log("Detecting computer name to see if fumbled user name...")
-            If UEL.Contains(My.Computer.Name) = True Then
+            If userName.Contains(My.Computer.Name) = True Then
                 OngoingThing.Log("Detecting computer name to see if fumbled user name...caught!")
-                UEL = UEL.Replace(My.Computer.Name, Nothing)
-                UEL = UEL.Replace("\", Nothing)
-                CoreGUIUserToolStripMenuItem.Text = UEL
+                userName = userName.Replace(My.Computer.Name, Nothing)
+                userName = userName.Replace("\", Nothing)
+                CoreGUIUserToolStripMenuItem.Text = userName
                 OngoingThing.Log("Attempting to retrive user name...done!")
             Else
                 OngoingThing.Log("Detecting computer name to see if fumbled user name...NOT caught!")
@@ -380,11 +380,11 @@ Partial Public Class Form1
     ''' "detect" checks MsMpEng, then WRSA, then mbamservice, and the first running one wins. When
     ''' none is found, the dock image changes and curav and detectedAV are cleared. A product is
     ''' announced only when it was not the one detected before. "showgui" acts only when
-    ''' detectedAV is "wrsa". Any other arg, including Nothing, does nothing.
+    ''' detectedAV is "wrsa". Any other action, including Nothing, does nothing.
     ''' </summary>
-    Public Sub Avmon(Optional arg As String = Nothing)
+    Public Sub Avmon(Optional action As String = Nothing)
         Try
-            Select Case arg
+            Select Case action
                 Case "detect"
                     If DoesProcessExist("MsMpEng") = True Then
                         avmondock.Image = My.Resources.avmongood

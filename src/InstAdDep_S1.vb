@@ -2,10 +2,10 @@ Public Class InstAdDep_S1
     Public UnsignedAppCrashTag As String = "Additional Dependancies Installer"
     Public unsignedAppCrashLog As String = "An error occurred but the exception was not received."
     Public Sub unsignedCrash()
-        Dim b As New AppCrash
-        b.Tag = UnsignedAppCrashTag
-        b.TextBox1.AppendText(Environment.NewLine & unsignedAppCrashLog)
-        b.Show()
+        Dim crashReport As New AppCrash
+        crashReport.Tag = UnsignedAppCrashTag
+        crashReport.TextBox1.AppendText(Environment.NewLine & unsignedAppCrashLog)
+        crashReport.Show()
         Me.Close()
     End Sub
 
@@ -22,13 +22,13 @@ Public Class InstAdDep_S1
     Public Async Sub iAD()
         curstat.AppendText(Environment.NewLine & "Welcome to iAD...")
         curstat.AppendText(Environment.NewLine & "Defining...")
-        Dim diradDepCGUI As String = "c:\cgui\autostart"
+        Dim autostartDir As String = "c:\cgui\autostart"
         curstat.AppendText(Environment.NewLine() & "Checking for existing files..")
         Try
             'catcher
             curstat.AppendText(Environment.NewLine & "Catcher enabled.")
             curstat.AppendText(Environment.NewLine & "Verifying folder directories...")
-            If My.Computer.FileSystem.DirectoryExists(diradDepCGUI) Then
+            If My.Computer.FileSystem.DirectoryExists(autostartDir) Then
                 Try
                     curstat.AppendText(Environment.NewLine & "Downloading files...0 of 3")
                     If My.Computer.FileSystem.FileExists("c:\cgui\autostart\cguiwp32.exe") Then
@@ -72,7 +72,7 @@ Public Class InstAdDep_S1
                 End Try
             Else
                 Try
-                    My.Computer.FileSystem.CreateDirectory(diradDepCGUI)
+                    My.Computer.FileSystem.CreateDirectory(autostartDir)
                     iAD()
                 Catch ex As Exception
                     unsignedAppCrashLog = "Required directories could not be created. Please check file permissions for the CGUI folder." &

@@ -29,27 +29,27 @@ Public Class reinit
 
     Public Sub reginit()
         Dim path = "Software\CoreGUI\"
-        Dim items() As String = {"aps", "autostart", "events", "inf", "inst", "programs", "programs\AutomaticUpdates", "programs\bstrap", "programs\coresettings", "programs\f1", "programs\fmgrv2", "programs\OnlineUpdates", "programs\sowarn", "programs\tasklistz", "wallpapers"}
-        ' Every key that cannot be created appends " E:<index into items> - ". For example, a
+        Dim subkeys() As String = {"aps", "autostart", "events", "inf", "inst", "programs", "programs\AutomaticUpdates", "programs\bstrap", "programs\coresettings", "programs\f1", "programs\fmgrv2", "programs\OnlineUpdates", "programs\sowarn", "programs\tasklistz", "wallpapers"}
+        ' Every key that cannot be created appends " E:<index into subkeys> - ". For example, a
         ' failure on programs\f1 (index 9) gives "ivrfs -  E:9 - ".
         exitcodeReinit = "ivrfs - "
 
-        For int As Integer = 0 To items.Length - 1
-            logreinit("Validating " + path + items(int))
+        For keyIndex As Integer = 0 To subkeys.Length - 1
+            logreinit("Validating " + path + subkeys(keyIndex))
             ' Only missing keys are created. Keys that already exist are logged and left as they
             ' are.
-            Dim existingkey = My.Computer.Registry.CurrentUser.OpenSubKey(path + items(int))
+            Dim existingkey = My.Computer.Registry.CurrentUser.OpenSubKey(path + subkeys(keyIndex))
             If existingkey Is Nothing Then
-                log("reinit: Non-existant key: " + items(int))
+                log("reinit: Non-existant key: " + subkeys(keyIndex))
 
-                If createConfigKey(path + items(int)) = True Then
-                    log("reinit: key creation success: " + items(int))
-                    logreinit("Updated " + path + items(int))
+                If createConfigKey(path + subkeys(keyIndex)) = True Then
+                    log("reinit: key creation success: " + subkeys(keyIndex))
+                    logreinit("Updated " + path + subkeys(keyIndex))
                 Else
-                    log("reinit: key creation failure: " + items(int) + ". Please see the log for further details.")
-                    logreinit("FAILURE! " + path + items(int))
+                    log("reinit: key creation failure: " + subkeys(keyIndex) + ". Please see the log for further details.")
+                    logreinit("FAILURE! " + path + subkeys(keyIndex))
 
-                    exitcodeReinit += " E:" & int & " - "
+                    exitcodeReinit += " E:" & keyIndex & " - "
                 End If
 
                 ' Only missing keys move the bar. At 6 each, all 15 keys reach 90 of the default
@@ -57,7 +57,7 @@ Public Class reinit
                 ProgressBar1.Increment(6)
             Else
                 existingkey.Close()
-                log("reinit: key success: " + items(int))
+                log("reinit: key success: " + subkeys(keyIndex))
             End If
         Next
         ' Fills the bar to its maximum whatever was created. For example, with 3 missing keys it

@@ -3,7 +3,7 @@ Public Class safeboot
         upd("Safeboot is starting now...")
         Me.FormBorderStyle = FormBorderStyle.None
         Me.Location = New Point(0, 0)
-        Me.Size = New Point(GetScreenWidth(), GetScreenHeight())
+        Me.Size = New Size(GetScreenWidth(), GetScreenHeight())
         upd("Safeboot is starting now...complete!")
         upd("Letting ICEngine know we're in safe mode.")
         ' Set before the timer starts, so every form loaded by startInit already sees safe mode.
@@ -53,14 +53,14 @@ Public Class safeboot
         upd("Loading F1...")
         Form1.Show()
         upd("Manually configuring F1 now...")
-        Dim hhg As Integer = My.Computer.Screen.Bounds.Height
+        Dim screenHeight As Integer = My.Computer.Screen.Bounds.Height
         ' Docks a 40 px bar on the bottom edge. For example, a 1080 px high screen puts its top at
         ' 1040.
-        Dim fsasize As Integer = hhg - 40
+        Dim dockTop As Integer = screenHeight - 40
         Dim width As Integer = My.Computer.Screen.Bounds.Width
         upd("Relocating F1...")
-        Form1.Location = New Point(0, fsasize)
-        Form1.Size = New Point(width, 40)
+        Form1.Location = New Point(0, dockTop)
+        Form1.Size = New Size(width, 40)
         Form1.ToolStrip1.Size = Form1.Size
         upd("Starting AUPD modules...")
         Form1.AutoUpdateCheck.Start()
@@ -87,8 +87,8 @@ Public Class safeboot
         End If
         upd("Applying DockOverload hotfix now...")
         ' Caps F1 at its docked size so it cannot grow past the bar.
-        Form1.MaximumSize = New Point(Form1.Size.Width, Form1.Size.Height)
-        Form1.TableLayoutPanel1.MaximumSize = New Point(Form1.Size.Width, 100)
+        Form1.MaximumSize = New Size(Form1.Size.Width, Form1.Size.Height)
+        Form1.TableLayoutPanel1.MaximumSize = New Size(Form1.Size.Width, 100)
         upd("Startup complete. Exiting SafeBoot.")
         Me.Close()
     End Sub
