@@ -83,7 +83,7 @@ Partial Public Class CoreSettings
         Try
             ' Each line is prefixed with a newline, so the file, and dqout, start with one empty
             ' line.
-            My.Computer.FileSystem.WriteAllText("C:\cgui\drvq.txt", Environment.NewLine & e.Data.ToString, True)
+            My.Computer.FileSystem.WriteAllText("C:\cgui\drvq.txt", Environment.NewLine & e.Data, True)
         Catch eout As Exception
             ICEngine.log("[CoreSettings] [queryDrivers] Error writing output..." & eout.Message)
         End Try
@@ -323,14 +323,14 @@ Partial Public Class CoreSettings
     ''' is stopped right after Show.
     ''' </summary>
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Dim whreason As New timedSuccessBox
-        whreason.ProgressBar1.Visible = False
-        whreason.Label1.Text = "Firewall Information for Updates"
-        whreason.TextBox1.Text = "To ensure updates can be downloaded and installed without problems, the following domains should be whitelisted on your local and external firewall:" & Environment.NewLine & "www.updates-primary.example (Primary Update Server)" & Environment.NewLine & "coregui.updates-primary.example" & Environment.NewLine & "cloud.mirror-two.example" & Environment.NewLine & "www.mirror-three.example" & Environment.NewLine & Environment.NewLine & "CoreGUI plans to add redundant updating support without use of a CDN, each of these locations will be used."
+        Dim firewallInfoBox As New timedSuccessBox
+        firewallInfoBox.ProgressBar1.Visible = False
+        firewallInfoBox.Label1.Text = "Firewall Information for Updates"
+        firewallInfoBox.TextBox1.Text = "To ensure updates can be downloaded and installed without problems, the following domains should be whitelisted on your local and external firewall:" & Environment.NewLine & "www.updates-primary.example (Primary Update Server)" & Environment.NewLine & "coregui.updates-primary.example" & Environment.NewLine & "cloud.mirror-two.example" & Environment.NewLine & "www.mirror-three.example" & Environment.NewLine & Environment.NewLine & "CoreGUI plans to add redundant updating support without use of a CDN, each of these locations will be used."
         ' Scroll bars are turned on because the host list is longer than the box.
-        whreason.TextBox1.ScrollBars = ScrollBars.Both
-        whreason.Show()
-        whreason.Timer1.Stop()
+        firewallInfoBox.TextBox1.ScrollBars = ScrollBars.Both
+        firewallInfoBox.Show()
+        firewallInfoBox.Timer1.Stop()
     End Sub
 
     ''' <summary>

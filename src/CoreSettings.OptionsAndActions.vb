@@ -81,10 +81,7 @@ Partial Public Class CoreSettings
     End Sub
 
     Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
-        Dim single1 As Double
-        single1 = TrackBar1.Value
-        single1 /= 1000
-        Form1.appopacit = single1
+        Form1.appopacit = TrackBar1.Value / 1000
         Me.Opacity = Form1.appopacit
         Form1.Opacity = Form1.appopacit
         Try
@@ -98,7 +95,7 @@ Partial Public Class CoreSettings
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         STRES.Show()
         Dim dialog As New confrestzdrp
-        dialog.AppNM = Me.Text.ToString
+        dialog.AppNM = Me.Text
         dialog.apptp = Button1.Text
         dialog.ShowDialog()
         If STRES.RS = True Then
@@ -138,9 +135,9 @@ Partial Public Class CoreSettings
     Public Sub InstallAdDependancies()
 
         MsgBox(errorSTRs.FreezeWRN)
-        Dim confilex As String = "c:\cgui\autostart"
+        Dim autostartDir As String = "c:\cgui\autostart"
         Try
-            If My.Computer.FileSystem.DirectoryExists(confilex) Then
+            If My.Computer.FileSystem.DirectoryExists(autostartDir) Then
                 Try
                     My.Computer.Network.DownloadFile("https://www.downloads.example/instadl/ai/cgui/cguiwp32/v1.0.2/cguiwp32.exe", "c:\cgui\autostart\cguiwp32.exe")
                     My.Computer.Network.DownloadFile("http://www.downloads.example/instadl/ai/cgui/cguiwp32/def/wp32.png", "c:\cgui\wp32.png")
@@ -158,7 +155,7 @@ Partial Public Class CoreSettings
                 End Try
             Else
                 Try
-                    My.Computer.FileSystem.CreateDirectory(confilex)
+                    My.Computer.FileSystem.CreateDirectory(autostartDir)
                     InstallAdDependancies()
                 Catch ex As Exception
 
@@ -198,7 +195,7 @@ Partial Public Class CoreSettings
     Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
         STRES.Show()
         Dim dialog As New confrestzdrp
-        dialog.AppNM = Me.Text.ToString
+        dialog.AppNM = Me.Text
         dialog.apptp = Button23.Text
         dialog.ShowDialog()
         If STRES.RS = True Then
@@ -220,7 +217,7 @@ Partial Public Class CoreSettings
     Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
         STRES.Show()
         Dim dialog As New confrestzdrp
-        dialog.AppNM = Me.Text.ToString
+        dialog.AppNM = Me.Text
         dialog.apptp = Button22.Text
         dialog.ShowDialog()
         If STRES.RS = True Then
@@ -294,7 +291,7 @@ Partial Public Class CoreSettings
     Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
         STRES.Show()
         Dim dialog As New confrestzdrp
-        dialog.AppNM = Me.Text.ToString
+        dialog.AppNM = Me.Text
         dialog.apptp = Button26.Text
         dialog.ShowDialog()
         If STRES.RS = True Then
@@ -314,7 +311,7 @@ Partial Public Class CoreSettings
     Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
         STRES.Show()
         Dim dialog As New confrestzdrp
-        dialog.AppNM = Me.Text.ToString
+        dialog.AppNM = Me.Text
         dialog.apptp = Button31.Text
         dialog.ShowDialog()
         If STRES.RS = True Then
@@ -404,20 +401,20 @@ Partial Public Class CoreSettings
 
     Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox2.CheckedChanged
         bstrap.cs("Detect Update policy change...")
-        Dim confilex As String = "c:\cgui\programs\"
+        Dim programsDir As String = "c:\cgui\programs\"
 
 
         If CheckBox2.Checked = True Then
             bstrap.cs("Turning automatic update checker off...")
             Try
-                My.Computer.FileSystem.WriteAllText(confilex & "AutomaticUpdates\policy.cgui", "DisableChecker=true", False)
+                My.Computer.FileSystem.WriteAllText(programsDir & "AutomaticUpdates\policy.cgui", "DisableChecker=true", False)
             Catch ex As Exception
                 bstrap.cs(ex.Message)
             End Try
         Else
             bstrap.cs("Turning automatic update checker on...")
             Try
-                My.Computer.FileSystem.WriteAllText(confilex & "AutomaticUpdates\policy.cgui", "DisableChecker=false", False)
+                My.Computer.FileSystem.WriteAllText(programsDir & "AutomaticUpdates\policy.cgui", "DisableChecker=false", False)
 
             Catch ex As Exception
                 bstrap.cs(ex.Message)
@@ -490,9 +487,9 @@ Partial Public Class CoreSettings
     End Sub
 
     Private Sub Button43_Click(sender As Object, e As EventArgs) Handles Button43.Click
-        Dim confirmz As New resetf1
-        confirmz.Show()
-        confirmz.BringToFront()
+        Dim resetDialog As New resetf1
+        resetDialog.Show()
+        resetDialog.BringToFront()
 
     End Sub
 
@@ -500,7 +497,7 @@ Partial Public Class CoreSettings
         Dim wineres As Int32
         wineres = MsgBox("Using WINE under Linux? CoreGUI can enable some enhancement and change some features to better suit it. Do you want to apply these now?", MsgBoxStyle.YesNo, "WINE detection")
 
-        If wineres = DialogResult.Yes Then
+        If wineres = MsgBoxResult.Yes Then
             'enable the slim32 wp32
             If CheckForFile("C:\cgui\autostart\cguiwp32.exe") = True Then
                 If DeleteFile("C:\cgui\autostart\cguiwp32.exe") = True Then
@@ -536,13 +533,13 @@ Partial Public Class CoreSettings
 
     End Sub
     Public Sub GetDiskInfo()
-        Dim currentdiskcountvar As String = "[CoreSettings] [DiskInfo] "
+        Dim logPrefix As String = "[CoreSettings] [DiskInfo] "
 
-        Dim currentDiskNumberDisc As String
-        Dim mstotalz As Long
-        Dim msfreez As Long
-        Dim dtlabel As String
-        OngoingThing.Log(currentdiskcountvar & "Getting disk information now...")
+        Dim diskNumberText As String
+        Dim totalGb As Long
+        Dim freeGb As Long
+        Dim volumeLabel As String
+        OngoingThing.Log(logPrefix & "Getting disk information now...")
         Try
             driview.Rows.Clear()
             Dim drivesz As DriveInfo() = DriveInfo.GetDrives()
@@ -551,40 +548,40 @@ Partial Public Class CoreSettings
             ordinal = 0
             For Each drive In DriveInfo.GetDrives
                 ordinal = ordinal + 1
-                OngoingThing.Log(currentdiskcountvar & "Getting disk information for disk " & ordinal & "(" & ordinal - 1 & ")...")
-                currentDiskNumberDisc = ordinal & " (" & ordinal - 1 & ")"
+                OngoingThing.Log(logPrefix & "Getting disk information for disk " & ordinal & "(" & ordinal - 1 & ")...")
+                diskNumberText = ordinal & " (" & ordinal - 1 & ")"
                 If Not drive.IsReady OrElse drive.VolumeLabel = Nothing Then
-                    dtlabel = "Not Set"
+                    volumeLabel = "Not Set"
                 Else
-                    dtlabel = drive.VolumeLabel.ToString
+                    volumeLabel = drive.VolumeLabel
                 End If
                 Try
 
-                    msfreez = drive.AvailableFreeSpace / 1024
+                    freeGb = drive.AvailableFreeSpace / 1024
 
 
-                    mstotalz = drive.TotalSize / 1024
+                    totalGb = drive.TotalSize / 1024
 
-                    msfreez = msfreez / 1024
+                    freeGb = freeGb / 1024
 
-                    mstotalz = mstotalz / 1024
+                    totalGb = totalGb / 1024
                     Dim criticalnotice As String
                     criticalnotice = "These are separated as there were issues with handling storage over 1PB"
-                    msfreez = msfreez / 1024
-                    mstotalz = mstotalz / 1024
+                    freeGb = freeGb / 1024
+                    totalGb = totalGb / 1024
                 Catch ex As Exception
-                    msfreez = 0
-                    mstotalz = 0
-                    OngoingThing.Log(currentdiskcountvar & "Error caught. " & ex.Message & "! Please report this to the developers.")
+                    freeGb = 0
+                    totalGb = 0
+                    OngoingThing.Log(logPrefix & "Error caught. " & ex.Message & "! Please report this to the developers.")
 
                 End Try
-                driview.Rows.Insert(0, New Object() {currentDiskNumberDisc, drive.Name, dtlabel, msfreez & " GB", mstotalz & " GB", drive.DriveType.ToString})
+                driview.Rows.Insert(0, New Object() {diskNumberText, drive.Name, volumeLabel, freeGb & " GB", totalGb & " GB", drive.DriveType.ToString})
                 driview.Sort(driview.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
 
             Next
-            OngoingThing.Log(currentdiskcountvar & "Getting disk information now...done!")
+            OngoingThing.Log(logPrefix & "Getting disk information now...done!")
         Catch ex As Exception
-            OngoingThing.Log(currentdiskcountvar & "Getting Disk Information was cancelled due to a fatal error: " & ex.Message & "! Please report this to the developers.")
+            OngoingThing.Log(logPrefix & "Getting Disk Information was cancelled due to a fatal error: " & ex.Message & "! Please report this to the developers.")
 
         End Try
     End Sub

@@ -31,9 +31,9 @@ Partial Public Class CoreSettings
         End Try
     End Sub
 
-    Sub CoreSettingsLog(ByVal subnm As String, ByVal s2l As String)
+    Sub CoreSettingsLog(ByVal section As String, ByVal message As String)
         Try
-            OngoingThing.Log("[CoreSettings] [" + subnm + "] " + s2l)
+            OngoingThing.Log("[CoreSettings] [" + section + "] " + message)
         Catch ex As Exception
 
         End Try

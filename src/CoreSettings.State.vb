@@ -14,7 +14,7 @@ Partial Public Class CoreSettings
     Public unsignedAppCrashLog As String = "An error occurred but the exception was not received."
     Public secmate As Integer = 0
     Private alas As New ToolStripButton
-    Private storedupdate5 As String = "nothing"
+    Private downloadedUpdateMd5 As String = "nothing"
     Public isMultiThreadedModeEnabled As Boolean = False
     ''' <summary>
     ''' Whether or not to enable debug mode.

@@ -27,12 +27,12 @@ Partial Public Class CoreSettings
     Sub updcleanup()
         Dim deletefiles() As String = {"c:\cgui\lver.txt", "c:\cgui\ltyp.txt", "c:\cgui\lbui.txt", "c:\cgui\potupd.exe", "c:\cgui\programs\onlineupdates\cgui.exe", "c:\cgui\programs\onlineupdates\cguiaupd32.exe", "c:\cgui\programs\onlineupdates\latestbuild.inf", "c:\cgui\programs\onlineupdates\latestdate.inf", "c:\cgui\programs\onlineupdates\latestversion.inf"}
         For i = 0 To deletefiles.Length - 1
-            cs("[CoreSettings] [GLV] Cleaning up left over file: " + deletefiles(i).ToString())
+            cs("[CoreSettings] [GLV] Cleaning up left over file: " + deletefiles(i))
             Try
                 My.Computer.FileSystem.DeleteFile(deletefiles(i))
-                cs("[CoreSettings] [GLV] Removed leftover file " + deletefiles(i).ToString + " successfully.")
+                cs("[CoreSettings] [GLV] Removed leftover file " + deletefiles(i) + " successfully.")
             Catch ex As Exception
-                cs("[CoreSettings] [GLV] Unable to remove leftover file " + deletefiles(i).ToString + " it may be in use by the updater.")
+                cs("[CoreSettings] [GLV] Unable to remove leftover file " + deletefiles(i) + " it may be in use by the updater.")
             End Try
         Next
     End Sub
@@ -51,9 +51,9 @@ Partial Public Class CoreSettings
                 Try
                     If Not My.Computer.Network.Ping(DNS(i)) Then Throw New TimeoutException()
                     canrun = 1
-                    cs("[CoreSettings] [GLV] Successful ping for internet connection test: " + DNS(i).ToString)
+                    cs("[CoreSettings] [GLV] Successful ping for internet connection test: " + DNS(i))
                 Catch ex As Exception
-                    cs("[CoreSettings] [GLV] Unable to ping for internet connection test: " + DNS(i).ToString)
+                    cs("[CoreSettings] [GLV] Unable to ping for internet connection test: " + DNS(i))
                 End Try
             Next
             If canrun > 0 Then
@@ -91,8 +91,8 @@ Partial Public Class CoreSettings
                     lbui = My.Computer.FileSystem.ReadAllText("c:\cgui\lbui.txt")
                     cs("[CoreSettings] [GLV] Downloading required update files...3 of 4 (" + lbui + ")")
                     cs("[CoreSettings] [GLV] Determined latest build as CoreGUI " + latestversion + " build " + lbui)
-                    Dim storageString As String = "CoreGUI " + latestversion + " build " + lbui
-                    updateStatus = "Downloading Update Files...4 of 4 (" + storageString + ")"
+                    Dim buildDescription As String = "CoreGUI " + latestversion + " build " + lbui
+                    updateStatus = "Downloading Update Files...4 of 4 (" + buildDescription + ")"
                     My.Computer.Network.DownloadFile(My.Settings.UpdateBaseAddress + "/instadl/ai/cgui/infdev/" + latestversion + "/" + latestbuildtype + "/" + lbui + "/coregui.exe", "c:\cgui\potupd.exe")
                     cs("[CoreSettings] [GLV] Downloading required update files...4 of 4.")
                     updateStatus = "Migrating Files..."
@@ -100,8 +100,7 @@ Partial Public Class CoreSettings
                     Dim movet() As String = {"c:\cgui\programs\onlineupdates\latestversion.inf", "c:\cgui\programs\onlineupdates\latestdate.inf", "c:\cgui\programs\onlineupdates\latestbuild.inf", "c:\cgui\programs\onlineupdates\cgui.exe"}
                     For i = 0 To movef.Length - 1
                         cs("[CoreSettings] Moving file " + (i + 1).ToString + " of " + movef.Length.ToString + "...")
-                        Dim mvfile = ICEngine.MoveFile(movef(i), movet(i), True)
-                        If mvfile = True Then
+                        If ICEngine.MoveFile(movef(i), movet(i), True) Then
                             cs("[CoreSettings] Moving file " + (i + 1).ToString + " of " + movef.Length.ToString + "...done!")
                         Else
                             updateFailed = True
@@ -120,35 +119,34 @@ Partial Public Class CoreSettings
                     For i = 0 To deletefiles.Length - 1
 
                         cs("[CoreSettings] [GLV] Cleaning up left over file: " + i.ToString)
-                        Dim cfc = ICEngine.CheckForFile(deletefiles(i))
-                        If cfc = True Then
+                        If ICEngine.CheckForFile(deletefiles(i)) Then
                             ' Defining the file remover here again
                             Try
                                 My.Computer.FileSystem.DeleteFile(deletefiles(i))
-                                cs("[CoreSettings] [GLV] Removed leftover file " + deletefiles(i).ToString + " successfully.")
+                                cs("[CoreSettings] [GLV] Removed leftover file " + deletefiles(i) + " successfully.")
                             Catch ex As Exception
-                                cs("[CoreSettings] [GLV] Unable to remove leftover file " + deletefiles(i).ToString + " it may be in use by the updater.")
+                                cs("[CoreSettings] [GLV] Unable to remove leftover file " + deletefiles(i) + " it may be in use by the updater.")
                             End Try
                         Else
                             cs("Not removing " + deletefiles(i) + ", it doesn't exist and has likely been migrated already.")
                         End If
                     Next
                     updateStatus = "Verifying update file..."
-                    Dim nrversion As String = Nothing
-                    Dim iplversion As String = Nothing
+                    Dim newBuildMd5 As String = Nothing
+                    Dim installedBuildMd5 As String = Nothing
                     cs("Comparing new versions...please wait...")
-                    nrversion = eMD5this("c:\cgui\programs\onlineupdates\cgui.exe")
-                    cs("Update: " + nrversion + " [" + storageString + "]")
-                    storedupdate5 = nrversion
-                    iplversion = eMD5this("c:\cgui\coregui.exe")
-                    cs("In place: " + iplversion)
-                    If iplversion = nrversion Then
-                        updateStatus = storageString + Environment.NewLine + "You're up to date."
+                    newBuildMd5 = eMD5this("c:\cgui\programs\onlineupdates\cgui.exe")
+                    cs("Update: " + newBuildMd5 + " [" + buildDescription + "]")
+                    downloadedUpdateMd5 = newBuildMd5
+                    installedBuildMd5 = eMD5this("c:\cgui\coregui.exe")
+                    cs("In place: " + installedBuildMd5)
+                    If installedBuildMd5 = newBuildMd5 Then
+                        updateStatus = buildDescription + Environment.NewLine + "You're up to date."
                         updateAvailable = False
                         updateFailed = False
                         Exit Sub
                     Else
-                        updateStatus = "New update available!" + Environment.NewLine + storageString
+                        updateStatus = "New update available!" + Environment.NewLine + buildDescription
                         updateAvailable = True
                         updateFailed = False
                     End If
@@ -169,7 +167,7 @@ Partial Public Class CoreSettings
 
     Private Sub setUpdateStatus_Tick(sender As Object, e As EventArgs) Handles setUpdateStatus.Tick
         Try
-            Label46.Text = updateStatus.ToString
+            Label46.Text = updateStatus
         Catch ex As Exception
         End Try
     End Sub
@@ -182,27 +180,27 @@ Partial Public Class CoreSettings
             Dim installdir As String = "C:\CGUI\"
             Dim installdirs() As String = {"aps", "inst", "inf", "events", "programs", "programs\bstrap", "programs\f1", "programs\tasklistz", "programs\coresettings"}
             For i = 0 To installdirs.Length - 1
-                OngoingThing.Log("Validating " + installdir + installdirs(i).ToString())
-                Label46.Text = "Validating required directories..." & i & " of " & (installdirs.Length - 1.ToString)
-                Dim dirv = CheckForDir(installdir + installdirs(i))
-                If dirv = True Then
-                    OngoingThing.Log("Validating " + installdir + installdirs(i).ToString() + " complete!")
-                ElseIf dirv = False Then
-                    OngoingThing.Log("Validating " + installdir + installdirs(i).ToString() + " failed, making...")
+                OngoingThing.Log("Validating " + installdir + installdirs(i))
+                Label46.Text = "Validating required directories..." & i & " of " & (installdirs.Length - 1)
+                Dim dirExists = CheckForDir(installdir + installdirs(i))
+                If dirExists = True Then
+                    OngoingThing.Log("Validating " + installdir + installdirs(i) + " complete!")
+                ElseIf dirExists = False Then
+                    OngoingThing.Log("Validating " + installdir + installdirs(i) + " failed, making...")
                     Try
                         My.Computer.FileSystem.CreateDirectory(installdir + installdirs(i))
-                        OngoingThing.Log("Validating " + installdir + installdirs(i).ToString() + " making complete!")
+                        OngoingThing.Log("Validating " + installdir + installdirs(i) + " making complete!")
                     Catch ex As Exception
-                        OngoingThing.Log("Validating " + installdir + installdirs(i).ToString() + " making failed!")
+                        OngoingThing.Log("Validating " + installdir + installdirs(i) + " making failed!")
                         Label46.Text = "An error occurred whilst trying to install an update. Please check the log for more information."
-                        ICEngine.errorHandler("CoreGUI Updater", "CoreGUI Updater was unable to create a required directory: " + installdir + installdirs(i).ToString())
+                        ICEngine.errorHandler("CoreGUI Updater", "CoreGUI Updater was unable to create a required directory: " + installdir + installdirs(i))
                         Exit Sub
                     End Try
                 End If
             Next
             Label46.Text = "Starting the updater..."
             cs("[CoreSettings] [GLV] Verifying update before run....")
-            If (eMD5this("c:\cgui\programs\onlineupdates\cgui.exe").ToString() = storedupdate5.ToString()) Then
+            If (eMD5this("c:\cgui\programs\onlineupdates\cgui.exe") = downloadedUpdateMd5) Then
                 Try
                     Process.Start("c:\cgui\programs\onlineupdates\cguiaupd32.exe")
                     Label46.Text = "Please continue the update from the updater application."
@@ -255,12 +253,12 @@ Partial Public Class CoreSettings
                 Exit Sub
             Else
                 Try
-                    If Not System.Text.RegularExpressions.Regex.IsMatch(ren.gotnm.ToString, "^[A-Za-z0-9-]{1,63}$") Then
-                        cs("[RenameComputer] Invalid computer name: " + ren.gotnm.ToString)
+                    If Not System.Text.RegularExpressions.Regex.IsMatch(ren.gotnm, "^[A-Za-z0-9-]{1,63}$") Then
+                        cs("[RenameComputer] Invalid computer name: " + ren.gotnm)
                         Exit Sub
                     End If
-                    cs("[Rename Computer] Starting netdom renamecomputer %computername% /newname " + ren.gotnm.ToString + " /force")
-                    Process.Start("netdom", "renamecomputer " + My.Computer.Name + " /newname " + ren.gotnm.ToString + " /force")
+                    cs("[Rename Computer] Starting netdom renamecomputer %computername% /newname " + ren.gotnm + " /force")
+                    Process.Start("netdom", "renamecomputer " + My.Computer.Name + " /newname " + ren.gotnm + " /force")
                 Catch ex As Exception
                     cs("[RenameComputer] Unable to start NETDOM: " + ex.Message)
                 End Try
@@ -415,9 +413,9 @@ Partial Public Class CoreSettings
     End Sub
 
     Private Sub icon_ypc_Click(sender As Object, e As EventArgs) Handles icon_ypc.Click
-        Dim tgyp As New ipconf
-        tgyp.Show()
-        tgyp.BringToFront()
+        Dim ipConfigWindow As New ipconf
+        ipConfigWindow.Show()
+        ipConfigWindow.BringToFront()
     End Sub
 
     Private Sub CoreSettings_Scroll(sender As Object, e As ScrollEventArgs) Handles Me.Scroll
