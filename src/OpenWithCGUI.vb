@@ -60,40 +60,40 @@ Public Class OpenWithCGUI
                 ' matching program paths in the same order.
                 Dim ActionLines() As String = AllText.Split({vbCrLf, vbLf}, StringSplitOptions.None)
                 Try
-                    Dim cmptargets() As String = ActionLines(0).Split(",")
-                    Dim cmpdirs() As String = ActionLines(1).Split(",")
+                    Dim appNames() As String = ActionLines(0).Split(",")
+                    Dim appPaths() As String = ActionLines(1).Split(",")
                     ' If the second line is missing, or has fewer entries than the first, reading
                     ' it throws, and the Catch below stops the loop, so later names are not added.
-                    For i = 0 To cmptargets.Length - 1
-                        log("[OwCGUI] Reading array for " + cmptargets(i).ToString + " ---> located at ---> " + cmpdirs(i))
+                    For i = 0 To appNames.Length - 1
+                        log("[OwCGUI] Reading array for " + appNames(i) + " ---> located at ---> " + appPaths(i))
 
                         ' A name that matches any row already present is refused: a built-in, a
                         ' Windows tool or an earlier entry. If a name appears twice in the file,
                         ' only its first entry is added.
                         For Each row As DataGridViewRow In DataGridView1.Rows
-                            If row.Cells(0).Value = cmptargets(i) Then
+                            If row.Cells(0).Value = appNames(i) Then
                                 log("[OwCGUI] HJ tripped, an attempt to overwrite an existing application has been denied.")
                                 hj = True
                             End If
                         Next
                         If hj = True Then
-                            log("[OwCGUI] An attempt to hijack an existing application has been denied. Application " + cmptargets(i) + " with location of " + cmpdirs(i) + " was not added to the OpenWithCGUI list.")
+                            log("[OwCGUI] An attempt to hijack an existing application has been denied. Application " + appNames(i) + " with location of " + appPaths(i) + " was not added to the OpenWithCGUI list.")
                             log("[OwCGUI] Handled, resetting hj...")
                             hj = False
                         Else
-                            log("[OwCGUI] Inserting row with name " & cmptargets(i))
-                            DataGridView1.Rows.Insert(0, cmptargets(i))
+                            log("[OwCGUI] Inserting row with name " & appNames(i))
+                            DataGridView1.Rows.Insert(0, appNames(i))
 
-                            log("[OwCGUI] Locating the row to append data: " + cmpdirs(i))
+                            log("[OwCGUI] Locating the row to append data: " + appPaths(i))
                             ' Duplicates are refused above, so the first row with this name is
                             ' always the one just inserted.
                             For Each row As DataGridViewRow In DataGridView1.Rows
-                                log("[OwCGUI] Checking if row " & row.Cells(0).Value & " matches " & cmptargets(i))
-                                If row.Cells(0).Value = cmptargets(i) Then
+                                log("[OwCGUI] Checking if row " & row.Cells(0).Value & " matches " & appNames(i))
+                                If row.Cells(0).Value = appNames(i) Then
                                     log("[OwCGUI] Located, setting data...")
                                     ' Tag holds the path only for the debug listing; launching
                                     ' reads ext.conf again instead of using it.
-                                    row.Tag = cmpdirs(i)
+                                    row.Tag = appPaths(i)
                                     log("[OwCGUI] Located, setting data...done!")
                                     Exit For
                                 End If
@@ -238,19 +238,19 @@ Public Class OpenWithCGUI
                     log("[OwCGUI] Config loaded into memory, working on it...")
 
                     Dim ActionLines() As String = AllText.Split({vbCrLf, vbLf}, StringSplitOptions.None)
-                    Dim cmptargets() As String = ActionLines(0).Split(",")
-                    Dim cmpdirs() As String = ActionLines(1).Split(",")
-                    For i = 0 To cmptargets.Length - 1
+                    Dim appNames() As String = ActionLines(0).Split(",")
+                    Dim appPaths() As String = ActionLines(1).Split(",")
+                    For i = 0 To appNames.Length - 1
                         ' Only the first entry with a matching name is started.
-                        If DataGridView1.CurrentCell.Value = cmptargets(i) Then
+                        If DataGridView1.CurrentCell.Value = appNames(i) Then
                             Try
-                                Process.Start(cmpdirs(i), quotedpath)
+                                Process.Start(appPaths(i), quotedpath)
                                 ' This check runs after the start attempt and only writes to the
                                 ' log.
-                                If My.Computer.FileSystem.FileExists(cmpdirs(i)) Then log("exists") Else log(cmpdirs(i) + "does not exist")
+                                If My.Computer.FileSystem.FileExists(appPaths(i)) Then log("exists") Else log(appPaths(i) + "does not exist")
                                 Exit For
                             Catch ex As Exception
-                                MsgBox("Unable to find " + cmpdirs(i))
+                                MsgBox("Unable to find " + appPaths(i))
                                 log(ex.Message)
                             End Try
                         End If
@@ -355,19 +355,19 @@ Public Class OpenWithCGUI
     End Sub
 
     Private Sub AddAnApplicationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddAnApplicationToolStripMenuItem.Click
-        Dim dkj = New ExtensionAssociationEditor()
+        Dim editor = New ExtensionAssociationEditor()
         ' Prefills the editor with the current extension.
-        dkj.TextBox2.Text = ApplicationType
-        dkj.Show()
+        editor.TextBox2.Text = ApplicationType
+        editor.Show()
     End Sub
 
     Private Sub DebugginfoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DebugginfoToolStripMenuItem.Click
-        Dim lgg As String = "Application, Data"
-        For Each sel As DataGridViewRow In Me.DataGridView1.Rows
+        Dim listing As String = "Application, Data"
+        For Each row As DataGridViewRow In Me.DataGridView1.Rows
             ' Built-in rows have no Tag, so their data column is blank.
-            lgg = lgg + Environment.NewLine & sel.Cells(0).Value & " --> " & sel.Tag
+            listing = listing + Environment.NewLine & row.Cells(0).Value & " --> " & row.Tag
         Next
-        MsgBox(lgg)
+        MsgBox(listing)
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick

@@ -25,10 +25,10 @@ Public Class dialog_cfip
 
         ' On this path neither the copy nor Timer1 starts: the error is shown and the dialog closes.
         If CheckForFile(destinationpath) Then
-            Dim successbox = New successbox
-            successbox.Label1.Text = "Error"
-            successbox.Label2.Text = "The file already exists."
-            successbox.Show()
+            Dim errorBox = New successbox
+            errorBox.Label1.Text = "Error"
+            errorBox.Label2.Text = "The file already exists."
+            errorBox.Show()
             Me.Close()
             Exit Sub
         End If

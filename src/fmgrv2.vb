@@ -135,17 +135,17 @@ Public Class fmgrv2
         Me.playground.AppendText(System.Environment.NewLine & "scpu,wd,wd2")
         ' Every letter from a to z is probed; a letter is listed only when DirectoryExists is True
         ' for its root.
-        Dim drivers As String = "a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z"
-        Dim dril() As String = drivers.Split(",")
+        Dim driveLetters As String = "a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z"
+        Dim letters() As String = driveLetters.Split(",")
         Me.playground.AppendText(System.Environment.NewLine & "Identifying drives...")
         avdisks = 0
-        For Each driv In dril
+        For Each letter In letters
             Try
-                Debug.Write("Checking & " & driv)
-                If My.Computer.FileSystem.DirectoryExists(driv + ":\") Then
-                    Me.driview.Rows.Insert(0, driv & ":")
+                Debug.Write("Checking & " & letter)
+                If My.Computer.FileSystem.DirectoryExists(letter + ":\") Then
+                    Me.driview.Rows.Insert(0, letter & ":")
                     Me.driview.Rows(0).Height = 35
-                    Debug.WriteLine("Detected partition with letter @ " + driv)
+                    Debug.WriteLine("Detected partition with letter @ " + letter)
                     avdisks += 1
                 Else
 
@@ -168,12 +168,12 @@ Public Class fmgrv2
             ' reported.
             For Each foundDir As String In My.Computer.FileSystem.GetDirectories(currentlocation, FileIO.SearchOption.SearchTopLevelOnly)
                 Try
-                    Dim foundDirt As String = foundDir
-                    foundDirt = foundDirt.Replace(currentlocation, Nothing)
-                    foundDirt = foundDirt.Replace("\", Nothing)
-                    Me.DataGridView1.Rows.Insert(0, foundDirt.ToString)
+                    Dim entryName As String = foundDir
+                    entryName = entryName.Replace(currentlocation, Nothing)
+                    entryName = entryName.Replace("\", Nothing)
+                    Me.DataGridView1.Rows.Insert(0, entryName)
                     Me.DataGridView1.Rows(0).Height = 35
-                    Debug.WriteLine("[fmrg] [SuperReload] " + foundDirt.ToString)
+                    Debug.WriteLine("[fmrg] [SuperReload] " + entryName)
 
                 Catch ex32 As Exception
 
@@ -183,12 +183,12 @@ Public Class fmgrv2
 
         End Try
         Try
-            For Each foundDir As String In My.Computer.FileSystem.GetFiles(currentlocation, FileIO.SearchOption.SearchTopLevelOnly)
+            For Each foundFile As String In My.Computer.FileSystem.GetFiles(currentlocation, FileIO.SearchOption.SearchTopLevelOnly)
                 Try
-                    Dim foundDirt As String = foundDir
-                    foundDirt = foundDirt.Replace(currentlocation, Nothing)
-                    foundDirt = foundDirt.Replace("\", Nothing)
-                    Me.DataGridView2.Rows.Insert(0, foundDirt.ToString)
+                    Dim entryName As String = foundFile
+                    entryName = entryName.Replace(currentlocation, Nothing)
+                    entryName = entryName.Replace("\", Nothing)
+                    Me.DataGridView2.Rows.Insert(0, entryName)
                     Me.DataGridView2.Rows(0).Height = 35
 
                 Catch ex As Exception
@@ -199,13 +199,13 @@ Public Class fmgrv2
             Form1.UnsignedAppCrashTag = "ssreload"
             Form1.unsignedAppCrashLog = errorSTRs.timeout
             Form1.UnsignedCrash()
-        Catch exxx As System.UnauthorizedAccessException
+        Catch ex As System.UnauthorizedAccessException
             Form1.UnsignedAppCrashTag = "ssreload"
             Form1.unsignedAppCrashLog = errorSTRs.noaccess
             Form1.UnsignedCrash()
-        Catch exxx As Exception
+        Catch ex As Exception
             Form1.UnsignedAppCrashTag = "ssreload"
-            Form1.unsignedAppCrashLog = exxx.Message
+            Form1.unsignedAppCrashLog = ex.Message
             Form1.UnsignedCrash()
         End Try
         Me.playground.AppendText(System.Environment.NewLine & "Sort DGV's...")
@@ -233,7 +233,7 @@ Public Class fmgrv2
         lastlocation = currentlocation
         ' Drive cells hold "c:", so adding "\" gives the root "c:\".
         currentlocation = driview.CurrentCell.Value & "\"
-        Me.TextBox1.Text = currentlocation.ToString
+        Me.TextBox1.Text = currentlocation
         If CStr(TextBox1.Text.Last) = "\" Then
 
         Else
@@ -248,7 +248,7 @@ Public Class fmgrv2
         ' This relies on currentlocation ending in "\", which superreload2 guarantees when it
         ' finishes.
         currentlocation = currentlocation & DataGridView1.CurrentCell.Value & "\"
-        Me.TextBox1.Text = currentlocation.ToString
+        Me.TextBox1.Text = currentlocation
         If CStr(TextBox1.Text.Last) = "\" Then
 
         Else
@@ -270,8 +270,8 @@ Public Class fmgrv2
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         If My.Computer.FileSystem.DirectoryExists(Me.TextBox1.Text) Then
             lastlocation = currentlocation
-            currentlocation = Me.TextBox1.Text.ToString
-            Me.TextBox1.Text = currentlocation.ToString
+            currentlocation = Me.TextBox1.Text
+            Me.TextBox1.Text = currentlocation
             If CStr(TextBox1.Text.Last) = "\" Then
 
             Else
@@ -281,7 +281,7 @@ Public Class fmgrv2
         Else
             If My.Computer.FileSystem.FileExists(Me.TextBox1.Text) Then
                 Try
-                    Diagnostics.Process.Start(TextBox1.Text.ToString)
+                    Diagnostics.Process.Start(TextBox1.Text)
                 Catch ex As Exception
                     Form1.UnsignedAppCrashTag = "f1/mssreload"
                     Form1.unsignedAppCrashLog = errorSTRs.fileNotExist
@@ -315,7 +315,7 @@ Public Class fmgrv2
         End If
         If My.Computer.FileSystem.FileExists(currentlocation & DataGridView2.CurrentCell.Value) Then
             ' The match is case-insensitive because the name is lowercased first. The TextBox3
-            ' test at 1280 lowercases only the name and not TextBox3.
+            ' test in the Else branch below lowercases only the name and not TextBox3.
             If DataGridView2.CurrentCell.Value.ToString.ToLower.Contains("setup") Then 'If application contains setup
                 STRES.Show()
                 Dim d As New confrestzdrp
@@ -339,12 +339,12 @@ Public Class fmgrv2
                         End If
 
                     Catch ex As Exception
-                        Dim d2 As New OpenWithCGUI
-                        d2.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString
+                        Dim openWith As New OpenWithCGUI
+                        openWith.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString
                         ' The extension without its dot is the type. For example, "notes.txt" gives "txt".
-                        d2.ApplicationType = System.IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).Replace(".", Nothing)
+                        openWith.ApplicationType = System.IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).Replace(".", Nothing)
 
-                        d2.ShowDialog()
+                        openWith.ShowDialog()
                     End Try
                 Else
 
@@ -371,11 +371,11 @@ Public Class fmgrv2
                                 f.Show()
                             End If
                         Catch ex As Exception
-                            Dim d2 As New OpenWithCGUI
-                            d2.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString
-                            d2.ApplicationType = DataGridView2.CurrentCell.Value.ToString.Substring(DataGridView2.CurrentCell.Value.ToString.Length - 3)
+                            Dim openWith As New OpenWithCGUI
+                            openWith.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString
+                            openWith.ApplicationType = DataGridView2.CurrentCell.Value.ToString.Substring(DataGridView2.CurrentCell.Value.ToString.Length - 3)
 
-                            d2.ShowDialog()
+                            openWith.ShowDialog()
                         End Try
                     Else
 
@@ -393,11 +393,11 @@ Public Class fmgrv2
                             f.Show()
                         End If
                     Catch ex As Exception
-                        Dim d2 As New OpenWithCGUI
-                        d2.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString
-                        d2.ApplicationType = DataGridView2.CurrentCell.Value.ToString.Substring(DataGridView2.CurrentCell.Value.ToString.Length - 3)
+                        Dim openWith As New OpenWithCGUI
+                        openWith.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString
+                        openWith.ApplicationType = DataGridView2.CurrentCell.Value.ToString.Substring(DataGridView2.CurrentCell.Value.ToString.Length - 3)
 
-                        d2.ShowDialog()
+                        openWith.ShowDialog()
                     End Try
                 End If
             End If
@@ -415,18 +415,18 @@ Public Class fmgrv2
             Debug.WriteLine("[fmrg] [SuperReload] Searching...")
             For Each foundDir As String In My.Computer.FileSystem.GetDirectories(currentlocation, FileIO.SearchOption.SearchTopLevelOnly)
                 Try
-                    Dim foundDirt As String = foundDir
-                    foundDirt = foundDirt.Replace(currentlocation, Nothing)
-                    foundDirt = foundDirt.Replace("\", Nothing)
+                    Dim entryName As String = foundDir
+                    entryName = entryName.Replace(currentlocation, Nothing)
+                    entryName = entryName.Replace("\", Nothing)
                     ' If the box was never clicked, it still holds the placeholder " Search", and
                     ' that is the text being matched.
-                    If foundDirt.ToString.Contains(searchbox.Text.ToString) Then
-                        Me.DataGridView1.Rows.Insert(0, foundDirt.ToString)
+                    If entryName.Contains(searchbox.Text) Then
+                        Me.DataGridView1.Rows.Insert(0, entryName)
                     Else
 
                     End If
 
-                    Debug.WriteLine("[fmrg] [SuperReload] " + foundDirt.ToString)
+                    Debug.WriteLine("[fmrg] [SuperReload] " + entryName)
 
                 Catch ex32 As Exception
 
@@ -436,13 +436,13 @@ Public Class fmgrv2
 
         End Try
         Try
-            For Each foundDir As String In My.Computer.FileSystem.GetFiles(currentlocation, FileIO.SearchOption.SearchTopLevelOnly)
+            For Each foundFile As String In My.Computer.FileSystem.GetFiles(currentlocation, FileIO.SearchOption.SearchTopLevelOnly)
                 Try
-                    Dim foundDirt As String = foundDir
-                    foundDirt = foundDirt.Replace(currentlocation, Nothing)
-                    foundDirt = foundDirt.Replace("\", Nothing)
-                    If foundDirt.ToString.Contains(searchbox.Text.ToString) Then
-                        Me.DataGridView2.Rows.Insert(0, foundDirt.ToString)
+                    Dim entryName As String = foundFile
+                    entryName = entryName.Replace(currentlocation, Nothing)
+                    entryName = entryName.Replace("\", Nothing)
+                    If entryName.Contains(searchbox.Text) Then
+                        Me.DataGridView2.Rows.Insert(0, entryName)
                     Else
 
                     End If
@@ -456,13 +456,13 @@ Public Class fmgrv2
             Form1.UnsignedAppCrashTag = "f1/mssreload"
             Form1.unsignedAppCrashLog = errorSTRs.timeout
             Form1.UnsignedCrash()
-        Catch exxx As System.UnauthorizedAccessException
+        Catch ex As System.UnauthorizedAccessException
             Form1.UnsignedAppCrashTag = "f1/mssreload"
             Form1.unsignedAppCrashLog = errorSTRs.noaccess
             Form1.UnsignedCrash()
-        Catch exxx As Exception
+        Catch ex As Exception
             Form1.UnsignedAppCrashTag = "f1/mssreload"
-            Form1.unsignedAppCrashLog = "An unexpected error occurred which could not be handled: " & exxx.Message
+            Form1.unsignedAppCrashLog = "An unexpected error occurred which could not be handled: " & ex.Message
             Form1.UnsignedCrash()
         End Try
     End Sub
@@ -476,28 +476,28 @@ Public Class fmgrv2
         ' TextBox2 serves as a text list of the rows already in the grid, for the Contains check
         ' below.
         Me.TextBox2.Clear()
-        Dim drivers As String = "a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z"
-        Dim dril() As String = drivers.Split(",")
+        Dim driveLetters As String = "a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z"
+        Dim letters() As String = driveLetters.Split(",")
 
-        For Each iiis As DataGridViewRow In Me.driview.Rows
+        For Each row As DataGridViewRow In Me.driview.Rows
             Try
-                TextBox2.AppendText(System.Environment.NewLine & iiis.Cells(0).Value.ToString)
+                TextBox2.AppendText(System.Environment.NewLine & row.Cells(0).Value.ToString)
             Catch ex As Exception
 
             End Try
 
         Next
-        For Each driv In dril
+        For Each letter In letters
             Try
-                If My.Computer.FileSystem.DirectoryExists(driv + ":\") Then
+                If My.Computer.FileSystem.DirectoryExists(letter + ":\") Then
 
                     ' This is a substring test on "x:", so a row is considered present if its
                     ' letter and colon appear anywhere in the collected text.
-                    If TextBox2.Text.Contains(driv & ":") Then
+                    If TextBox2.Text.Contains(letter & ":") Then
 
                     Else
                         Try
-                            Me.driview.Rows.Insert(0, driv & ":")
+                            Me.driview.Rows.Insert(0, letter & ":")
                         Catch ex As Exception
 
                         End Try
@@ -508,7 +508,7 @@ Public Class fmgrv2
                 End If
 
             Catch ex As Exception
-                Debug.WriteLine("Unable to check " + driv + " " + ex.Message)
+                Debug.WriteLine("Unable to check " + letter + " " + ex.Message)
 
             End Try
 
@@ -552,7 +552,7 @@ Public Class fmgrv2
             Dim ext As String = f.Extension
             ext = ext.Replace(".", Nothing)
             a.ApplicationType = ext
-            ICEngine.log("[fmgrv2] applicationtype set to " + ext.ToString)
+            ICEngine.log("[fmgrv2] applicationtype set to " + ext)
             a.Show()
         Catch ex As Exception
             Form1.unsignedAppCrashLog = ex.Message
@@ -608,7 +608,7 @@ Public Class fmgrv2
         d.Label2.Text = d.Label2.Text & System.Environment.NewLine & currentlocation + DataGridView2.CurrentCell.Value.ToString
 
         d.ShowDialog()
-        If d.a2t = True Then
+        If d.confirmed = True Then
             Try
                 My.Computer.FileSystem.DeleteFile(currentlocation + DataGridView2.CurrentCell.Value.ToString)
                 ICEngine.timedInformationBox("fmgrv2", "The file has been deleted.", 3000)
@@ -625,7 +625,7 @@ Public Class fmgrv2
     Private Sub CreateNewFileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CreateNewFileToolStripMenuItem.Click
         Dim f As New fmgrv2_cnf
         f.ShowDialog()
-        If f.a2t = "write" Then
+        If f.result = "write" Then
             Try
                 ' Append is False, so an existing file with the same name is overwritten.
                 My.Computer.FileSystem.WriteAllText(currentlocation + f.TextBox1.Text, f.TextBox2.Text, False)
@@ -652,10 +652,10 @@ Public Class fmgrv2
                 Case "Programs"
                     TextBox1.Text = "C:\cgui\apps\"
                 Case "Downloads"
-                    Dim is2 = My.User.Name
-                    If is2.ToString.Contains(My.Computer.Name) Then
-                        is2 = is2.Replace(My.Computer.Name + "\", Nothing)
-                        TextBox1.Text = "C:\users\" + is2 + "\Downloads\"
+                    Dim userName = My.User.Name
+                    If userName.ToString.Contains(My.Computer.Name) Then
+                        userName = userName.Replace(My.Computer.Name + "\", Nothing)
+                        TextBox1.Text = "C:\users\" + userName + "\Downloads\"
                     Else
                         TextBox1.Text = "C:\users\" + My.User.Name.Split("\").Last + "\Downloads\"
                     End If
@@ -678,15 +678,15 @@ Public Class fmgrv2
             OngoingThing.Log("[fmgrv2] Calling eMD5This with arg: " & currentlocation & DataGridView2.CurrentCell.Value.ToString)
             ' The file's existence is checked right before the hash window is opened and started.
             If ICEngine.CheckForFile(currentlocation & DataGridView2.CurrentCell.Value.ToString) = True Then
-                Dim test As New MD5_This
-                test.Show()
-                test.TextBox1.Text = currentlocation & DataGridView2.CurrentCell.Value.ToString
-                test.Button1.PerformClick()
+                Dim md5Window As New MD5_This
+                md5Window.Show()
+                md5Window.TextBox1.Text = currentlocation & DataGridView2.CurrentCell.Value.ToString
+                md5Window.Button1.PerformClick()
             Else
-                Dim crash32 As New AppCrash
-                crash32.Tag = "Embedded MD5 This"
-                crash32.TextBox1.Text = crash32.TextBox1.Text & System.Environment.NewLine & "The specified file does not exist or has been moved since calling eMD5 this."
-                crash32.Show()
+                Dim crash As New AppCrash
+                crash.Tag = "Embedded MD5 This"
+                crash.TextBox1.Text = crash.TextBox1.Text & System.Environment.NewLine & "The specified file does not exist or has been moved since calling eMD5 this."
+                crash.Show()
             End If
         Catch ex As Exception
             Dim crash As New AppCrash
@@ -733,7 +733,7 @@ Public Class fmgrv2
     Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
         lastlocation = currentlocation
         currentlocation = currentlocation & DataGridView1.CurrentCell.Value & "\"
-        Me.TextBox1.Text = currentlocation.ToString
+        Me.TextBox1.Text = currentlocation
         If CStr(TextBox1.Text.Last) = "\" Then
 
         Else
@@ -784,7 +784,7 @@ Public Class fmgrv2
         ICEngine.f2c = currentlocation & DataGridView2.CurrentCell.Value.ToString
         ICEngine.f2cfn = DataGridView2.CurrentCell.Value.ToString
         cbmonitor.Visible = True
-        cbmonitor.Text = "Copy Clipboard: " & ICEngine.f2c.ToString
+        cbmonitor.Text = "Copy Clipboard: " & ICEngine.f2c
     End Sub
 
     Private Sub FolderToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FolderToolStripMenuItem.Click
@@ -838,7 +838,7 @@ Public Class fmgrv2
         f.ShowDialog()
         ' Same flow as CreateNewFileToolStripMenuItem_Click: an existing file of that name is
         ' overwritten, and the grid reloads even on cancel.
-        If f.a2t = "write" Then
+        If f.result = "write" Then
             Try
                 My.Computer.FileSystem.WriteAllText(currentlocation + f.TextBox1.Text, f.TextBox2.Text, False)
             Catch ex As Exception

@@ -1,10 +1,10 @@
 ''' <summary>
-''' New file dialog: TextBox1 is the file name and TextBox2 its content. a2t is "write" after OK.
+''' New file dialog: TextBox1 is the file name and TextBox2 its content. result is "write" after OK.
 ''' </summary>
 Public Class fmgrv2_cnf
     Inherits System.Windows.Forms.Form
 
-    Public a2t As String = ""
+    Public result As String = ""
     Friend WithEvents Label1 As New Label With {.Location = New Point(12, 10), .Size = New Size(470, 36), .Font = New Font("Calibri", 16.0!), .Text = "fmgrv2 // Create New File"}
     Friend WithEvents Label2 As New Label With {.Location = New Point(14, 52), .Size = New Size(468, 20), .Text = "File name:"}
     Friend WithEvents TextBox1 As New TextBox With {.Location = New Point(16, 74), .Size = New Size(464, 24)}
@@ -33,12 +33,12 @@ Public Class fmgrv2_cnf
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        a2t = "write"
+        result = "write"
         Me.Close()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        a2t = ""
+        result = ""
         Me.Close()
     End Sub
 End Class
