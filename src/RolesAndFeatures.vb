@@ -51,19 +51,19 @@ Public Class RolesAndFeatures
 
             End If
             log("Get winfeatures...")
-            Dim featurrl As New Process()
-            featurrl.StartInfo.FileName = "powershell"
-            featurrl.StartInfo.Arguments = "get-windowsfeature > c:\cgui\instfeat.inf"
-            featurrl.StartInfo.CreateNoWindow = True
-            featurrl.StartInfo.UseShellExecute = False
-            featurrl.Start()
+            Dim powershell As New Process()
+            powershell.StartInfo.FileName = "powershell"
+            powershell.StartInfo.Arguments = "get-windowsfeature > c:\cgui\instfeat.inf"
+            powershell.StartInfo.CreateNoWindow = True
+            powershell.StartInfo.UseShellExecute = False
+            powershell.Start()
             waiter.Label3.Visible = True
             waiter.Label3.Text = "Waiting for PowerShell to finish up..."
             log("Get winfeatures...started")
             ' This blocks the UI thread until PowerShell exits; the file is read only after this
             ' so it is complete.
-            featurrl.WaitForExit()
-            featurrl.Dispose()
+            powershell.WaitForExit()
+            powershell.Dispose()
             log("Get winfeatures...exited.")
             waiter.Label3.Visible = False
             waiter.Close()
@@ -75,9 +75,9 @@ Public Class RolesAndFeatures
                 errorHandler("Roles and Features", "Server Manager was unable to identify the current installed features and roles." & Environment.NewLine & " This usually occurs when the Roles and Features applet is loaded on non-Windows Server versions. Please ensure at least 1MB disk space is free." & Environment.NewLine & Environment.NewLine & "[X] The file could not be found.")
                 Me.Close()
             End If
-        Catch s As Exception
+        Catch ex As Exception
             waiter.Close()
-            errorHandler("loader", s.Message)
+            errorHandler("loader", ex.Message)
         End Try
     End Sub
     Private Sub RolesAndFeatures_Load(sender As Object, e As EventArgs) Handles MyBase.Load

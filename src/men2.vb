@@ -3,24 +3,24 @@ Public Class men2
     ''' Set once the pointer has entered, so the menu is not hidden before the user reaches it.
     ''' Never reset here.
     ''' </summary>
-    Dim hMe As Boolean = False
+    Dim pointerEntered As Boolean = False
 
     Private Sub men2_Leave(sender As Object, e As EventArgs) Handles MyBase.Leave
-        If hMe = True Then
+        If pointerEntered = True Then
             Hide()
         Else
         End If
     End Sub
 
     Private Sub men2_MouseLeave(sender As Object, e As EventArgs) Handles Me.MouseLeave
-        If hMe = True Then
+        If pointerEntered = True Then
             Hide()
         Else
         End If
     End Sub
 
     Private Sub men2_MouseEnter(sender As Object, e As EventArgs) Handles Me.MouseEnter
-        hMe = True
+        pointerEntered = True
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

@@ -5,8 +5,7 @@ Public Class sapmgr
     ''' hides it.
     ''' </summary>
     Public Sub alas_click()
-        Dim var = Me
-        var.BringToFront()
+        Me.BringToFront()
         Me.Show()
         If Me.WindowState = FormWindowState.Minimized Then
             Me.WindowState = FormWindowState.Normal
@@ -44,16 +43,16 @@ Public Class sapmgr
     Public Sub scanStartupApps()
         cgapps.Rows.Clear()
         OngoingThing.Log("Reading startup application configs...")
-        Dim md5path As String = Nothing
+        Dim md5Hash As String = Nothing
         For Each foundFile As String In My.Computer.FileSystem.GetFiles(
             "C:\cgui\autostart")
-            ' The setting name comes from the file's full path, so the double-click handler must
-            ' build the same path to reach the same setting.
-            md5path = eMD5this(foundFile.ToString)
-            If readConfig("autostart", md5path) = False Then
+            ' The setting name is the MD5 hash of the file's contents, so the double-click handler
+            ' reaches the same setting for the same file.
+            md5Hash = eMD5this(foundFile)
+            If readConfig("autostart", md5Hash) = False Then
                 cgapps.Rows.Insert(0, {System.IO.Path.GetFileName(foundFile), "New Startup App, Not Configured"})
             Else
-                Dim res As String = readConfig("autostart", md5path).ToString
+                Dim res As String = readConfig("autostart", md5Hash).ToString
                 Select Case res
                     Case 1
                         cgapps.Rows.Insert(0, {System.IO.Path.GetFileName(foundFile), "Do NOT autostart"})
@@ -76,38 +75,38 @@ Public Class sapmgr
 
     Private Sub cgapps_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles cgapps.CellContentDoubleClick
         If CheckForFile("c:\cgui\autostart\" & Me.cgapps.Rows(e.RowIndex).Cells(0).Value) = True Then
-            Dim control As sapmgrctrl = New CoreGUI.sapmgrctrl
+            Dim choiceDialog As sapmgrctrl = New CoreGUI.sapmgrctrl
 
-            Dim md5path As String = Nothing
+            Dim md5Hash As String = Nothing
 
-            md5path = eMD5this("c:\cgui\autostart\" & Me.cgapps.Rows(e.RowIndex).Cells(0).Value)
+            md5Hash = eMD5this("c:\cgui\autostart\" & Me.cgapps.Rows(e.RowIndex).Cells(0).Value)
             ' A file with no saved setting opens no dialog, so only configured entries can be
             ' changed here.
-            If readConfig("autostart", md5path) = False Then
+            If readConfig("autostart", md5Hash) = False Then
             Else
-                Dim res As String = readConfig("autostart", md5path).ToString
+                Dim res As String = readConfig("autostart", md5Hash).ToString
                 Select Case res
                     Case 1
-                        control.RadioButton2.Checked = True
+                        choiceDialog.RadioButton2.Checked = True
                     Case 2
                         ' Both radio buttons sit on one form, so checking RadioButton1 clears
                         ' RadioButton2.
-                        control.RadioButton2.Checked = True
-                        control.RadioButton1.Checked = True
+                        choiceDialog.RadioButton2.Checked = True
+                        choiceDialog.RadioButton1.Checked = True
                     Case Else
-                        control.RadioButton2.Checked = True
+                        choiceDialog.RadioButton2.Checked = True
                 End Select
-                control.ShowDialog()
+                choiceDialog.ShowDialog()
                 ' Cancel or closing the dialog writes nothing.
-                Select Case control.endresult
+                Select Case choiceDialog.endresult
                     Case "allow"
-                        writeConfig("autostart", md5path, 2, Microsoft.Win32.RegistryValueKind.DWord)
+                        writeConfig("autostart", md5Hash, 2, Microsoft.Win32.RegistryValueKind.DWord)
                     Case "deny"
-                        writeConfig("autostart", md5path, 1, Microsoft.Win32.RegistryValueKind.DWord)
+                        writeConfig("autostart", md5Hash, 1, Microsoft.Win32.RegistryValueKind.DWord)
                     Case Else
                 End Select
             End If
-            control.Dispose()
+            choiceDialog.Dispose()
         End If
 
         ' Rescans even when nothing changed, so the grid matches the saved settings.

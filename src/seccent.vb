@@ -87,7 +87,7 @@ Public Class seccent
                      "Malwarebytes Anti-Malware",
                      "Avast! Antivirus"}
         ' AVPaths and AVName are parallel arrays, so index i in one must match index i in the
-        ' other. The names must also match the Case strings in bigmg and Button3_Click exactly, or
+        ' other. The names must also match the Case strings in selectAV and Button3_Click exactly, or
         ' the product is listed but never configured.
         For i As Integer = 0 To AVPaths.Length - 1
             log("[" & Me.Text & "] Detect " & AVName(i))
@@ -99,7 +99,7 @@ Public Class seccent
             End If
         Next
         Try
-            ' Setting SelectedIndex raises SelectedIndexChanged, which calls bigmg and starts the
+            ' Setting SelectedIndex raises SelectedIndexChanged, which calls selectAV and starts the
             ' status timer. If nothing was detected, nothing is selected and the timer stays
             ' stopped.
             If ComboBox1.Items.Count > 0 Then ComboBox1.SelectedIndex = 0
@@ -108,7 +108,7 @@ Public Class seccent
         End Try
 
     End Sub
-    Sub bigmg(av As String)
+    Sub selectAV(av As String)
         log("[" & Me.Text & "] Switching AVMon Detection to " & av)
         monav = av
         Select Case av
@@ -163,7 +163,7 @@ Public Class seccent
         restartAVMon()
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
-        bigmg(ComboBox1.SelectedItem.ToString)
+        selectAV(ComboBox1.SelectedItem.ToString)
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -175,7 +175,7 @@ Public Class seccent
         avmon.Start()
     End Sub
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles avmon.Tick
-        ' avmonproc holds the service's file name without ".exe", as set in bigmg.
+        ' avmonproc holds the service's file name without ".exe", as set in selectAV.
         If DoesProcessExist(avmonproc) Then
             Label2.Text = monav & " is active."
         Else

@@ -3,45 +3,44 @@ Public Class shelldet
     Friend detectedProc As String = ""
 
     Private Sub shelldet_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Me.Text = Me.Text & ": // " & detectedProc & " // Recommended action: " & defaultOption.ToString
-        Dim s = "ignore the process and continue starting CoreGUI."
+        Me.Text = Me.Text & ": // " & detectedProc & " // Recommended action: " & defaultOption
+        Dim recommendation = "ignore the process and continue starting CoreGUI."
         ' Matched case-insensitively. Any unrecognised value falls back to recommending ignore.
         Select Case defaultOption.ToLower
             Case "ignore"
-                s = "ignore the process and continue starting CoreGUI."
+                recommendation = "ignore the process and continue starting CoreGUI."
                 RadioButton3.Checked = True
                 RadioButton3.Text = RadioButton3.Text & " (Recommended)"
             Case "relocate"
-                s = "relocate CoreGUI to the top of the screen instead of the bottom, retaining access to both Shells."
+                recommendation = "relocate CoreGUI to the top of the screen instead of the bottom, retaining access to both Shells."
                 RadioButton2.Checked = True
                 RadioButton2.Text = RadioButton2.Text & " (Recommended)"
             Case "kill"
-                s = "to kill the other Shell so CoreGUI will take it's place."
+                recommendation = "to kill the other Shell so CoreGUI will take it's place."
                 RadioButton1.Checked = True
                 RadioButton1.Text = RadioButton1.Text & " (Recommended)"
             Case Else
-                s = "ignore the process and continue starting CoreGUI."
+                recommendation = "ignore the process and continue starting CoreGUI."
                 RadioButton3.Checked = True
                 RadioButton3.Text = RadioButton3.Text & " (Recommended)"
         End Select
-        TextBox1.Text = "The following conflicting Shell has been detected: " & detectedProc & "." & Environment.NewLine & Environment.NewLine & "The recommended action for you to take is to " & s & Environment.NewLine & Environment.NewLine & "If you're unsure, you should select to Ignore, but know that this may cause CoreGUI to be inaccessible."
+        TextBox1.Text = "The following conflicting Shell has been detected: " & detectedProc & "." & Environment.NewLine & Environment.NewLine & "The recommended action for you to take is to " & recommendation & Environment.NewLine & Environment.NewLine & "If you're unsure, you should select to Ignore, but know that this may cause CoreGUI to be inaccessible."
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Disabled first so a second click cannot repeat the action before Close.
         Button1.Enabled = False
         If RadioButton1.Checked = True Then
-            Dim processlist = Process.GetProcesses
-            For Each process In processlist
+            For Each proc In Process.GetProcesses
                 ' Every running process whose name matches is acted on, not just the first.
                 ' ProcessName has no ".exe" suffix.
-                If (process.ProcessName.ToString.ToLower = detectedProc.ToLower) Then
+                If (proc.ProcessName.ToString.ToLower = detectedProc.ToLower) Then
                     Try
-                        process.Kill()
+                        proc.Kill()
                     Catch ex As Exception
                         ICEngine.errorHandler("shelldet", "Unable to close the requested Shell: " & ex.Message)
                         Try
-                            process.Close()
+                            proc.Close()
                         Catch ex2 As Exception
                             ICEngine.errorHandler("shelldet", "Unable to close the requested Shell.")
                         End Try

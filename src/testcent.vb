@@ -57,7 +57,7 @@ Public Class testcent
         End Try
     End Sub
     Function getGPUstat(request As String)
-        Dim queryArry As String() = {"AcceleratorCapabilities",
+        Dim propertyNames As String() = {"AcceleratorCapabilities",
 "Availability",
 "CapabilityDescriptions",
 "Caption",
@@ -100,7 +100,7 @@ Public Class testcent
         Dim line(3) As String
 
         Dim query As ManagementObjectSearcher
-        Dim itema As String = Nothing
+        Dim value As String = Nothing
 
         Try
 
@@ -108,55 +108,55 @@ Public Class testcent
 
             ' Get runs the WMI query again for each property name, giving 38 enumerations per
             ' click.
-            For i As Integer = 0 To queryArry.Length - 1
-                Dim liner = 0
-                For Each Item As ManagementBaseObject In query.Get
+            For i As Integer = 0 To propertyNames.Length - 1
+                Dim adapterCount = 0
+                For Each adapter As ManagementBaseObject In query.Get
                     Try
-                        If liner = 0 Then
+                        If adapterCount = 0 Then
                             ' A missing property or a null value throws. The catch stores the
                             ' message in the same slot, so each adapter keeps its own column.
-                            line(0) = Item(queryArry(i).ToString).ToString
-                            liner += 1
-                        ElseIf liner = 1 Then
-                            line(1) = Item(queryArry(i).ToString).ToString
-                            liner += 1
-                        ElseIf liner = 2 Then
-                            line(2) = Item(queryArry(i).ToString).ToString
-                            liner += 1
-                        ElseIf liner = 3 Then
-                            line(3) = Item(queryArry(i).ToString).ToString
-                            liner += 1
+                            line(0) = adapter(propertyNames(i)).ToString
+                            adapterCount += 1
+                        ElseIf adapterCount = 1 Then
+                            line(1) = adapter(propertyNames(i)).ToString
+                            adapterCount += 1
+                        ElseIf adapterCount = 2 Then
+                            line(2) = adapter(propertyNames(i)).ToString
+                            adapterCount += 1
+                        ElseIf adapterCount = 3 Then
+                            line(3) = adapter(propertyNames(i)).ToString
+                            adapterCount += 1
                         End If
 
                     Catch ex As Exception
-                        If liner = 0 Then
+                        If adapterCount = 0 Then
                             line(0) = ex.Message
-                            liner += 1
-                        ElseIf liner = 1 Then
+                            adapterCount += 1
+                        ElseIf adapterCount = 1 Then
                             line(1) = ex.Message
-                            liner += 1
-                        ElseIf liner = 2 Then
+                            adapterCount += 1
+                        ElseIf adapterCount = 2 Then
                             line(2) = ex.Message
-                            liner += 1
-                        ElseIf liner = 3 Then
+                            adapterCount += 1
+                        ElseIf adapterCount = 3 Then
                             line(3) = ex.Message
-                            liner += 1
+                            adapterCount += 1
                         End If
-                        OngoingThing.Log("[" & Text & "] [ERROR] During " & queryArry(i).ToString & " == " & ex.Message)
+                        OngoingThing.Log("[" & Text & "] [ERROR] During " & propertyNames(i) & " == " & ex.Message)
                     End Try
                 Next
-                If liner = 0 Then
+                If adapterCount = 0 Then
                     ' Inserting at row 0 reverses the list, so VideoProcessor ends on top. Rows
                     ' from earlier clicks are kept.
-                    cgapps.Rows.Insert(0, queryArry(i).ToString, line(0), "")
-                ElseIf liner = 1 Then
-                    cgapps.Rows.Insert(0, queryArry(i).ToString, line(0), line(1))
-                ElseIf liner = 2 Then
-                    cgapps.Rows.Insert(0, queryArry(i).ToString, line(0), line(1), line(2))
-                ElseIf liner >= 3 Then
-                    cgapps.Rows.Insert(0, queryArry(i).ToString, line(0), line(1), line(2), line(3))
+                    cgapps.Rows.Insert(0, propertyNames(i), line(0), "")
+                ElseIf adapterCount = 1 Then
+                    cgapps.Rows.Insert(0, propertyNames(i), line(0), line(1))
+                ElseIf adapterCount = 2 Then
+                    cgapps.Rows.Insert(0, propertyNames(i), line(0), line(1), line(2))
+                ElseIf adapterCount >= 3 Then
+                    cgapps.Rows.Insert(0, propertyNames(i), line(0), line(1), line(2), line(3))
                 End If
-                liner = 0
+                adapterCount = 0
             Next
 
 
@@ -171,20 +171,20 @@ Public Class testcent
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim query As ManagementObjectSearcher
-        Dim itema As String = Nothing
+        Dim value As String = Nothing
 
         Try
 
             query = New ManagementObjectSearcher("SELECT * FROM Win32_VideoController")
             ' Shows one message box per adapter. A bad name or null value is only logged for that
             ' adapter.
-            For Each Item As ManagementBaseObject In query.Get
+            For Each adapter As ManagementBaseObject In query.Get
 
                 Try
 
-                    itema = Item(TextBox1.Text).ToString
+                    value = adapter(TextBox1.Text).ToString
 
-                    MsgBox(itema.ToString)
+                    MsgBox(value)
                 Catch ex As Exception
                     OngoingThing.Log("[" & Text & "] [ERROR] During " & TextBox1.Text & " == " & ex.Message)
                 End Try

@@ -74,8 +74,7 @@ Module tpmmod
         tpmProcess.Dispose()
         If CheckForFile("C:\cgui\tpm.inf") Then
             Try
-                Dim tpminfo As String = My.Computer.FileSystem.ReadAllText("C:\cgui\tpm.inf")
-                Return tpminfo
+                Return My.Computer.FileSystem.ReadAllText("C:\cgui\tpm.inf")
             Catch ex As Exception
                 log("[tpmmod] Unable to read TPM information: " & ex.Message)
                 Return False
