@@ -46,16 +46,16 @@ Public Class Instigator
 
                     ' With ElseIf, an argument holding several flag names sets only the first
                     ' match, safeboot winning.
-                    If args(i).ToString.Contains("safeboot") Then
+                    If args(i).Contains("safeboot") Then
 
                         curstat.Text = curstat.Text & " -SafeBoot "
                         useSafeBoot = True
 
-                    ElseIf args(i).ToString.Contains("devbypass") Then
+                    ElseIf args(i).Contains("devbypass") Then
                         devbypass = True
                         curstat.Text = curstat.Text & " -DevBypass "
 
-                    ElseIf args(i).ToString.Contains("slowreinit") Then
+                    ElseIf args(i).Contains("slowreinit") Then
                         reinit.fout.Interval = 1000
                         curstat.Text = curstat.Text & " -SlowReinit "
 
@@ -65,7 +65,7 @@ Public Class Instigator
 
                 Catch ex As Exception
 
-                    ICEngine.errorHandler("instigator", "Error while parsing " & args(i).ToString & " --> " & ex.Message)
+                    ICEngine.errorHandler("instigator", "Error while parsing " & args(i) & " --> " & ex.Message)
 
 
                 End Try

@@ -293,9 +293,9 @@ Public Class OpenWithCGUI
         Dim defprocs() As String = {"c:\windows\notepad.exe", "c:\windows\system32\cmd.exe"}
         Dim DProcFriendlyNames() As String = {"Notepad", "Windows Command Prompt"}
         For i = 0 To defprocs.Length - 1
-            If CheckForFile(defprocs(i).ToString) = True Then
+            If CheckForFile(defprocs(i)) = True Then
                 Try
-                    addObj(DProcFriendlyNames(i).ToString)
+                    addObj(DProcFriendlyNames(i))
                 Catch ex As Exception
                 End Try
 
@@ -309,14 +309,14 @@ Public Class OpenWithCGUI
         Dim DProcFriendlyNames() As String = {"CoreGUI Application Launcher", "CoreGUI MD5-Gen", "CoreGUI Photos App"}
         For i = 0 To defprocs.Length - 1
             log("[OpenWithCGUI] OW is searching for " + defprocs(i) + " also known as " + DProcFriendlyNames(i))
-            If CheckForFile(defprocs(i).ToString) = True Then
+            If CheckForFile(defprocs(i)) = True Then
                 Try
                     log("[OpenWithCGUI] Discovered " + DProcFriendlyNames(i) + " @ " & i)
-                    addObj(DProcFriendlyNames(i).ToString)
+                    addObj(DProcFriendlyNames(i))
                 Catch ex As Exception
                     log("[OpenWithCGUI] Error adding. Trying a secondary method to resolve this.")
                     Try
-                        addObj(DProcFriendlyNames(i - 1)).ToString
+                        addObj(DProcFriendlyNames(i - 1))
                         log("[OpenWithCGUI] No idea why this fixes it but it does. Sad.")
                     Catch exx As Exception
                         ' Both failure messages are combined into one crash report.

@@ -47,14 +47,14 @@ Public Class bloader
             Dim args() As String = Environment.GetCommandLineArgs()
             If args.Length > 0 Then
                 For i As Integer = 0 To args.Length - 1
-                    OngoingThing.Log("[f1/init] " & args(i).ToString)
+                    OngoingThing.Log("[f1/init] " & args(i))
                     Try
                         ' Case-insensitive substring test; an exception on one argument is
                         ' swallowed.
-                        If args(i).ToString.ToLower.Contains("startapp") Then
+                        If args(i).ToLower.Contains("startapp") Then
                             startAppNoInit = True
                             OngoingThing.Show()
-                        ElseIf args(i).ToString.ToLower.Contains("-wine") Then
+                        ElseIf args(i).ToLower.Contains("-wine") Then
                             ' Relative path, so it lands in the current directory; each start
                             ' overwrites it.
                             My.Computer.FileSystem.WriteAllText("cguiwinelog.txt", "CoreGUI4Linux starting now, bloader has detected -WINE present.", False)
@@ -73,19 +73,19 @@ Public Class bloader
                 ' Arguments matching the executable path, startapp or the shell names are skipped;
                 ' the first other one, lower-cased, names the tool.
                 For c As Integer = 0 To args.Length - 1
-                    OngoingThing.Log("detecting...." & args(c).ToString & " // " & c.ToString)
-                    If args(c).ToString.ToLower().Contains(Application.ExecutablePath) Then
+                    OngoingThing.Log("detecting...." & args(c) & " // " & c)
+                    If args(c).ToLower().Contains(Application.ExecutablePath) Then
                         OngoingThing.Log("Det appex path; ignored.")
-                    ElseIf args(c).ToString.ToLower.Contains("startapp") Then
+                    ElseIf args(c).ToLower.Contains("startapp") Then
                         OngoingThing.Log("Det startapp; ignored.")
-                    ElseIf args(c).ToString.ToLower.Contains("coregui-priv") Then
+                    ElseIf args(c).ToLower.Contains("coregui-priv") Then
                         OngoingThing.Log("Det coregui; ignored.")
-                    ElseIf args(c).ToString.ToLower.Contains("coregui") Then
+                    ElseIf args(c).ToLower.Contains("coregui") Then
                         OngoingThing.Log("Det coregui; ignored.")
-                    ElseIf args(c).ToString.ToLower.Contains("cgui") Then
+                    ElseIf args(c).ToLower.Contains("cgui") Then
                         OngoingThing.Log("Det coregui; ignored.")
                     Else
-                        appToStart = args(c).ToString.ToLower
+                        appToStart = args(c).ToLower
 
                         Exit For
                     End If
